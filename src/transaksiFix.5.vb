@@ -1,0 +1,180 @@
+Imports Microsoft
+Imports Newtonsoft.Json
+Imports System.Data.SQLite
+Imports System.Drawing.Printing
+Partial Public Class transaksiFix
+    Inherits Form
+
+    ''' <summary>
+    ''' Loads up to 500 transactions (type=T) for the chosen dates and shows one UserControl7 card
+    ''' per entry, each with a status badge.
+    ''' </summary>
+    Private Async Sub Button8_Click(sender As Object, e As EventArgs)
+        Try
+            txHeadertrx.Text = "Riwayat Transaksi"
+            Dim mp As New PublicVar.MyParameters()
+            ' Only one page is requested (skip=0, take=500), so entries beyond the first 500 in
+            ' the range are not shown.
+            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=500&skip=0&type=T"
+            mp.url = PublicVar.apisvc
+            mp.body = "GET"
+            mp.aksi = "GetHistori"
+            Dim mx = Await PublicVar.fungsiAuth(mp)
+            Dim data As String = mx
+            ' Late-bound parse: the "data" member is turned back into text and parsed a second
+            ' time, and its count drives the loop.
+            Dim objekss = JsonConvert.DeserializeObject(data)
+            Dim datakey As String = objekss.GetValue("data").ToString()
+            Dim objekss2 = JsonConvert.DeserializeObject(datakey)
+            Dim items = objekss2.count
+            ' Cleared before the count check so an empty range leaves no earlier cards behind; if
+            ' an entry fails mid-loop, the cards added so far stay.
+            HalamanHistoryTransaksi.Controls.Clear()
+            If items >= 1 Then
+
+                For x As Object = 0 To items - 1
+                    Dim msguser = New UserControl7()
+                    msguser.Name = objekss2(x).GetValue("kode_transaksi").ToString()
+                    ' keterangan is expected as "product.target"; with no "." the index 1 on the
+                    ' next line throws and the whole list falls to the Catch.
+                    msguser.txKodeproduk.Text = objekss2(x).GetValue("keterangan").ToString().Split(".")(0)
+                    msguser.txtujuan.Text = objekss2(x).GetValue("keterangan").ToString().Split(".")(1)
+                    ' Integer.Parse rejects decimals and values over Integer.MaxValue; N0 groups
+                    ' thousands by the current culture, e.g. 15000 gives "Rp 15,000" under en-US.
+                    msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(objekss2(x).GetValue("jumlah").ToString()))
+                    ' The status string is converted to a number for these comparisons: 20 is
+                    ' success, above 20 is failed, below 20 is in process; a non-numeric status
+                    ' throws.
+                    If objekss2(x).GetValue("status").ToString() = 20 Then
+                        msguser.txStatusproduk.Text = "Sukses"
+                        msguser.txStatusproduk.BackColor = Color.DarkGreen
+                    ElseIf objekss2(x).GetValue("status").ToString() > 20 Then
+                        msguser.txStatusproduk.Text = "Gagal"
+                        msguser.txStatusproduk.BackColor = Color.DarkRed
+                    ElseIf objekss2(x).GetValue("status").ToString() < 20 Then
+                        msguser.txStatusproduk.Text = "Prosses"
+                        msguser.txStatusproduk.BackColor = Color.Cornsilk
+                    End If
+
+                    ' Turns the ISO timestamp separator into a space for display.
+                    msguser.txTgltransaksi.Text = objekss2(x).GetValue("tanggal").ToString().Replace("T", " ")
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(objekss2(x).GetValue("saldo_akhir").ToString()))
+                    ' Every card holds the whole result array, not only its own entry.
+                    msguser.txtampungandatatrx.Text = objekss2.ToString
+
+                    HalamanHistoryTransaksi.Controls.Add(msguser)
+                Next
+
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = False
+                HalamanHistoryTransaksi.Visible = True
+                HistoriTransaksi.Visible = True
+            Else
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = True
+                HistoriTransaksi.Visible = True
+            End If
+        Catch ex As Exception
+            MenuHistori.Visible = False
+            Halamanhistorydatanotif.Visible = True
+            HistoriTransaksi.Visible = True
+        End Try
+    End Sub
+
+
+    ''' <summary>
+    ''' Same flow for balance transfers (type=2, up to 1000 entries), using UserControl8 cards
+    ''' without status or target.
+    ''' </summary>
+    Private Async Sub btnHisttransfersal_Click(sender As Object, e As EventArgs)
+        Try
+            txHeadertrx.Text = "Mutasi Transfer Saldo"
+            Dim mp As New PublicVar.MyParameters()
+            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=2"
+            mp.url = PublicVar.apisvc
+            mp.body = "GET"
+            mp.aksi = "GetHistori"
+            Dim mx = Await PublicVar.fungsiAuth(mp)
+            Dim data As String = mx
+            Dim info = JsonConvert.DeserializeObject(data)
+            Dim datakey As String = info.GetValue("data").ToString()
+            Dim info2 = JsonConvert.DeserializeObject(datakey)
+            Dim items = info2.count()
+            HalamanHistoryTransaksi.Controls.Clear()
+            If items >= 1 Then
+
+                For x As Object = 0 To items - 1
+                    Dim msguser = New UserControl8()
+                    msguser.Name = info2(x).GetValue("kode_transaksi").ToString()
+                    msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)
+                    msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("jumlah").ToString()))
+                    msguser.txTgltransaksi.Text = info2(x).GetValue("tanggal").ToString().Replace("T", " ")
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("saldo_akhir").ToString()))
+                    msguser.txtampungandatatrx.Text = info2.ToString
+
+                    HalamanHistoryTransaksi.Controls.Add(msguser)
+                Next
+
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = False
+                HalamanHistoryTransaksi.Visible = True
+                HistoriTransaksi.Visible = True
+            Else
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = True
+                HistoriTransaksi.Visible = True
+            End If
+        Catch ex As Exception
+            MenuHistori.Visible = False
+            Halamanhistorydatanotif.Visible = True
+            HistoriTransaksi.Visible = True
+        End Try
+    End Sub
+
+    Private Async Sub btnMutsaldo_Click(sender As Object, e As EventArgs) Handles btnMutsaldo.Click
+        Try
+            txHeadertrx.Text = "Mutasi Saldo"
+            Dim mp As New PublicVar.MyParameters()
+            ' type is sent empty so that all balance movement types are listed.
+            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type="
+            mp.url = PublicVar.apisvc
+            mp.body = "GET"
+            mp.aksi = "GetHistori"
+            Dim mx = Await PublicVar.fungsiAuth(mp)
+            Dim data As String = mx
+            Dim info = JsonConvert.DeserializeObject(data)
+            Dim datakey As String = info.GetValue("data").ToString()
+            Dim info2 = JsonConvert.DeserializeObject(datakey)
+            Dim items = info2.count()
+            HalamanHistoryTransaksi.Controls.Clear()
+            If items >= 1 Then
+
+                For x As Object = 0 To items - 1
+                    Dim msguser = New UserControl8()
+                    msguser.Name = info2(x).GetValue("kode_transaksi").ToString()
+                    msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)
+                    msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("jumlah").ToString()))
+                    msguser.txTgltransaksi.Text = info2(x).GetValue("tanggal").ToString().Replace("T", " ")
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("saldo_akhir").ToString()))
+                    msguser.txtampungandatatrx.Text = info2.ToString
+
+                    HalamanHistoryTransaksi.Controls.Add(msguser)
+                Next
+
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = False
+                HalamanHistoryTransaksi.Visible = True
+                HistoriTransaksi.Visible = True
+            Else
+                MenuHistori.Visible = False
+                Halamanhistorydatanotif.Visible = True
+                HistoriTransaksi.Visible = True
+            End If
+        Catch ex As Exception
+            MenuHistori.Visible = False
+            Halamanhistorydatanotif.Visible = True
+            HistoriTransaksi.Visible = True
+        End Try
+    End Sub
+
+End Class
