@@ -19,7 +19,7 @@ Partial Public Class UserControl10
     ''' "data" or "menu" key, local database, or a missing image file. The screen then keeps
     ''' whatever tiles were placed before the failure, with no message.
     ''' </summary>
-    Private Async Sub UserControl10_Load(sender As Object, e As EventArgs)
+    Friend Async Sub UserControl10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim paramAuth As New PublicVar.MyParameters With {
             .patch = "/api/v1/MobileMenu/Find?os=windows",

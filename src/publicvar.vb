@@ -33,7 +33,7 @@ Module PublicVar
 #End Region
 #Region "setting koneksi"
     Public nameApp = "Sellezo Desktop V" + Application.ProductVersion
-    Public databasePath As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location) & "\Sellezo.db"
+    Public databasePath As String = Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "Sellezo.db")
     Public koneksiLite As String = "Data Source=" & databasePath & ";Version=3;journal mode=Wal;"
 
     Public AuthSvc As String = "http://auth.service.example:5069"
