@@ -339,7 +339,30 @@ Public Class loginFix
     End Sub
 
     Private Sub btnDaftar_Click(sender As Object, e As EventArgs) Handles btnDaftar.Click
+        Dim data As Newtonsoft.Json.Linq.JObject
+        Dim myparam As MyParameters
+        Dim hapi As Object
 
+        Try
+            Me.btnDaftar.Enabled = False
+            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("NamaUsaha", Me.txUsaha.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Alamat", Me.txAlamat.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txHape.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPin.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("UlangiPin", Me.txUlangi.TextBox1.Text)})
+            myparam = New MyParameters()
+            myparam.patch = "/api/v1/auth/register"
+            myparam.url = AuthSvc
+            myparam.body = JsonConvert.SerializeObject(data)
+            myparam.aksi = "daftar"
+            hapi = JsonConvert.DeserializeObject(fungsiAuth2(myparam))
+            If (hapi.GetValue("statusCode").ToString = "200") Then
+                Me.login.Visible = True
+                Me.daftar.Visible = False
+                callMsgbox(hapi.GetValue("message").ToString(), "Registrasi berhasil", "info", "OKE")
+            Else
+                callMsgbox(hapi.GetValue("message").ToString(), "Peringatan registrasi error ", "info", "OKE")
+            End If
+        Catch ex1 As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Peringatan registrasi error ", "info", "OKE")
+        End Try
+        Me.btnDaftar.Enabled = True
     End Sub
     Private Async Sub loginFix_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -526,9 +549,9 @@ Public Class loginFix
             verifyreceived = Await fungsiAuth(myparam)
             verifycode = JsonConvert.DeserializeObject(verifyreceived)
             My.Settings.pin = Me.txPass.TextBox1.Text
-            My.Settings.token = verifycode.GetValue("token").ToString
-            bearerToken = verifycode.GetValue("token").ToString
             Try
+                My.Settings.token = verifycode.GetValue("token").ToString
+                bearerToken = verifycode.GetValue("token").ToString
                 Try
                     'claim request value
                     valueclaim = New MyParameters()

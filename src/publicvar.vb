@@ -144,7 +144,8 @@ Module PublicVar
                 Dim client As New ClassApi
                 hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
             Case "daftar"
-
+                Dim client As New ClassApi
+                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
             Case "claim"
                 Dim client As New ClassApi
                 hasil = client.KirimGet(urlsvc & patch, False, 30000)

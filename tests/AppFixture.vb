@@ -1,0 +1,62 @@
+Imports System.IO
+Imports mainForm.My.MyProject
+
+''' <summary>
+''' Starts the stand-in server in this process and points the client at it through http_proxy,
+''' as the start command does. All tests share one collection: the forms are default instances.
+''' </summary>
+Public Class AppFixture
+    Public Const Port As Integer = 18085
+    Public Const Phone As String = "081234567890"
+    Public Const Pin As String = "123456"
+
+    Public Sub New()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
+        Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
+        Server.Server.Start(Port)
+    End Sub
+
+    Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+        Return CType(parent.Controls.Find(name, True).First(), T)
+    End Function
+
+    Public Shared Sub Click(parent As Control, name As String)
+        Find(Of Button)(parent, name).PerformClick()
+    End Sub
+
+    ''' <summary>The last OTP the stand-in delivered to a phone.</summary>
+    Public Shared Function LastOtp(phone As String) As String
+        Return File.ReadAllLines(Server.Server.OtpFile).Last(Function(l) l.StartsWith(phone & " ")).Split(" "c)(1)
+    End Function
+
+    ''' <summary>Login window: phone and PIN, Masuk, WhatsApp; returns the window at the OTP step.</summary>
+    Public Shared Function StartLogin(phone As String, pin As String) As mainForm.loginFix
+        Dim login = ShowPanel("login")
+        login.txUser.TextBox1.Text = phone
+        login.txPass.TextBox1.Text = pin
+        Click(login, "btnLogin")
+        Return login
+    End Function
+
+    ''' <summary>Shows the login window on one of its panels: login, pilihanotp, verifOTP or daftar.</summary>
+    Public Shared Function ShowPanel(name As String) As mainForm.loginFix
+        Dim login = Forms.loginFix
+        login.Show()
+        For Each panel In {login.login, login.pilihanotp, login.verifOTP, login.daftar}
+            panel.Visible = panel.Name = name
+        Next
+        Return login
+    End Function
+
+    Public Shared Sub LogIn(phone As String, pin As String)
+        Dim login = StartLogin(phone, pin)
+        Click(login, "btnWhatsapp")
+        login.txOtp.TextBox1.Text = LastOtp(phone)
+        Click(login, "btnKonfirmasiotp")
+    End Sub
+End Class
+
+<CollectionDefinition("app")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class
