@@ -9,4 +9,4 @@ trap 'kill $SERVER' EXIT
 sleep 2
 cd src/bin/Debug/net48
 export http_proxy=http://127.0.0.1:$PORT MONO_IOMAP=all
-if [ -n "$DISPLAY" ]; then mono mainForm.exe; else xvfb-run -a -s "-screen 0 1280x800x24" mono mainForm.exe; fi
+if [ -n "$DISPLAY" ]; then mono mainForm.exe; else xvfb-run -a -s "-screen 0 1600x900x24" mono mainForm.exe; fi

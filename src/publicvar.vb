@@ -389,7 +389,7 @@ Module PublicVar
             Case "RequestBuy"
                 Dim client As New ClassApi
                 hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
-            Case "tukarKomisi"
+            Case "tukarkomisi"
                 Dim client As New ClassApi
                 hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
             Case "reedempoin"

@@ -350,10 +350,43 @@ Partial Public Class transaksiFix
         Timer2.Enabled = True
     End Sub
     ''' <summary>
+    ''' Running text: Label5 moves left across RunningText; once it has left, the next marquee message,
+    ''' broadcastText1 up to countmarquee, starts again at the right edge.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If countmarquee < 1 Then Return
+        Label5.Left -= 2
+        If Label5.Right < 0 Or Label5.Text = "" Then
+            countTextjalan = If(countTextjalan >= Math.Min(countmarquee, 12), 1, countTextjalan + 1)
+            Label5.Text = {broadcastText1, broadcastText2, broadcastText3, broadcastText4, broadcastText5, broadcastText6, broadcastText7, broadcastText8, broadcastText9, broadcastText10, broadcastText11, broadcastText12}(countTextjalan - 1)
+            Label5.Left = RunningText.Width
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Slider: shows the next active slide (its slidepage is visible) in PictureBox1 and marks its page.
+    ''' </summary>
+    Private Sub TmSlider_Tick(sender As Object, e As EventArgs) Handles TmSlider.Tick
+        Dim pages As Panel() = {slidepage1, slidepage2, slidepage3, slidepage4, slidepage5, slidepage6, slidepage7, slidepage8, slidepage9, slidepage10, slidepage11, slidepage12}
+        Dim slides As String() = {slider1, slider2, slider3, slider4, slider5, slider6, slider7, slider8, slider9, slider10, slider11, slider12}
+        For langkah = 1 To 12
+            countSlider1 = countSlider1 Mod 12 + 1
+            If pages(countSlider1 - 1).Visible Then
+                For Each page In pages
+                    page.BackColor = Color.Silver
+                Next
+                pages(countSlider1 - 1).BackColor = Color.FromArgb(99, 173, 242)
+                PictureBox1.LoadAsync(slides(countSlider1 - 1))
+                Return
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Shows the home page and hides every other page panel, so exactly one page panel stays
     ''' visible.
     ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click, btnHome.Click
         Notify.Visible = False
         Home.Visible = True
         Promo.Visible = False
@@ -386,7 +419,7 @@ Partial Public Class transaksiFix
     ''' Resets the history page to its menu and hides the transaction list and history detail panels
     ''' left from a previous visit.
     ''' </summary>
-    Private Sub btnInboxwhite_Click(sender As Object, e As EventArgs)
+    Private Sub btnInboxwhite_Click(sender As Object, e As EventArgs) Handles btnRiwayat.Click
         Notify.Visible = False
         Home.Visible = False
         Promo.Visible = False

@@ -31,7 +31,7 @@ Partial Public Class transaksiFix
         halamanchat.Visible = True
     End Sub
 
-    Private Sub Button26_Click(sender As Object, e As EventArgs)
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         webchat.Source = New Uri("https://tawk.to/chat/PROPERTY_ID/WIDGET_ID")
         webchat.Refresh()
         Menubantuan.Visible = False
@@ -41,7 +41,7 @@ Partial Public Class transaksiFix
     ''' Process.Start with a URL opens it through the shell's default browser. A failure is only
     ''' shown in a message box.
     ''' </summary>
-    Private Sub Button21_Click(sender As Object, e As EventArgs)
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         Try
             Process.Start("https://www.facebook.com/exampleshop/")
         Catch ex As Exception
@@ -50,7 +50,7 @@ Partial Public Class transaksiFix
 
     End Sub
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
         Try
             Process.Start("https://linktr.ee/exampleshop")
         Catch ex As Exception
@@ -59,7 +59,7 @@ Partial Public Class transaksiFix
 
     End Sub
 
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         Try
             Process.Start("https://www.instagram.com/exampleshop/")
         Catch ex As Exception
@@ -85,7 +85,7 @@ Partial Public Class transaksiFix
         cmbPesan.SelectedIndex = 0
 
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
             For Each listItem As Control In datanotif.Controls
                 ' DirectCast throws on any child that is not a notif. The empty Catch then ends
@@ -98,7 +98,7 @@ Partial Public Class transaksiFix
         End Try
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Try
 
             For Each listItem As Control In datanotif.Controls
@@ -200,7 +200,7 @@ Partial Public Class transaksiFix
     ''' Index 0 lists inbox rows of jenis 'inboxtrx', 1 lists outbox rows, and 2 lists inbox rows of
     ''' jenis 'inboxnotif'. Button5_Click relies on the same mapping, so both must change together.
     ''' </summary>
-    Private Sub cmbPesan_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbPesan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPesan.SelectedIndexChanged
         datanotif.Controls.Clear()
         Try
             If cmbPesan.SelectedIndex = 0 Then
@@ -220,7 +220,7 @@ Partial Public Class transaksiFix
     ''' Deletes every checked notif from the table that matches cmbPesan's current index, then
     ''' reloads that list.
     ''' </summary>
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
 
             ' Rows are deleted only in the database while looping. The reload runs after the loop,
@@ -242,7 +242,7 @@ Partial Public Class transaksiFix
                         If cmbPesan.SelectedIndex = 0 Then
                             db.sqlstringOdbc = "delete FROM  inbox where jenis='inboxtrx' and id='" & safeId & "'"
                         ElseIf cmbPesan.SelectedIndex = 1 Then
-                            db.sqlstringOdbc = "delete FROM  outbox where jenis='outbox' and id='" & safeId & "'"
+                            db.sqlstringOdbc = "delete FROM  outbox where jenis='outboxtrx' and id='" & safeId & "'"
                         ElseIf cmbPesan.SelectedIndex = 2 Then
                             db.sqlstringOdbc = "delete FROM  inbox where jenis='inboxnotif' and id='" & safeId & "' "
 

@@ -289,10 +289,10 @@ Partial Public Class transaksiFix
                         PublicVar.newsTitle10 = title & "|" & objdata(index).GetValue("title").ToString & "|" & objdata(index).GetValue("id").ToString & "#10"
                     Case 10
                         Dim title = objdata(index).GetValue("imageURL").ToString()
-                        PublicVar.newsTitle9 = title & "|" & objdata(index).GetValue("title").ToString & "|" & objdata(index).GetValue("id").ToString & "#11"
+                        PublicVar.newsTitle11 = title & "|" & objdata(index).GetValue("title").ToString & "|" & objdata(index).GetValue("id").ToString & "#11"
                     Case 11
                         Dim title = objdata(index).GetValue("imageURL").ToString()
-                        PublicVar.newsTitle10 = title & "|" & objdata(index).GetValue("title").ToString & "|" & objdata(index).GetValue("id").ToString & "#12"
+                        PublicVar.newsTitle12 = title & "|" & objdata(index).GetValue("title").ToString & "|" & objdata(index).GetValue("id").ToString & "#12"
                 End Select
             Next
         Catch ex As Exception
@@ -323,10 +323,10 @@ Partial Public Class transaksiFix
             PublicVar.iss = objmsg.GetValue("iss").ToString
             PublicVar.aud = objmsg.GetValue("aud").ToString
             txKoderess.Text = PublicVar.KodeReseller
-            ' The PIN and phone are read from the registry only after all claims parse. The PIN is
+            ' The PIN and phone saved at login are read only after all claims parse. The PIN is
             ' trimmed before it is stored, but the phone is stored as read.
-            Dim pintrs As String = PublicVar.getreg("pin")
-            Dim phonee As String = PublicVar.getreg("phone")
+            Dim pintrs As String = My.Settings.pin
+            Dim phonee As String = My.Settings.Phone
             PublicVar.PinTransaksi = pintrs.Trim()
             PublicVar.phoneNumber = phonee
         Catch ex As Exception

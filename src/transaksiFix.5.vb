@@ -9,7 +9,7 @@ Partial Public Class transaksiFix
     ''' Loads up to 500 transactions (type=T) for the chosen dates and shows one UserControl7 card
     ''' per entry, each with a status badge.
     ''' </summary>
-    Private Async Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Async Sub Button8_Click(sender As Object, e As EventArgs) Handles btnTransaksihist.Click
         Try
             txHeadertrx.Text = "Riwayat Transaksi"
             Dim mp As New PublicVar.MyParameters()
@@ -86,7 +86,7 @@ Partial Public Class transaksiFix
     ''' Same flow for balance transfers (type=2, up to 1000 entries), using UserControl8 cards
     ''' without status or target.
     ''' </summary>
-    Private Async Sub btnHisttransfersal_Click(sender As Object, e As EventArgs)
+    Private Async Sub btnHisttransfersal_Click(sender As Object, e As EventArgs) Handles btnHisttransfersal.Click
         Try
             txHeadertrx.Text = "Mutasi Transfer Saldo"
             Dim mp As New PublicVar.MyParameters()

@@ -10,7 +10,7 @@ Partial Public Class transaksiFix
     ''' Shows one of three histories, chosen by the header text. Every branch calls the same
     ''' endpoint and differs only in the type, the take limit and the row control used.
     ''' </summary>
-    Private Async Sub btnCariproduk_Click(sender As Object, e As EventArgs)
+    Private Async Sub btnCariproduk_Click(sender As Object, e As EventArgs) Handles btnCariproduk.Click
 
         ' The header must match one of these strings exactly, or the click does nothing.
         If txHeadertrx.Text = "Riwayat Transaksi" Then

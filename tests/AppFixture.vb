@@ -1,19 +1,46 @@
 Imports System.IO
+Imports System.Threading
 Imports mainForm.My.MyProject
 
 ''' <summary>
 ''' Starts the stand-in server in this process and points the client at it through http_proxy,
-''' as the start command does. All tests share one collection: the forms are default instances.
+''' as the start command does, and runs the forms on one thread with its own message loop. All
+''' tests share one collection: the forms are default instances.
 ''' </summary>
 Public Class AppFixture
     Public Const Port As Integer = 18085
     Public Const Phone As String = "081234567890"
     Public Const Pin As String = "123456"
+    Private Shared UiThread As Control
 
     Public Sub New()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
         Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
         Server.Server.Start(Port)
+        Dim ready As New ManualResetEvent(False)
+        Dim loop_ As New Thread(Sub()
+                                    UiThread = New Control()
+                                    UiThread.CreateControl()
+                                    ready.Set()
+                                    System.Windows.Forms.Application.Run()
+                                End Sub)
+        loop_.SetApartmentState(ApartmentState.STA)
+        loop_.IsBackground = True
+        loop_.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs a test's steps on the thread that owns the forms.</summary>
+    Public Shared Sub Ui(steps As Action)
+        Dim failure As Exception = Nothing
+        UiThread.Invoke(Sub()
+                            Try
+                                steps()
+                            Catch ex As Exception
+                                failure = ex
+                            End Try
+                        End Sub)
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     Public Shared Function Find(Of T As Control)(parent As Control, name As String) As T
@@ -24,18 +51,18 @@ Public Class AppFixture
         Find(Of Button)(parent, name).PerformClick()
     End Sub
 
+    ''' <summary>Runs the message loop for a while, so timers tick and pictures load.</summary>
+    Public Shared Sub Pump(milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            System.Windows.Forms.Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
     ''' <summary>The last OTP the stand-in delivered to a phone.</summary>
     Public Shared Function LastOtp(phone As String) As String
         Return File.ReadAllLines(Server.Server.OtpFile).Last(Function(l) l.StartsWith(phone & " ")).Split(" "c)(1)
-    End Function
-
-    ''' <summary>Login window: phone and PIN, Masuk, WhatsApp; returns the window at the OTP step.</summary>
-    Public Shared Function StartLogin(phone As String, pin As String) As mainForm.loginFix
-        Dim login = ShowPanel("login")
-        login.txUser.TextBox1.Text = phone
-        login.txPass.TextBox1.Text = pin
-        Click(login, "btnLogin")
-        Return login
     End Function
 
     ''' <summary>Shows the login window on one of its panels: login, pilihanotp, verifOTP or daftar.</summary>
@@ -48,12 +75,27 @@ Public Class AppFixture
         Return login
     End Function
 
+    ''' <summary>Login window: phone and PIN, Masuk; returns the window at the OTP step.</summary>
+    Public Shared Function StartLogin(phone As String, pin As String) As mainForm.loginFix
+        Dim login = ShowPanel("login")
+        login.txUser.TextBox1.Text = phone
+        login.txPass.TextBox1.Text = pin
+        Click(login, "btnLogin")
+        Return login
+    End Function
+
     Public Shared Sub LogIn(phone As String, pin As String)
         Dim login = StartLogin(phone, pin)
         Click(login, "btnWhatsapp")
         login.txOtp.TextBox1.Text = LastOtp(phone)
         Click(login, "btnKonfirmasiotp")
     End Sub
+
+    ''' <summary>The main window, logged in once as the seeded user.</summary>
+    Public Shared Function MainWindow() As mainForm.transaksiFix
+        If Not Forms.transaksiFix.Visible Then LogIn(Phone, Pin)
+        Return Forms.transaksiFix
+    End Function
 End Class
 
 <CollectionDefinition("app")>

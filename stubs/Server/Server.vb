@@ -11,6 +11,8 @@ Public Module Server
     Private ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly OtpFile As String = Path.Combine(Folder, "otp.txt")
     Private Users As JArray
+    Private Seed As JObject
+    Private History As New JArray()
     Private ReadOnly Tokens As New Dictionary(Of String, JObject)
     Private ReadOnly Otps As New Dictionary(Of String, String())
     Private ReadOnly Rand As New Random()
@@ -24,7 +26,11 @@ Public Module Server
     End Sub
 
     Public Sub Start(port As Integer)
-        Users = JObject.Parse(File.ReadAllText(Path.Combine(Folder, "seed.json")))("users")
+        Seed = JObject.Parse(File.ReadAllText(Path.Combine(Folder, "seed.json")))
+        Users = Seed("users")
+        For Each entry As JObject In Seed("history")
+            Record(FindUser(entry("phone").ToString()), entry)
+        Next
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://*:" & port & "/")
         listener.Start()
@@ -40,6 +46,10 @@ Public Module Server
 
     Private Sub Serve(ctx As HttpListenerContext)
         Dim answer As JToken
+        If ctx.Request.Url.AbsolutePath.StartsWith("/api/image/") Then
+            Picture(ctx)
+            Return
+        End If
         Try
             Dim body As String = New StreamReader(ctx.Request.InputStream).ReadToEnd()
             Dim auth As String = If(ctx.Request.Headers("Authorization"), "")
@@ -54,6 +64,40 @@ Public Module Server
         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
         ctx.Response.Close()
     End Sub
+
+    ''' <summary>Pictures (news, slides): a blank placeholder.</summary>
+    Private Sub Picture(ctx As HttpListenerContext)
+        Dim bytes = File.ReadAllBytes(Path.Combine(Folder, "placeholder.png"))
+        ctx.Response.ContentType = "image/png"
+        ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        ctx.Response.Close()
+    End Sub
+
+    ''' <summary>Adds an entry to a user's balance history, with the fields the history cards read.</summary>
+    Private Function Record(user As JObject, entry As JObject) As JObject
+        entry("phone") = user("phone")
+        entry("kode_reseller") = user("kode")
+        entry("saldo_akhir") = user("saldo")
+        If entry("tanggal") Is Nothing Then entry("tanggal") = DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss")
+        History.Add(entry)
+        Return entry
+    End Function
+
+    Private Function Data(items As IEnumerable(Of JToken)) As JObject
+        Return Reply(200, "OK", New JArray(items))
+    End Function
+
+    ''' <summary>Takes a price off the balance and records the transaction; Nothing when the balance is short.</summary>
+    Private Function Charge(user As JObject, harga As Integer, poin As Integer, entry As JObject) As JObject
+        If user("saldo").Value(Of Integer)() < harga Then Return Nothing
+        user("saldo") = user("saldo").Value(Of Integer)() - harga
+        user("point") = user("point").Value(Of Integer)() + poin
+        entry("kode_transaksi") = "TRX" & (History.Count + 1).ToString("000000")
+        entry("jumlah") = -harga
+        entry("status") = 20
+        entry("sn") = Rand.Next(100000000, 999999999).ToString()
+        Return Record(user, entry)
+    End Function
 
     Private Function Reply(status As Integer, message As String, Optional data As JToken = Nothing) As JObject
         Dim o As New JObject(New JProperty("statusCode", status), New JProperty("message", message))
@@ -97,6 +141,16 @@ Public Module Server
                     New JProperty("name", body("NamaUsaha")?.ToString()), New JProperty("address", body("Alamat")?.ToString()),
                     New JProperty("kode", "SZ" & (Users.Count + 1).ToString("0000")), New JProperty("level", "Agen"), New JProperty("saldo", 0)))
                 Return Reply(200, "Registrasi berhasil, silahkan login")
+            Case "/api/v1/MobileMenu/Find"
+                Return Reply(200, "OK", New JObject(New JProperty("menu", Seed("menu"))))
+            Case "/api/v1/AdminSetting/splashscreen"
+                Return Data(Seed("slides").Select(Function(x) New JObject(New JProperty("isActive", x("active")), New JProperty("imagePath", "http://api.service.example:5091/api/image/slider?image=" & x("image").ToString()))))
+            Case "/api/v1/Marquee/find"
+                Return Data(Seed("marquee").Select(Function(x) New JObject(New JProperty("message", x))))
+            Case "/api/v1/Broadcast"
+                Return Data(Seed("broadcast").Where(Function(x) x("bctype").ToString() = query("bctype")))
+            Case "/api/v1/Post/get"
+                Return Data(Seed("news").Select(Function(x) New JObject(New JProperty("id", x("id")), New JProperty("title", x("title")), New JProperty("content", x("content")), New JProperty("imageURL", x("image")))))
         End Select
 
         Dim user_ As JObject = Nothing
@@ -109,10 +163,40 @@ Public Module Server
                     New JProperty("sellezo:Phone", user_("phone")), New JProperty("sellezo:Name", user_("name")),
                     New JProperty("sellezo:Id", Users.IndexOf(user_) + 1), New JProperty("sellezo:KodeReseller", user_("kode")),
                     New JProperty("sellezo:Level", user_("level")), New JProperty("sellezo:SessionId", token),
-                    New JProperty("exp", DateTimeOffset.UtcNow.AddDays(1).ToUnixTimeSeconds()), New JProperty("iss", "auth.service.example"))))
+                    New JProperty("exp", DateTimeOffset.UtcNow.AddDays(1).ToUnixTimeSeconds()), New JProperty("iss", "auth.service.example"), New JProperty("aud", "sellezo"))))
             Case "/api/v1/balance"
                 Return Reply(200, "OK", New JObject(New JProperty("value", user_("saldo"))))
+            Case "/api/v1/product/catalog"
+                Return Data(Seed("products"))
+            Case "/api/v1/balance/history"
+                Dim dari = DateTime.Parse(query("from")), sampai = DateTime.Parse(query("to")).AddDays(1)
+                Return Data(History.Where(Function(h) h("phone").ToString() = user_("phone").ToString() AndAlso (query("type") = "" OrElse h("type").ToString() = query("type")) _
+                    AndAlso DateTime.Parse(h("tanggal").ToString()) >= dari AndAlso DateTime.Parse(h("tanggal").ToString()) < sampai).Reverse().Skip(Integer.Parse(query("skip"))).Take(Integer.Parse(query("take"))))
+            Case "/api/v1/ppob/buy"
+                Dim produk = Seed("products").FirstOrDefault(Function(x) x("kode").ToString() = body("ProductCode")?.ToString())
+                If produk Is Nothing Then Return Reply(400, "Produk tidak ditemukan")
+                If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Reply(400, "Pin salah")
+                Dim trx = Charge(user_, produk("harga"), produk("poin"), New JObject(New JProperty("type", "T"), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
+                    New JProperty("nama_produk", produk("nama")), New JProperty("poin_produk", produk("poin"))))
+                If trx Is Nothing Then Return Reply(400, "Saldo tidak cukup")
+                Return Reply(200, "OK", trx("kode_transaksi"))
         End Select
+        If route_.StartsWith("/api/v1/ppob/buy/") Then
+            Dim trx = History.FirstOrDefault(Function(h) h("kode_transaksi").ToString() = route_.Substring(17) AndAlso h("phone").ToString() = user_("phone").ToString())
+            If trx Is Nothing Then Return Reply(404, "Transaksi tidak ditemukan")
+            Return Reply(200, "OK", "SUKSES " & trx("nama_produk").ToString() & " ke " & trx("keterangan").ToString().Split("."c)(1) & " Rp " & (-trx("jumlah").Value(Of Integer)()).ToString() &
+                " SN: " & trx("sn").ToString() & " Sisa saldo Rp " & trx("saldo_akhir").ToString())
+        End If
+        Dim parts = route_.Split("/"c)
+        If route_.StartsWith("/api/v1/product/category/") AndAlso parts.Length = 7 AndAlso parts(6) = "operators" Then
+            Dim kategori = parts(5).Split(","c)
+            Return Data(Seed("operators").Where(Function(o) o("kategori").Any(Function(k) kategori.Contains(k.ToString(), StringComparer.OrdinalIgnoreCase)) _
+                AndAlso (query("prefix") Is Nothing OrElse (o("prefix") IsNot Nothing AndAlso o("prefix").Any(Function(x) x.ToString() = query("prefix"))))) _
+                .Select(Function(o) New JObject(New JProperty("kode", o("kode")), New JProperty("nama", o("nama")), New JProperty("gangguan", o("gangguan")))))
+        End If
+        If route_.StartsWith("/api/v1/product/operator/") AndAlso parts.Length = 7 AndAlso parts(6) = "products" Then
+            Return Data(Seed("products").Where(Function(x) x("operator").ToString() = parts(5)))
+        End If
         Return Reply(404, "Not found: " & method & " " & route_)
     End Function
 End Module
