@@ -243,7 +243,7 @@ Partial Public Class UserControl10
                     transaksiFix.btnRiwayat.PerformClick()
                     transaksiFix.btnTransaksihist.PerformClick()
                 ElseIf kodestatus = "202" Then
-                    transaksiFix.Close()
+                    transaksiFix.Hide()
                     loginFix.Show()
 
                 Else

@@ -34,9 +34,9 @@ Partial Public Class UserControl10
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
             ElseIf code = "202" Then
-                ' Code 202 closes the transaction window and returns to the login form without
+                ' Code 202 hides the transaction window and returns to the login form without
                 ' refreshing history.
-                transaksiFix.Close()
+                transaksiFix.Hide()
                 loginFix.Show()
             Else
                 transaksiFix.btnRiwayat.PerformClick()

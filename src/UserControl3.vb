@@ -399,7 +399,7 @@ Public Class UserControl3
             par.voucher = txVoucher.TextBox1.Text.Trim
 
             Dim hasil As String = Await fungsiTRXBUY(par)
-            ' The reply is "message|status". 204 refreshes the history view. 202 closes the
+            ' The reply is "message|status". 204 refreshes the history view. 202 hides the
             ' transaction form and shows the login form. Any other status refreshes history and
             ' then shows the message.
             Dim datx As String() = hasil.Split("|")
@@ -410,7 +410,7 @@ Public Class UserControl3
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
             ElseIf statusx = "202" Then
-                transaksiFix.Close()
+                transaksiFix.Hide()
                 loginFix.Show()
             Else
                 transaksiFix.btnRiwayat.PerformClick()

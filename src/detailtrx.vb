@@ -105,7 +105,7 @@ Public Class detailtrx
         End Try
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs)
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         PrintPreviewDialog1.ShowDialog()
     End Sub
 

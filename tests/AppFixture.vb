@@ -51,6 +51,26 @@ Public Class AppFixture
         Find(Of Button)(parent, name).PerformClick()
     End Sub
 
+    ''' <summary>Clicks a tile (a user control with no button of its own).</summary>
+    Public Shared Sub ClickTile(tile As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The first column of every row a query gives, from the program's local database.</summary>
+    Public Shared Function Rows(query As String) As List(Of String)
+        Dim db As New mainForm.ClassDB
+        db.KoneksiOdbc(mainForm.PublicVar.koneksiLite)
+        db.commandOdbc.CommandText = query
+        Dim result As New List(Of String)
+        Using reader = db.commandOdbc.ExecuteReader()
+            While reader.Read()
+                result.Add(reader(0).ToString())
+            End While
+        End Using
+        db.connOdbc.Close()
+        Return result
+    End Function
+
     ''' <summary>Runs the message loop for a while, so timers tick and pictures load.</summary>
     Public Shared Sub Pump(milliseconds As Integer)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
@@ -93,7 +113,7 @@ Public Class AppFixture
 
     ''' <summary>The main window, logged in once as the seeded user.</summary>
     Public Shared Function MainWindow() As mainForm.transaksiFix
-        If Not Forms.transaksiFix.Visible Then LogIn(Phone, Pin)
+        If Not Forms.transaksiFix.Visible OrElse mainForm.My.Settings.Phone <> Phone Then LogIn(Phone, Pin)
         Return Forms.transaksiFix
     End Function
 End Class
