@@ -370,6 +370,27 @@ Module PublicVar
         Return hasil
     End Function
 
+    ''' <summary>
+    ''' Sends a purchase and handles its "message|status" answer as UserControl3.Button9_Click does.
+    ''' </summary>
+    Public Async Function bayarTRX(par As MyTRXParameters) As Task
+        Try
+            Dim datx As String() = (Await fungsiTRXBUY(par)).Split("|")
+            If datx(1) = "204" Then
+                transaksiFix.btnRiwayat.PerformClick()
+                transaksiFix.btnTransaksihist.PerformClick()
+            ElseIf datx(1) = "202" Then
+                transaksiFix.Hide()
+                loginFix.Show()
+            Else
+                transaksiFix.btnRiwayat.PerformClick()
+                transaksiFix.btnTransaksihist.PerformClick()
+                callMsgbox(datx(0), "Sellezo Informasi Transaksi#" + datx(1), "infoTRX", "OKE")
+            End If
+        Catch ex As Exception
+        End Try
+    End Function
+
     Public Async Function fungsiAuth(datafungsiapihost) As Task(Of String)
         Dim hasil
         Dim param As MyParameters = datafungsiapihost

@@ -13,6 +13,7 @@ Public Module Server
     Private Users As JArray
     Private Seed As JObject
     Private History As New JArray()
+    Private ReadOnly Checks As New Dictionary(Of String, String)
     Private ReadOnly Tokens As New Dictionary(Of String, JObject)
     Private ReadOnly Otps As New Dictionary(Of String, String())
     Private ReadOnly Rand As New Random()
@@ -99,6 +100,10 @@ Public Module Server
         Return Record(user, entry)
     End Function
 
+    Private Function Total(bill As JToken) As Integer
+        Return CType(bill("rincian"), JObject).Properties().Where(Function(r) r.Value.Type = JTokenType.Integer).Sum(Function(r) r.Value.Value(Of Integer)())
+    End Function
+
     Private Function Reply(status As Integer, message As String, Optional data As JToken = Nothing) As JObject
         Dim o As New JObject(New JProperty("statusCode", status), New JProperty("message", message))
         If data IsNot Nothing Then o("data") = data
@@ -176,11 +181,29 @@ Public Module Server
                 Dim produk = Seed("products").FirstOrDefault(Function(x) x("kode").ToString() = body("ProductCode")?.ToString())
                 If produk Is Nothing Then Return Reply(400, "Produk tidak ditemukan")
                 If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Reply(400, "Pin salah")
-                Dim trx = Charge(user_, produk("harga"), produk("poin"), New JObject(New JProperty("type", "T"), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
+                Dim nomor As String = body("AccountNo")?.ToString()
+                Dim bill = Seed("bills").FirstOrDefault(Function(b) b("operator").ToString() = produk("operator").ToString() AndAlso b("nomor").ToString() = nomor AndAlso b("paid") Is Nothing)
+                If produk("cek") IsNot Nothing Then
+                    ' A check costs nothing: its status text is the bill, one "name:value" line each.
+                    Dim idCek = "CEK" & (Checks.Count + 1).ToString("000000")
+                    Checks(idCek) = If(bill Is Nothing, "Nomor pelanggan " & nomor & " tidak ditemukan",
+                        String.Join(vbLf, {"Nama:" & bill("nama").ToString()}.Concat(CType(bill("rincian"), JObject).Properties().Select(Function(r) r.Name & ":" & r.Value.ToString())).Concat({"Total:" & Total(bill)})))
+                    Return Reply(200, "OK", idCek)
+                End If
+                Dim harga As Integer = produk("harga")
+                If produk("kode").ToString().Contains("BYR") Then
+                    If bill Is Nothing Then Return Reply(400, "Tagihan tidak ditemukan")
+                    harga = Total(bill)
+                End If
+                Dim trx = Charge(user_, harga, produk("poin"), New JObject(New JProperty("type", "T"), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
                     New JProperty("nama_produk", produk("nama")), New JProperty("poin_produk", produk("poin"))))
                 If trx Is Nothing Then Return Reply(400, "Saldo tidak cukup")
+                If bill IsNot Nothing Then bill("paid") = trx("kode_transaksi")
                 Return Reply(200, "OK", trx("kode_transaksi"))
         End Select
+        If route_.StartsWith("/api/v1/ppob/buy/CEK") Then
+            Return Reply(200, "OK", Checks(route_.Substring(17)))
+        End If
         If route_.StartsWith("/api/v1/ppob/buy/") Then
             Dim trx = History.FirstOrDefault(Function(h) h("kode_transaksi").ToString() = route_.Substring(17) AndAlso h("phone").ToString() = user_("phone").ToString())
             If trx Is Nothing Then Return Reply(404, "Transaksi tidak ditemukan")
