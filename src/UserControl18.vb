@@ -2,22 +2,112 @@ Imports Newtonsoft.Json
 
 ''' <summary>
 ''' Promo page of transaksiFix (Transaksipromo): cuan, digipost, flash sale, omni channel and
-''' transfer.
+''' transfer. A page lists its products (flash sale: its operators first, through UserControl2);
+''' a product tile writes tampungantrx, LANJUT confirms it for the number in txTujuan and BAYAR
+''' pays it, as UserControl3 does.
 ''' </summary>
 Public Class UserControl18
     Function GetkategoriPromo(kategori As String) As String
+        Produk(kategori, produkCuan)
         Return kategori
     End Function
 
     Function Getkategori(kategori As String) As String
-        Return kategori
-    End Function
-
-    Function Getkategoriflash(kategori As String) As String
+        Produk(kategori, produkDigipost)
         Return kategori
     End Function
 
     Function Getkategoritransfer(kategori As String) As String
+        Produk(kategori, produkTransfer)
         Return kategori
     End Function
+
+    Function Getkategoriflash(kategori As String) As String
+        kategoriFlashsale.Controls.Clear()
+        For Each operasi In Operators(kategori)
+            Dim NumIcon As New UserControl2
+            NumIcon.Name = operasi.GetValue("kode").ToString
+            NumIcon.Label1.Text = operasi.GetValue("nama").ToString.ToUpper
+            NumIcon.kode.Text = operasi.GetValue("kode").ToString
+            NumIcon.btnTranswhite.Visible = False
+            kategoriFlashsale.Controls.Add(NumIcon)
+        Next
+        kategoriFlashsale.Visible = True
+        halamanTransaksiflashsale.Visible = False
+        KONFIRMASITRX.Visible = False
+        Return kategori
+    End Function
+
+    Private Function Operators(kategori As String) As Object
+        Dim par As New PublicVar.MyParameters
+        par.patch = "/api/v1/product/category/" + kategori + "/operators"
+        par.url = apisvc
+        par.body = "GET"
+        par.aksi = "getProd"
+        Try
+            Return JsonConvert.DeserializeObject(JsonConvert.DeserializeObject(fungsiAuth2(par)).GetValue("data").ToString)
+        Catch ex As Exception
+            Return New Object() {}
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The products of the category's operators, cheapest first, as UserControl5 tiles.
+    ''' </summary>
+    Private Sub Produk(kategori As String, daftar As FlowLayoutPanel)
+        daftar.Controls.Clear()
+        tampungantrx.Text = ""
+        KONFIRMASITRX.Visible = False
+        For Each operasi In Operators(kategori)
+            Dim par As New PublicVar.MyParameters
+            par.patch = "/api/v1/product/operator/" & operasi.GetValue("kode").ToString & "/products"
+            par.url = apisvc
+            par.body = "GET"
+            par.aksi = "getProd"
+            Try
+                Dim produk As Newtonsoft.Json.Linq.JArray = JsonConvert.DeserializeObject(JsonConvert.DeserializeObject(fungsiAuth2(par)).GetValue("data").ToString)
+                For Each item In produk.OrderBy(Function(p) CDbl(p("harga")))
+                    Dim tile As New UserControl5
+                    tile.Name = item("kode").ToString
+                    tile.txNamaproduk.Text = item("nama").ToString.ToUpper
+                    tile.txHargaproduk.Text = "Rp " & item("harga").ToString
+                    tile.txPoinproduk.Text = item("poin").ToString & " POIN"
+                    tile.btnStatusproduk.Text = If(item("gangguan").ToString = "1", "CLOSE", "OPEN")
+                    tile.btnStatusproduk.BackColor = If(item("gangguan").ToString = "1", Color.DarkRed, Color.DarkGreen)
+                    daftar.Controls.Add(tile)
+                Next
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
+    Private Sub btnLanjuttrx_Click(sender As Object, e As EventArgs) Handles btnLanjuttrx.Click
+        If txTujuan.Text.Length <= 8 Then
+            callMsgbox("Silahkan priksa kembali nomor " & vbCrLf & " tujuan anda !", "Informasi", 1, "Oke")
+        ElseIf tampungantrx.Text.Trim = "" Then
+            callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "Oke")
+        Else
+            Dim pafixsd As String() = tampungantrx.Text.Split("|")
+            txTujuankonfirmasi.Text = txTujuan.Text
+            txKodekonfirmasi.Text = pafixsd(0).ToUpper
+            txNamakonfirmasi.Text = pafixsd(1).ToUpper
+            txHargakonfirmasi.Text = "Rp " & Integer.Parse(pafixsd(2).Replace("Rp ", ""))
+            KONFIRMASITRX.Visible = True
+            KONFIRMASITRX.BringToFront()
+        End If
+    End Sub
+
+    Private Async Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Dim par As New PublicVar.MyTRXParameters
+        par.kodeProd = txKodekonfirmasi.Text.Trim
+        par.tujuan = txTujuankonfirmasi.Text.Trim
+        par.pin = PublicVar.PinTransaksi.Trim
+        par.harga = Integer.Parse(txHargakonfirmasi.Text.Replace("Rp ", ""))
+        par.voucher = txVoucher.Text.Trim
+        Await bayarTRX(par)
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        KONFIRMASITRX.Visible = False
+    End Sub
 End Class

@@ -85,7 +85,7 @@ Public Module Server
     End Function
 
     Private Function Data(items As IEnumerable(Of JToken)) As JObject
-        Return Reply(200, "OK", New JArray(items))
+        Return Reply(200, "OK", New JArray(items.Cast(Of Object).ToArray()))
     End Function
 
     ''' <summary>Takes a price off the balance and records the transaction; Nothing when the balance is short.</summary>
@@ -154,6 +154,8 @@ Public Module Server
                 Return Data(Seed("marquee").Select(Function(x) New JObject(New JProperty("message", x))))
             Case "/api/v1/Broadcast"
                 Return Data(Seed("broadcast").Where(Function(x) x("bctype").ToString() = query("bctype")))
+            Case "/api/v1/Voucher"
+                Return Data(Seed("vouchers"))
             Case "/api/v1/Post/get"
                 Return Data(Seed("news").Select(Function(x) New JObject(New JProperty("id", x("id")), New JProperty("title", x("title")), New JProperty("content", x("content")), New JProperty("imageURL", x("image")))))
         End Select
@@ -194,6 +196,11 @@ Public Module Server
                 If produk("kode").ToString().Contains("BYR") Then
                     If bill Is Nothing Then Return Reply(400, "Tagihan tidak ditemukan")
                     harga = Total(bill)
+                End If
+                If body("VoucherCode")?.ToString() <> "" Then
+                    Dim voucher = Seed("vouchers").FirstOrDefault(Function(v) v("discountCode").ToString() = body("VoucherCode").ToString() AndAlso DateTime.Parse(v("startDate").ToString()) <= DateTime.Now AndAlso DateTime.Now <= DateTime.Parse(v("endDate").ToString()))
+                    If voucher Is Nothing Then Return Reply(400, "Voucher tidak berlaku")
+                    harga = Math.Max(0, harga - voucher("value").Value(Of Integer)())
                 End If
                 Dim trx = Charge(user_, harga, produk("poin"), New JObject(New JProperty("type", "T"), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
                     New JProperty("nama_produk", produk("nama")), New JProperty("poin_produk", produk("poin"))))
