@@ -10,6 +10,7 @@ Public Class Form1
             My.Settings.kunciApp = True
             My.Settings.Save()
             kunciApp = True
+            Button9.Text = "MASUK"
             Me.Hide()
         ElseIf TextBox1.Text = My.Settings.kunci Then
             transaksiFix.Show()

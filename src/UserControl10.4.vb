@@ -110,7 +110,7 @@ Partial Public Class UserControl10
     Private Async Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         ' Cashback must be at least the amount requested, for example 50000 against 20000, and
         ' equal amounts pass.
-        If Integer.Parse(txProfilcashback.Text) >= Integer.Parse(txKomisitukar.Text) Then
+        If Integer.Parse(txProfilcashback.Text, System.Globalization.NumberStyles.AllowThousands) >= Integer.Parse(txKomisitukar.Text) Then
             ' With autoPin set, the exchange is sent at once; otherwise the tukarKomisi dialog
             ' must be approved first.
             If autoPin = True Then

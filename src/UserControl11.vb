@@ -12,9 +12,9 @@ Imports System.Data.SQLite
 Public Class UserControl11
 
     Private Async Sub Panel1_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick, Panel1.DoubleClick, Panel2.DoubleClick, PictureBox1.DoubleClick, Panel4.DoubleClick, Panel5.DoubleClick, txPoinreward.DoubleClick, PictureBox2.DoubleClick, txdetailreward.DoubleClick, txNamareward.DoubleClick, Panel3.DoubleClick, txKodereward.DoubleClick
-        ' Both texts must be plain integers: Integer.Parse rejects a grouped value like "999,999",
-        ' and this line is outside the Try. Equal points are allowed.
-        If Not Integer.Parse(transaksiFix.UserControl101.Txprofilpoin.Text) < Integer.Parse(Me.txPoinreward.Text) Then
+        ' The profile shows the points grouped, like "1,200", so they are read with thousands
+        ' allowed; this line is outside the Try. Equal points are allowed.
+        If Not Integer.Parse(transaksiFix.UserControl101.Txprofilpoin.Text, System.Globalization.NumberStyles.AllowThousands) < Integer.Parse(Me.txPoinreward.Text) Then
             Try
                 ' The reward code comes from the hidden txKodereward box, so it must be filled
                 ' before the tile is used.

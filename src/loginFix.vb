@@ -579,7 +579,7 @@ Public Class loginFix
                     My.Settings.exp = objectdatas.GetValue("exp").ToString
                     My.Settings.iss = objectdatas.GetValue("iss").ToString
                     My.Settings.Save()
-                    If kunciApp Then
+                    If My.Settings.kunciApp Then
                         Form1.Show()
                         Me.Hide()
                     Else
@@ -591,7 +591,6 @@ Public Class loginFix
                     'DO NOTHINGS
                 End Try
                 My.Settings.Save()
-                transaksiFix.Show()
             Catch ex3 As Exception
                 Try
                     If (verifycode.GetValue("statusCode").ToString = "400") Then

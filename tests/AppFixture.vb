@@ -17,6 +17,7 @@ Public Class AppFixture
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
         Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
         Server.Server.Start(Port)
+        mainForm.My.Settings.kunciApp = False
         Dim ready As New ManualResetEvent(False)
         Dim loop_ As New Thread(Sub()
                                     UiThread = New Control()
@@ -71,6 +72,19 @@ Public Class AppFixture
         Return result
     End Function
 
+    ''' <summary>When a form of the given type name shows (a modal dialog), runs an answer on it.</summary>
+    Public Shared Sub WhenShown(typeName As String, answer As Action(Of Form))
+        Dim watcher As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler watcher.Tick, Sub()
+                                     Dim dialog = System.Windows.Forms.Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = typeName)
+                                     If dialog IsNot Nothing Then
+                                         watcher.Stop()
+                                         answer(dialog)
+                                     End If
+                                 End Sub
+        watcher.Start()
+    End Sub
+
     ''' <summary>Runs the message loop for a while, so timers tick and pictures load.</summary>
     Public Shared Sub Pump(milliseconds As Integer)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
@@ -114,6 +128,8 @@ Public Class AppFixture
     ''' <summary>The main window, logged in once as the seeded user.</summary>
     Public Shared Function MainWindow() As mainForm.transaksiFix
         If Not Forms.transaksiFix.Visible OrElse mainForm.My.Settings.Phone <> Phone Then LogIn(Phone, Pin)
+        Dim menu = Forms.transaksiFix.UserControl101
+        If Not menu.PanelMenu.Visible Then Click(menu, "btnPagemenu")
         Return Forms.transaksiFix
     End Function
 End Class

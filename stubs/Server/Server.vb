@@ -173,6 +173,53 @@ Public Module Server
                     New JProperty("exp", DateTimeOffset.UtcNow.AddDays(1).ToUnixTimeSeconds()), New JProperty("iss", "auth.service.example"), New JProperty("aud", "sellezo"))))
             Case "/api/v1/balance"
                 Return Reply(200, "OK", New JObject(New JProperty("value", user_("saldo"))))
+            Case "/api/v1/cashback"
+                Return Reply(200, "OK", New JObject(New JProperty("totalCashback", user_("cashback"))))
+            Case "/api/v1/point"
+                Return Reply(200, "OK", New JObject(New JProperty("value", user_("point"))))
+            Case "/api/v1/profile"
+                Return Reply(200, "OK", New JObject(New JProperty("email", user_("email")), New JProperty("nama", user_("name")), New JProperty("namaPemilik", user_("owner")),
+                    New JProperty("kota", user_("city")), New JProperty("statusVerifikasi", user_("verified"))))
+            Case "/api/v1/rewards"
+                If method = "GET" Then Return Data(Seed("rewards").Where(Function(r) r("name").ToString().ToLower().Contains(If(query("find"), "").ToLower())))
+                ' Exchange: the points are taken and the reward waits to be redeemed.
+                Dim reward = Seed("rewards").FirstOrDefault(Function(r) r("code").ToString() = body("code")?.ToString())
+                If reward Is Nothing Then Return Reply(404, "Reward tidak ditemukan")
+                If user_("point").Value(Of Integer)() < reward("points").Value(Of Integer)() Then Return Reply(400, "Poin tidak cukup")
+                user_("point") = user_("point").Value(Of Integer)() - reward("points").Value(Of Integer)()
+                user_("reward") = reward("code")
+                Return Reply(200, "Poin ditukar")
+            Case "/api/v1/rewards/redeem"
+                If user_("reward")?.ToString() <> body("code")?.ToString() Then Return Reply(400, "Reward belum ditukar")
+                user_.Remove("reward")
+                Return Reply(200, "Reward diproses")
+            Case "/api/v1/komisi/request"
+                If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Reply(400, "Pin salah")
+                Dim jumlah As Integer = body("Amount")
+                If jumlah < 1 OrElse jumlah > user_("cashback").Value(Of Integer)() Then Return Reply(400, "Komisi tidak cukup")
+                user_("cashback") = user_("cashback").Value(Of Integer)() - jumlah
+                user_("saldo") = user_("saldo").Value(Of Integer)() + jumlah
+                Record(user_, New JObject(New JProperty("type", "K"), New JProperty("kode_transaksi", "KMS" & (History.Count + 1).ToString("000000")), New JProperty("keterangan", "KOMISI." & user_("kode").ToString()),
+                    New JProperty("jumlah", jumlah), New JProperty("status", 20), New JProperty("sn", "-"), New JProperty("nama_produk", "Tukar komisi"), New JProperty("poin_produk", 0)))
+                Return Reply(200, "Komisi ditukar")
+            Case "/api/v1/downline"
+                If method = "GET" Then Return Data(Users.Where(Function(u) u("upline")?.ToString() = user_("kode").ToString()).Select(Function(u) New JObject(New JProperty("kode", u("kode")), New JProperty("nama", u("name")), New JProperty("saldo", u("saldo")))))
+                If FindUser(body("NoHandphone")?.ToString()) IsNot Nothing Then Return Reply(400, "Nomor sudah terdaftar")
+                Dim baru As New JObject(New JProperty("phone", body("NoHandphone").ToString()), New JProperty("pin", body("Pin")?.ToString()), New JProperty("name", body("Nama")?.ToString()),
+                    New JProperty("address", body("Catatan")?.ToString()), New JProperty("kode", "SZ" & (Users.Count + 1).ToString("0000")), New JProperty("level", "Downline"), New JProperty("saldo", 0),
+                    New JProperty("cashback", 0), New JProperty("point", 0), New JProperty("email", ""), New JProperty("owner", body("Nama")?.ToString()), New JProperty("city", body("Catatan")?.ToString()),
+                    New JProperty("verified", "Belum"), New JProperty("refcode", "REF" & (Users.Count + 1).ToString()), New JProperty("markup", body("Markup")), New JProperty("upline", user_("kode")))
+                Users.Add(baru)
+                Return Reply(200, "OK", New JObject(New JProperty("kode", baru("kode"))))
+            Case "/api/v1/refcode"
+                If method = "GET" Then Return Reply(200, "OK", New JObject(New JProperty("referenceCode", user_("refcode")), New JProperty("markup", user_("markup"))))
+                If Users.Any(Function(u) u IsNot user_ AndAlso u("refcode").ToString().ToUpper() = body("ReferenceCode")?.ToString().ToUpper()) Then Return Reply(400, "Kode referral sudah dipakai")
+                user_("refcode") = body("ReferenceCode")
+                Return Reply(200, "Kode referral diubah")
+            Case "/api/v1/defmarkup"
+                If body("Markup")?.ToString() = user_("markup").ToString() Then Return Reply(400, "Markup tidak berubah")
+                user_("markup") = body("Markup")
+                Return Reply(200, "Markup diubah")
             Case "/api/v1/product/catalog"
                 Return Data(Seed("products"))
             Case "/api/v1/balance/history"
@@ -193,6 +240,8 @@ Public Module Server
                     Return Reply(200, "OK", idCek)
                 End If
                 Dim harga As Integer = produk("harga")
+                ' A bank transfer costs its fee plus the nominal the user sends.
+                If produk("operator").ToString() = "TRF-DANA" Then harga = Math.Max(harga, body("Price").Value(Of Integer)())
                 If produk("kode").ToString().Contains("BYR") Then
                     If bill Is Nothing Then Return Reply(400, "Tagihan tidak ditemukan")
                     harga = Total(bill)
@@ -202,7 +251,7 @@ Public Module Server
                     If voucher Is Nothing Then Return Reply(400, "Voucher tidak berlaku")
                     harga = Math.Max(0, harga - voucher("value").Value(Of Integer)())
                 End If
-                Dim trx = Charge(user_, harga, produk("poin"), New JObject(New JProperty("type", "T"), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
+                Dim trx = Charge(user_, harga, produk("poin"), New JObject(New JProperty("type", If(produk("operator").ToString() = "TRF-DANA", "2", "T")), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
                     New JProperty("nama_produk", produk("nama")), New JProperty("poin_produk", produk("poin"))))
                 If trx Is Nothing Then Return Reply(400, "Saldo tidak cukup")
                 If bill IsNot Nothing Then bill("paid") = trx("kode_transaksi")
