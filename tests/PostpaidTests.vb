@@ -64,6 +64,7 @@ Public Class PostpaidTests
                           AppFixture.Click(pln, "btnLanjuttrx")
                           Assert.True(pln.KONFIRMASITRXNONPPOB.Visible)
                           Assert.Equal("Rp 21500", pln.txHargakonfirmasi.Text)
+                          Assert.Equal("14000001111", pln.txTujuankonfirmasi.Text)
                           AppFixture.Click(pln, "Button9")
                           Assert.StartsWith("SUKSES Token 20.000 ke 14000001111 Rp 21500", Message())
                       End Sub)

@@ -14,6 +14,7 @@ Public Module Server
     Private Seed As JObject
     Private History As New JArray()
     Private ReadOnly Checks As New Dictionary(Of String, String)
+    Private ReadOnly Topups As New Dictionary(Of String, String)
     Private ReadOnly Tokens As New Dictionary(Of String, JObject)
     Private ReadOnly Otps As New Dictionary(Of String, String())
     Private ReadOnly Rand As New Random()
@@ -46,6 +47,8 @@ Public Module Server
     End Sub
 
     Private Sub Serve(ctx As HttpListenerContext)
+        ' One request a connection: the client's pooled connections never wait on one the listener has dropped.
+        ctx.Response.KeepAlive = False
         Dim answer As JToken
         If ctx.Request.Url.AbsolutePath.StartsWith("/api/image/") Then
             Picture(ctx)
@@ -154,6 +157,20 @@ Public Module Server
                 Return Data(Seed("marquee").Select(Function(x) New JObject(New JProperty("message", x))))
             Case "/api/v1/Broadcast"
                 Return Data(Seed("broadcast").Where(Function(x) x("bctype").ToString() = query("bctype")))
+            Case "/api/faspay"
+                ' The faspay gateway: the payment page of this Alfamart request.
+                Return Reply(200, "OK", New JObject(New JProperty("faspayResponseContent", New JObject(
+                    New JProperty("redirect_url", "http://gateway.example:8989/pay/" & query("transid") & "?amount=" & (Integer.Parse(query("amount")) + Integer.Parse(query("charge"))))))))
+            Case "/sellezo/linkqu/creatertl/json"
+                ' The LinkQu gateway: a payment code at the retail counter, or another code when refused.
+                Dim setting = Seed("topup")
+                Dim amount As Integer
+                If Not Integer.TryParse(body("amount")?.ToString(), amount) OrElse amount < setting("minimum").Value(Of Integer)() Then
+                    Return New JObject(New JProperty("response_code", "002"), New JProperty("response_desc", "Nominal minimal " & setting("minimum").ToString()))
+                End If
+                Return New JObject(New JProperty("response_code", "000"), New JProperty("response_desc", "Bayar di kasir " & body("bank_cd").ToString() & " dengan kode pembayaran"),
+                    New JProperty("amount", amount), New JProperty("feeadmin", setting("feeadmin")), New JProperty("feesellezo", setting("feesellezo")),
+                    New JProperty("virtual_account", Rand.Next(100000, 999999).ToString() & Rand.Next(100000, 999999).ToString()), New JProperty("reff", body("kd_agen").ToString() & "-" & (Topups.Count + 1).ToString("0000")))
             Case "/api/v1/Voucher"
                 Return Data(Seed("vouchers"))
             Case "/api/v1/Post/get"
@@ -220,6 +237,18 @@ Public Module Server
                 If body("Markup")?.ToString() = user_("markup").ToString() Then Return Reply(400, "Markup tidak berubah")
                 user_("markup") = body("Markup")
                 Return Reply(200, "Markup diubah")
+            Case "/api/v1/topup/request"
+                If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Reply(400, "Pin salah")
+                Dim setting = Seed("topup")
+                If body("Amount").Value(Of Integer)() < setting("minimum").Value(Of Integer)() Then Return Reply(400, "Nominal minimal " & setting("minimum").ToString())
+                Dim idTopup = "TOP" & (Topups.Count + 1).ToString("000000")
+                ' The unique code added to the amount lets the transfer be matched to this request.
+                Dim total = body("Amount").Value(Of Integer)() + Topups.Count + 1
+                Dim rekening = CType(setting("accounts"), JObject)
+                Topups(idTopup) = "Silahkan transfer untuk topup saldo " & user_("kode").ToString() & " || Silahkan transfer sebesar Rp. " & total & "(HRS SAMA) ke salah satu rekening:" & vbLf &
+                    String.Join("", rekening.Properties().Where(Function(r) r.Name <> "BNI").Select(Function(r) r.Name & " " & r.Value.ToString() & vbLf)) &
+                    "BNI " & rekening("BNI").ToString() & " " & setting("holder").ToString() & vbLf & ".Brlaku" & setting("hours").ToString() & "jm"
+                Return Reply(200, "OK", idTopup)
             Case "/api/v1/product/catalog"
                 Return Data(Seed("products"))
             Case "/api/v1/balance/history"
@@ -257,6 +286,11 @@ Public Module Server
                 If bill IsNot Nothing Then bill("paid") = trx("kode_transaksi")
                 Return Reply(200, "OK", trx("kode_transaksi"))
         End Select
+        If route_.StartsWith("/api/v1/topup/request/") Then
+            Dim pesan As String = Nothing
+            If Not Topups.TryGetValue(route_.Substring(22), pesan) Then Return Reply(404, "Request tidak ditemukan")
+            Return Reply(200, "OK", New JObject(New JProperty("message", pesan)))
+        End If
         If route_.StartsWith("/api/v1/ppob/buy/CEK") Then
             Return Reply(200, "OK", Checks(route_.Substring(17)))
         End If
