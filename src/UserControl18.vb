@@ -98,13 +98,7 @@ Public Class UserControl18
     End Sub
 
     Private Async Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        Dim par As New PublicVar.MyTRXParameters
-        par.kodeProd = txKodekonfirmasi.Text.Trim
-        par.tujuan = txTujuankonfirmasi.Text.Trim
-        par.pin = PublicVar.PinTransaksi.Trim
-        par.harga = Integer.Parse(txHargakonfirmasi.Text.Replace("Rp ", ""))
-        par.voucher = txVoucher.Text.Trim
-        Await bayarTRX(par)
+        Await bayarTRX(txKodekonfirmasi.Text, txTujuankonfirmasi.Text, txHargakonfirmasi.Text, txVoucher.Text)
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click

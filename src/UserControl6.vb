@@ -124,13 +124,7 @@ Public Class UserControl6
     ''' Pays the checked bill with the pay code; the answer is handled as UserControl3.Button9_Click does.
     ''' </summary>
     Private Async Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        Dim par As New PublicVar.MyTRXParameters
-        par.kodeProd = txKodebyrppob.Text.Trim
-        par.tujuan = txKonfirmtujuanppob.Text.Trim
-        par.pin = PublicVar.PinTransaksi.Trim
-        par.harga = Integer.Parse(Txtottag.Text.Replace("Rp ", ""))
-        par.voucher = Aktextbox3.TextBox1.Text.Trim
-        Await bayarTRX(par)
+        Await bayarTRX(txKodebyrppob.Text, txKonfirmtujuanppob.Text, Txtottag.Text, Aktextbox3.TextBox1.Text)
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
@@ -196,13 +190,7 @@ Public Class UserControl6
     End Sub
 
     Private Async Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        Dim par As New PublicVar.MyTRXParameters
-        par.kodeProd = txKodekonfirmasi.Text.Trim
-        par.tujuan = txTujuankonfirmasi.Text.Trim
-        par.pin = PublicVar.PinTransaksi.Trim
-        par.harga = Integer.Parse(txHargakonfirmasi.Text.Replace("Rp ", ""))
-        par.voucher = txVoucher.TextBox1.Text.Trim
-        Await bayarTRX(par)
+        Await bayarTRX(txKodekonfirmasi.Text, txTujuankonfirmasi.Text, txHargakonfirmasi.Text, txVoucher.TextBox1.Text)
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click

@@ -373,8 +373,9 @@ Module PublicVar
     ''' <summary>
     ''' Sends a purchase and handles its "message|status" answer as UserControl3.Button9_Click does.
     ''' </summary>
-    Public Async Function bayarTRX(par As MyTRXParameters) As Task
+    Public Async Function bayarTRX(kodeProd As String, tujuan As String, harga As String, voucher As String) As Task
         Try
+            Dim par As New MyTRXParameters With {.kodeProd = kodeProd.Trim, .tujuan = tujuan.Trim, .pin = PinTransaksi.Trim, .harga = Integer.Parse(harga.Replace("Rp ", "")), .voucher = voucher.Trim}
             Dim datx As String() = (Await fungsiTRXBUY(par)).Split("|")
             If datx(1) = "204" Then
                 transaksiFix.btnRiwayat.PerformClick()
