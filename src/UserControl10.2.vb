@@ -472,9 +472,7 @@ Partial Public Class UserControl10
                             panelProdukvoucher.Refresh()
                         '------------------------------------------- emoney  ---------------------
                         Case "e-money"
-                            ' This load is outside any inner Try, so a missing wifiid.png ends in
-                            ' the outer catch. The remaining menu items are then never placed.
-                            Utama.Button11.Image = System.Drawing.Image.FromFile(PublicVar.myPath & "image\wifiid.png")
+                            Utama.Button11.Image = System.Drawing.Image.FromFile(IO.Path.Combine(PublicVar.myPath, "image", "wifiid.png"))
                             cBT_Name = "WIFI ID" & vbCrLf & vbCrLf
                             Utama.Button11.Text = cBT_Name
 
