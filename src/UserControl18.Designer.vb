@@ -325,8 +325,8 @@ Partial Class UserControl18
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.Size = New System.Drawing.Size(600, 560)
-        Me.Controls.Add(Me.PageOmniChannel)
         Me.Controls.Add(Me.PageSuperSale)
+        Me.Controls.Add(Me.PageOmniChannel)
         Me.Controls.Add(Me.PageTransfer)
         Me.Controls.Add(Me.PageDigipost)
         Me.Controls.Add(Me.PageCuan)

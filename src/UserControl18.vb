@@ -72,8 +72,8 @@ Public Class UserControl18
                     tile.txNamaproduk.Text = item("nama").ToString.ToUpper
                     tile.txHargaproduk.Text = "Rp " & item("harga").ToString
                     tile.txPoinproduk.Text = item("poin").ToString & " POIN"
-                    tile.btnStatusproduk.Text = If(item("gangguan").ToString = "1", "CLOSE", "OPEN")
-                    tile.btnStatusproduk.BackColor = If(item("gangguan").ToString = "1", Color.DarkRed, Color.DarkGreen)
+                    tile.btnStatusproduk.Text = If(item("gangguan").ToString.ToLower = "false", "OPEN", "CLOSE")
+                    tile.btnStatusproduk.BackColor = If(item("gangguan").ToString.ToLower = "false", Color.DarkGreen, Color.DarkRed)
                     daftar.Controls.Add(tile)
                 Next
             Catch ex As Exception
@@ -99,6 +99,7 @@ Public Class UserControl18
 
     Private Async Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Await bayarTRX(txKodekonfirmasi.Text, txTujuankonfirmasi.Text, txHargakonfirmasi.Text, txVoucher.Text)
+        KONFIRMASITRX.Visible = False
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click

@@ -56,7 +56,7 @@ Public Class UserControl9
                             My.Forms.topup.txAnMandiri.Text = atas.ToUpper
                             My.Forms.topup.txBri.Text = nobri
                             My.Forms.topup.txAnBri.Text = atas.ToUpper
-                            My.Forms.topup.logobni.Text = nobni
+                            My.Forms.topup.txBni.Text = nobni
                             My.Forms.topup.txAnbni.Text = atas.ToUpper
                             My.Forms.topup.txPesan.Text = pesan.ToUpper
                             My.Forms.topup.txNomtrf.Text = nominaltiket

@@ -279,7 +279,7 @@ Public Class topup
             timer.Stop()
             MessageBox.Show("Waktu telah habis!")
         End If
-        tmCountdown.Enabled = True
+        tmCountdown.Enabled = remainingTime.TotalSeconds > 0
     End Sub
 
     Private Async Sub topup_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -6,10 +6,6 @@ Partial Public Class transaksiFix
     Public WithEvents TransaksiPostpaid As UserControl6
     Public WithEvents btnHome As System.Windows.Forms.Button
 
-    ''' <summary>
-    ''' Setting SelectedIndex to 0 needs at least one item in cmbPesan. If the index is already 0,
-    ''' no SelectedIndexChanged event is raised, so the list cleared above stays empty.
-    ''' </summary>
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         webchat.Source = New Uri("https://tawk.to/chat/PROPERTY_ID/WIDGET_ID")
         webchat.Refresh()
@@ -82,7 +78,7 @@ Partial Public Class transaksiFix
         SidePanel.Top = btnHome.Top
         txHeadertrx.Text = "NOTIFIKASI"
         datanotif.Controls.Clear()
-        cmbPesan.SelectedIndex = 0
+        If cmbPesan.SelectedIndex = 0 Then loadInboxtrx() Else cmbPesan.SelectedIndex = 0
 
     End Sub
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

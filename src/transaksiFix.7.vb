@@ -31,6 +31,7 @@ Partial Public Class transaksiFix
             Dim lengtharray = mainValue.count
 
             If lengtharray > 1 Then
+                Me.daftarvoucher.Controls.Clear()
                 For i = 0 To lengtharray - 1
                     ' Only vouchers whose start date has been reached are listed. A date that
                     ' fails to parse ends the loop, but earlier vouchers stay added.

@@ -296,7 +296,7 @@ Partial Class transaksiFix
         '
         'Button20
         '
-        Me.Button20.Location = New System.Drawing.Point(820, 14)
+        Me.Button20.Location = New System.Drawing.Point(720, 14)
         Me.Button20.Size = New System.Drawing.Size(100, 32)
         Me.Button20.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button20.ForeColor = System.Drawing.Color.White
@@ -308,7 +308,7 @@ Partial Class transaksiFix
         '
         'Button30
         '
-        Me.Button30.Location = New System.Drawing.Point(925, 14)
+        Me.Button30.Location = New System.Drawing.Point(825, 14)
         Me.Button30.Size = New System.Drawing.Size(100, 32)
         Me.Button30.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button30.ForeColor = System.Drawing.Color.White
@@ -320,7 +320,7 @@ Partial Class transaksiFix
         '
         'Button28
         '
-        Me.Button28.Location = New System.Drawing.Point(1150, 5)
+        Me.Button28.Location = New System.Drawing.Point(975, 5)
         Me.Button28.Size = New System.Drawing.Size(40, 30)
         Me.Button28.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button28.ForeColor = System.Drawing.Color.Black
@@ -331,7 +331,7 @@ Partial Class transaksiFix
         '
         'Button27
         '
-        Me.Button27.Location = New System.Drawing.Point(1195, 5)
+        Me.Button27.Location = New System.Drawing.Point(1020, 5)
         Me.Button27.Size = New System.Drawing.Size(40, 30)
         Me.Button27.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button27.ForeColor = System.Drawing.Color.Black
