@@ -93,7 +93,7 @@ Partial Public Class UserControl10
             refferal = refe
             TextBox7.Text = refe
             txMarkupreff.Text = markup
-            PictureBox1.Image = qr
+            PictureBox1.Image = New Bitmap(qr)
             ' The page opens in view mode, with only the edit buttons shown, until the user edits.
             txMarkupreff.ReadOnly = True
             TextBox7.ReadOnly = True

@@ -141,11 +141,17 @@ Partial Public Class UserControl10
         ' Only one of btnOnpin and btnOffpin is visible at a time, and each click swaps them.
         btnOffpin.Visible = True
         btnOnpin.Visible = False
+        autoPin = False
+        My.Settings.pinAuto = False
+        My.Settings.Save()
     End Sub
 
     Private Sub btnOffpin_Click(sender As Object, e As EventArgs) Handles btnOffpin.Click
         btnOffpin.Visible = False
         btnOnpin.Visible = True
+        autoPin = True
+        My.Settings.pinAuto = True
+        My.Settings.Save()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -264,7 +270,16 @@ Partial Public Class UserControl10
         ' The stored "BearerTKN" value is emptied before the login form is shown.
         setreg("BearerTKN", "")
         transaksiFix.Hide()
+        loginFix.login.Visible = True
+        loginFix.pilihanotp.Visible = False
+        loginFix.verifOTP.Visible = False
         loginFix.Show()
+    End Sub
+
+    Private Sub Button39_Click(sender As Object, e As EventArgs) Handles Button39.Click
+        resetHalaman()
+        Halamancetakstruk.Visible = True
+        Button1.Text = "Menu Profil"
     End Sub
 
     Private Sub Button46_Click(sender As Object, e As EventArgs) Handles Button46.Click

@@ -113,6 +113,16 @@ Public Module Server
         Return o
     End Function
 
+    ''' <summary>
+    ''' A purchase's answer as the client reads it: an id in data, whose status text (a bill
+    ''' check, or the reason of a refusal) /api/v1/ppob/buy/{id} gives back.
+    ''' </summary>
+    Private Function Status(statusCode As Integer, text As String) As JObject
+        Dim id = "CEK" & (Checks.Count + 1).ToString("000000")
+        Checks(id) = text
+        Return Reply(statusCode, If(statusCode = 200, "OK", text), id)
+    End Function
+
     Private Function FindUser(phone As String) As JObject
         Return Users.FirstOrDefault(Function(u) u("phone").ToString() = phone)
     End Function
@@ -257,32 +267,30 @@ Public Module Server
                     AndAlso DateTime.Parse(h("tanggal").ToString()) >= dari AndAlso DateTime.Parse(h("tanggal").ToString()) < sampai).Reverse().Skip(Integer.Parse(query("skip"))).Take(Integer.Parse(query("take"))))
             Case "/api/v1/ppob/buy"
                 Dim produk = Seed("products").FirstOrDefault(Function(x) x("kode").ToString() = body("ProductCode")?.ToString())
-                If produk Is Nothing Then Return Reply(400, "Produk tidak ditemukan")
-                If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Reply(400, "Pin salah")
+                If produk Is Nothing Then Return Status(400, "Produk tidak ditemukan")
+                If body("Pin")?.ToString() <> user_("pin").ToString() Then Return Status(400, "Pin salah")
                 Dim nomor As String = body("AccountNo")?.ToString()
                 Dim bill = Seed("bills").FirstOrDefault(Function(b) b("operator").ToString() = produk("operator").ToString() AndAlso b("nomor").ToString() = nomor AndAlso b("paid") Is Nothing)
                 If produk("cek") IsNot Nothing Then
                     ' A check costs nothing: its status text is the bill, one "name:value" line each.
-                    Dim idCek = "CEK" & (Checks.Count + 1).ToString("000000")
-                    Checks(idCek) = If(bill Is Nothing, "Nomor pelanggan " & nomor & " tidak ditemukan",
-                        String.Join(vbLf, {"Nama:" & bill("nama").ToString()}.Concat(CType(bill("rincian"), JObject).Properties().Select(Function(r) r.Name & ":" & r.Value.ToString())).Concat({"Total:" & Total(bill)})))
-                    Return Reply(200, "OK", idCek)
+                    Return Status(200, If(bill Is Nothing, "Nomor pelanggan " & nomor & " tidak ditemukan",
+                        String.Join(vbLf, {"Nama:" & bill("nama").ToString()}.Concat(CType(bill("rincian"), JObject).Properties().Select(Function(r) r.Name & ":" & r.Value.ToString())).Concat({"Total:" & Total(bill)}))))
                 End If
                 Dim harga As Integer = produk("harga")
                 ' A bank transfer costs its fee plus the nominal the user sends.
                 If produk("operator").ToString() = "TRF-DANA" Then harga = Math.Max(harga, body("Price").Value(Of Integer)())
                 If produk("kode").ToString().Contains("BYR") Then
-                    If bill Is Nothing Then Return Reply(400, "Tagihan tidak ditemukan")
+                    If bill Is Nothing Then Return Status(400, "Tagihan tidak ditemukan")
                     harga = Total(bill)
                 End If
                 If body("VoucherCode")?.ToString() <> "" Then
                     Dim voucher = Seed("vouchers").FirstOrDefault(Function(v) v("discountCode").ToString() = body("VoucherCode").ToString() AndAlso DateTime.Parse(v("startDate").ToString()) <= DateTime.Now AndAlso DateTime.Now <= DateTime.Parse(v("endDate").ToString()))
-                    If voucher Is Nothing Then Return Reply(400, "Voucher tidak berlaku")
+                    If voucher Is Nothing Then Return Status(400, "Voucher tidak berlaku")
                     harga = Math.Max(0, harga - voucher("value").Value(Of Integer)())
                 End If
                 Dim trx = Charge(user_, harga, produk("poin"), New JObject(New JProperty("type", If(produk("operator").ToString() = "TRF-DANA", "2", "T")), New JProperty("keterangan", produk("kode").ToString() & "." & body("AccountNo").ToString()),
                     New JProperty("nama_produk", produk("nama")), New JProperty("poin_produk", produk("poin"))))
-                If trx Is Nothing Then Return Reply(400, "Saldo tidak cukup")
+                If trx Is Nothing Then Return Status(400, "Saldo tidak cukup")
                 If bill IsNot Nothing Then bill("paid") = trx("kode_transaksi")
                 Return Reply(200, "OK", trx("kode_transaksi"))
         End Select
