@@ -14,10 +14,12 @@ Public Class MainWindowTests
             Assert.True(Main.Visible)
             Assert.StartsWith("Rp ", Main.txSaldoress.Text)
             Assert.Equal("SZ0001", Main.txKoderess.Text)
+            Assert.All({"Button20", "Button30", "Button28", "Button27"}, Sub(b) Assert.InRange(AppFixture.Find(Of Button)(Main.HEADER, b).Right, 1, Main.HEADER.ClientSize.Width))
             Dim uc = Main.UserControl101
             Assert.Contains(uc.panelProdukPrabayar.Controls.Cast(Of Control), Function(c) c.Name = "call-chat")
             Assert.Contains(uc.PanelProdukPasca.Controls.Cast(Of Control), Function(c) c.Name = "pdam")
-            Assert.Equal({"dana", "ovo", "paket-data", "pln", "pulsa"}, uc.menuPilihanTrxAtas.Controls.Cast(Of Control).Select(Function(c) c.Name).OrderBy(Function(x) x))
+            Assert.Contains(uc.panelProdukvoucher.Controls.Cast(Of Control), Function(c) c.Name = "e-money")
+            Assert.Equal({"dana", "ovo", "paket-Data", "pln", "pulsa"}, uc.menuPilihanTrxAtas.Controls.Cast(Of Control).Select(Function(c) c.Name).OrderBy(Function(x) x))
             AppFixture.Pump(1200)
             Assert.Equal(Now.ToString("dd-MM-yyyy"), Main.Label9.Text.Substring(0, 10))
                       End Sub)
@@ -76,8 +78,11 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NotificationsListSelectAndDelete()
         AppFixture.Ui(Sub()
+            mainForm.PublicVar.insertDB("insert into inbox (dateinsert,jenis, pesan) values ('2026-12-01 10:00:00','inboxtrx','SUKSES S10.081200000000')")
             mainForm.PublicVar.insertDB("insert into outbox (dateinsert,jenis, pesan) values ('2026-12-01 10:00:00','outboxtrx','S10.081200000000')")
+            Main.cmbPesan.SelectedIndex = 0
             AppFixture.Click(Main, "Button29")
+            Assert.NotEmpty(Main.datanotif.Controls)
             Main.cmbPesan.SelectedIndex = 1
             Assert.NotEmpty(Main.datanotif.Controls)
             AppFixture.Click(Main.Notify, "Button3")
@@ -114,7 +119,7 @@ Public Class MainWindowTests
             Assert.Same(editor.PilihanAtas, gas.Parent)
             AppFixture.Click(editor, "btnSimpan")
             Dim uc = Main.UserControl101
-            Assert.Equal({"dana", "gas", "ovo", "paket-data", "pln"}, uc.menuPilihanTrxAtas.Controls.Cast(Of Control).Select(Function(c) c.Name).OrderBy(Function(x) x))
+            Assert.Equal({"dana", "gas", "ovo", "paket-Data", "pln"}, uc.menuPilihanTrxAtas.Controls.Cast(Of Control).Select(Function(c) c.Name).OrderBy(Function(x) x))
             Assert.Contains(uc.panelProdukPrabayar.Controls.Cast(Of Control), Function(c) c.Name = "pulsa")
             ' back to the shipped choice for the other tests
             editor = Forms.MenuPilihan

@@ -25,6 +25,7 @@ Public Class ProfileTests
                           Assert.NotEqual("0", Profil.Txprofilpoin.Text)
                           AppFixture.Click(Profil, "Button1")
                           Assert.True(Profil.HalamanProfilDetail.Visible)
+                          Assert.True(Profil.btnProfilverified.Visible)
                           AppFixture.Click(Profil, "Button2")
                           Dim hidden = Profil.txPinlama.UseSystemPasswordChar
                           Profil.Button11.PerformClick()
@@ -32,6 +33,8 @@ Public Class ProfileTests
                           Dim shown = Profil.btnOnpin.Visible
                           AppFixture.Click(Profil, If(shown, "btnOnpin", "btnOffpin"))
                           Assert.NotEqual(shown, Profil.btnOnpin.Visible)
+                          Assert.Equal(Profil.btnOnpin.Visible, mainForm.PublicVar.autoPin)
+                          Assert.Equal(mainForm.PublicVar.autoPin, mainForm.My.Settings.pinAuto)
                           AppFixture.Click(Profil, "Button1")
                           Assert.False(Profil.txProfilemail.ReadOnly)
                           AppFixture.Click(Profil, "Button1")
@@ -133,6 +136,8 @@ Public Class ProfileTests
     <Fact>
     Public Sub ReceiptsListOnlySuccessfulTransactions()
         AppFixture.Ui(Sub()
+                          AppFixture.Click(Profil, "Button39")
+                          Assert.True(Profil.Halamancetakstruk.Visible)
                           Profil.tglawalmutasi.Value = #12/2/2026#
                           Profil.tglakhirmutasi.Value = #12/3/2026#
                           AppFixture.ClickTile(Profil.btnCariproduk)
@@ -151,6 +156,8 @@ Public Class ProfileTests
                           AppFixture.Click(Profil, "Button45")
                           Assert.False(Main.Visible)
                           Assert.True(Forms.loginFix.Visible)
+                          Assert.True(Forms.loginFix.login.Visible)
+                          Assert.False(Forms.loginFix.verifOTP.Visible)
                           AppFixture.LogIn(AppFixture.Phone, AppFixture.Pin)
                           Assert.False(Main.Visible)
                           Assert.True(Forms.Form1.Visible)

@@ -31,6 +31,7 @@ Public Class PromoTests
                           page.txVoucher.Text = "HEMAT2"
                           AppFixture.Click(page, "Button9")
                           Assert.StartsWith("SUKSES Cuan Axis 5GB ke 083100004444 Rp 20000", Forms.popUp.TextBox1.Text)
+                          Assert.False(page.KONFIRMASITRX.Visible)
                       End Sub)
     End Sub
 
@@ -46,6 +47,7 @@ Public Class PromoTests
                           AppFixture.Click(Main, "btnPromo")
                           AppFixture.Click(Main.Promo, "Button14")
                           Assert.True(page.PageSuperSale.Visible)
+                          Assert.True(page.Controls.GetChildIndex(page.PageSuperSale) < page.Controls.GetChildIndex(page.PageOmniChannel))
                           AppFixture.Click(page.kategoriFlashsale.Controls("FLASH"), "Button5")
                           Assert.True(page.halamanTransaksiflashsale.Visible)
                           Assert.Equal({"FS1", "FS2"}, Names(page.Daftarproduk1))
@@ -57,9 +59,10 @@ Public Class PromoTests
     <Fact>
     Public Sub VoucherListShowsOnlyStartedVouchers()
         AppFixture.Ui(Sub()
-                          AppFixture.Click(Main, "btnPromo")
-                          Main.daftarvoucher.Controls.Clear()
-                          AppFixture.Click(Main.Promo, "Button12")
+                          For Each visit In {1, 2}
+                              AppFixture.Click(Main, "btnPromo")
+                              AppFixture.Click(Main.Promo, "Button12")
+                          Next
                           Assert.True(Main.MenuVoucher.Visible)
                           Assert.Equal({"HEMAT2", "HEMAT1"}, Main.daftarvoucher.Controls.Cast(Of mainForm.UserControl12).Select(Function(v) v.txvoucher.Text))
                       End Sub)

@@ -50,6 +50,15 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PaketDataTileListsOpenDataProducts()
+        AppFixture.Ui(Sub()
+                          Dim page = Choose("paket-Data", "0812", "TSELDATA", "TD1", "081200003333")
+                          Assert.All(page.Daftarproduk1.Controls.Cast(Of mainForm.UserControl5), Sub(t) Assert.Equal("OPEN", t.btnStatusproduk.Text))
+                          Assert.Equal("TD1", page.txKodekonfirmasi.Text)
+                      End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmoneyCategoryPurchaseGoesThrough()
         AppFixture.Ui(Sub()
                           Dim page = Choose("dana", Nothing, "DANA", "DANA20", "081355556666")
@@ -74,6 +83,11 @@ Public Class PurchaseTests
                           AppFixture.Click(page, "Button9")
                           Assert.Equal("Saldo anda tidak cukup, silahkan lakukan penambahan saldo", Message())
                           page = Choose("pulsa", "0812", "TSEL", "S5", "081200002222")
+                          page.txVoucher.TextBox1.Text = "NANTI"
+                          AppFixture.Click(page, "Button9")
+                          Assert.Equal("Voucher tidak berlaku", Message())
+                          page = Choose("pulsa", "0812", "TSEL", "S5", "081200002222")
+                          page.txVoucher.TextBox1.Text = ""
                           mainForm.PublicVar.bearerToken = "expired"
                           AppFixture.Click(page, "Button9")
                           Assert.False(Main.Visible)

@@ -49,9 +49,11 @@ Public Class TopupTests
                           Assert.Equal("BANK TRANSFER", ticket.txMetodetopup.Text)
                           Assert.Equal("OPEN", ticket.btnStatus.Text)
                           Topup.txBca.Text = ""
+                          Topup.txBni.Text = ""
                           ticket.btnStatus.PerformClick()
                           Assert.True(Topup.HalamanResponBank.Visible)
                           Assert.Equal("1234567890", Topup.txBca.Text)
+                          Assert.Equal("5566778899", Topup.txBni.Text)
                           AppFixture.Click(Topup, "Button8")
                       End Sub)
     End Sub
@@ -64,6 +66,15 @@ Public Class TopupTests
                           Dim ticket = Tickets().First(Function(t) t.txIdtopup.Text = id)
                           Assert.Equal("EXPIRED", ticket.btnStatus.Text)
                           Assert.Equal({"2"}, AppFixture.Rows("select status from tiket where id=" & id))
+                          Topup.targetDateTime = Now.AddMinutes(-1)
+                          AppFixture.WhenShown("MessageBoxForm", Sub(box) box.Close())
+                          Topup.tmCountdown.Start()
+                          Try
+                              AppFixture.Pump(1100)
+                              Assert.False(Topup.tmCountdown.Enabled)
+                          Finally
+                              Topup.tmCountdown.Stop()
+                          End Try
                           AppFixture.Click(Topup, "Button8")
                       End Sub)
     End Sub
