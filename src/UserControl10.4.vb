@@ -243,8 +243,7 @@ Partial Public Class UserControl10
                     transaksiFix.btnRiwayat.PerformClick()
                     transaksiFix.btnTransaksihist.PerformClick()
                 ElseIf kodestatus = "202" Then
-                    transaksiFix.Hide()
-                    loginFix.Show()
+                    kembaliLogin()
 
                 Else
                     transaksiFix.btnRiwayat.PerformClick()

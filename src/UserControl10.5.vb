@@ -36,8 +36,7 @@ Partial Public Class UserControl10
             ElseIf code = "202" Then
                 ' Code 202 hides the transaction window and returns to the login form without
                 ' refreshing history.
-                transaksiFix.Hide()
-                loginFix.Show()
+                kembaliLogin()
             Else
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
@@ -106,13 +105,13 @@ Partial Public Class UserControl10
                 HalamanHistoryTransaksi.Visible = True
                 Halamanhistorydatanotif.Visible = False
             Else
-                Halamancetakstruk.Visible = False
+                Halamancetakstruk.Visible = True
                 HalamanHistoryTransaksi.Visible = False
                 Halamanhistorydatanotif.Visible = True
             End If
 
         Catch ex As Exception
-            Halamancetakstruk.Visible = False
+            Halamancetakstruk.Visible = True
             HalamanHistoryTransaksi.Visible = False
             Halamanhistorydatanotif.Visible = True
         End Try

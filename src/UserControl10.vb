@@ -269,11 +269,7 @@ Partial Public Class UserControl10
     Private Sub Button45_Click(sender As Object, e As EventArgs) Handles Button45.Click
         ' The stored "BearerTKN" value is emptied before the login form is shown.
         setreg("BearerTKN", "")
-        transaksiFix.Hide()
-        loginFix.login.Visible = True
-        loginFix.pilihanotp.Visible = False
-        loginFix.verifOTP.Visible = False
-        loginFix.Show()
+        kembaliLogin()
     End Sub
 
     Private Sub Button39_Click(sender As Object, e As EventArgs) Handles Button39.Click

@@ -410,8 +410,7 @@ Public Class UserControl3
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
             ElseIf statusx = "202" Then
-                transaksiFix.Hide()
-                loginFix.Show()
+                kembaliLogin()
             Else
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()

@@ -371,6 +371,17 @@ Module PublicVar
     End Function
 
     ''' <summary>
+    ''' Hides the transaction window and shows the login form on its phone and PIN panel.
+    ''' </summary>
+    Public Sub kembaliLogin()
+        transaksiFix.Hide()
+        loginFix.login.Visible = True
+        loginFix.pilihanotp.Visible = False
+        loginFix.verifOTP.Visible = False
+        loginFix.Show()
+    End Sub
+
+    ''' <summary>
     ''' Sends a purchase and handles its "message|status" answer as UserControl3.Button9_Click does.
     ''' </summary>
     Public Async Function bayarTRX(kodeProd As String, tujuan As String, harga As String, voucher As String) As Task
@@ -381,8 +392,7 @@ Module PublicVar
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
             ElseIf datx(1) = "202" Then
-                transaksiFix.Hide()
-                loginFix.Show()
+                kembaliLogin()
             Else
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()

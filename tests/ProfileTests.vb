@@ -138,6 +138,10 @@ Public Class ProfileTests
         AppFixture.Ui(Sub()
                           AppFixture.Click(Profil, "Button39")
                           Assert.True(Profil.Halamancetakstruk.Visible)
+                          Profil.tglawalmutasi.Value = #12/1/2026#
+                          Profil.tglakhirmutasi.Value = #12/1/2026#
+                          AppFixture.ClickTile(Profil.btnCariproduk)
+                          Assert.True(Profil.Halamanhistorydatanotif.Visible)
                           Profil.tglawalmutasi.Value = #12/2/2026#
                           Profil.tglakhirmutasi.Value = #12/3/2026#
                           AppFixture.ClickTile(Profil.btnCariproduk)

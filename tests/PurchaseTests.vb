@@ -92,6 +92,8 @@ Public Class PurchaseTests
                           AppFixture.Click(page, "Button9")
                           Assert.False(Main.Visible)
                           Assert.True(Forms.loginFix.Visible)
+                          Assert.True(Forms.loginFix.login.Visible)
+                          Assert.False(Forms.loginFix.verifOTP.Visible)
                           AppFixture.MainWindow()
                       End Sub)
     End Sub
