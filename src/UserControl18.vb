@@ -23,32 +23,11 @@ Public Class UserControl18
     End Function
 
     Function Getkategoriflash(kategori As String) As String
-        kategoriFlashsale.Controls.Clear()
-        For Each operasi In Operators(kategori)
-            Dim NumIcon As New UserControl2
-            NumIcon.Name = operasi.GetValue("kode").ToString
-            NumIcon.Label1.Text = operasi.GetValue("nama").ToString.ToUpper
-            NumIcon.kode.Text = operasi.GetValue("kode").ToString
-            NumIcon.btnTranswhite.Visible = False
-            kategoriFlashsale.Controls.Add(NumIcon)
-        Next
+        isiOperator(kategori, kategoriFlashsale)
         kategoriFlashsale.Visible = True
         halamanTransaksiflashsale.Visible = False
         KONFIRMASITRX.Visible = False
         Return kategori
-    End Function
-
-    Private Function Operators(kategori As String) As Object
-        Dim par As New PublicVar.MyParameters
-        par.patch = "/api/v1/product/category/" + kategori + "/operators"
-        par.url = apisvc
-        par.body = "GET"
-        par.aksi = "getProd"
-        Try
-            Return JsonConvert.DeserializeObject(JsonConvert.DeserializeObject(fungsiAuth2(par)).GetValue("data").ToString)
-        Catch ex As Exception
-            Return New Object() {}
-        End Try
     End Function
 
     ''' <summary>
@@ -58,7 +37,7 @@ Public Class UserControl18
         daftar.Controls.Clear()
         tampungantrx.Text = ""
         KONFIRMASITRX.Visible = False
-        For Each operasi In Operators(kategori)
+        For Each operasi In GetOperator(kategori)
             Dim par As New PublicVar.MyParameters
             par.patch = "/api/v1/product/operator/" & operasi.GetValue("kode").ToString & "/products"
             par.url = apisvc

@@ -11,13 +11,7 @@ Public Class UserControl6
         PanelProdukPPOB.Visible = True
         PanelTrxPPOB.Visible = False
         Try
-            Dim par As New PublicVar.MyParameters
-            par.patch = "/api/v1/product/category/" + kategori + "/operators"
-            par.url = apisvc
-            par.body = "GET"
-            par.aksi = "getProd"
-            Dim VarJson As Object = JsonConvert.DeserializeObject(fungsiAuth2(par))
-            Dim produk As Object = JsonConvert.DeserializeObject(VarJson.GetValue("data").ToString)
+            Dim produk As Object = GetOperator(kategori)
             For i = 0 To produk.Count - 1
                 Dim tile As New UserControl17
                 tile.Name = produk(i).GetValue("kode").ToString
@@ -145,26 +139,8 @@ Public Class UserControl6
     Private Sub btnKategori1_Click(sender As Object, e As EventArgs) Handles btnKategori1.Click, btnKategori2.Click
         Dim token As Boolean = sender Is btnKategori1
         transaksiFix.txHeadertrx.Text = If(token, "PLN TOKEN", "PLN PASCABAYAR")
-        Daftarkategori.Controls.Clear()
+        isiOperator(If(token, "plntoken", "plnpasca"), Daftarkategori)
         Daftarproduk.Controls.Clear()
-        Try
-            Dim par As New PublicVar.MyParameters
-            par.patch = "/api/v1/product/category/" + If(token, "plntoken", "plnpasca") + "/operators"
-            par.url = apisvc
-            par.body = "GET"
-            par.aksi = "getProd"
-            Dim VarJson As Object = JsonConvert.DeserializeObject(fungsiAuth2(par))
-            Dim operators As Object = JsonConvert.DeserializeObject(VarJson.GetValue("data").ToString)
-            For i = 0 To operators.Count - 1
-                Dim NumIcon As New UserControl2
-                NumIcon.Name = operators(i).GetValue("kode").ToString
-                NumIcon.Label1.Text = operators(i).GetValue("nama").ToString.ToUpper
-                NumIcon.kode.Text = operators(i).GetValue("kode").ToString
-                NumIcon.btnTranswhite.Visible = False
-                Daftarkategori.Controls.Add(NumIcon)
-            Next
-        Catch ex As Exception
-        End Try
         HALAMANPLN.Visible = False
         HALAMANUTAMANONPPOB.Visible = True
         Daftarkategori.Visible = True

@@ -382,6 +382,40 @@ Module PublicVar
     End Sub
 
     ''' <summary>
+    ''' The operators of a product category; none when the request or its answer fails.
+    ''' </summary>
+    Public Function GetOperator(kategori As String) As Object
+        Dim par As New MyParameters
+        par.patch = "/api/v1/product/category/" + kategori + "/operators"
+        par.url = apisvc
+        par.body = "GET"
+        par.aksi = "getProd"
+        Try
+            Return JsonConvert.DeserializeObject(JsonConvert.DeserializeObject(fungsiAuth2(par)).GetValue("data").ToString)
+        Catch ex As Exception
+            Return New Object() {}
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Fills a page with the category's operators as UserControl2 tiles.
+    ''' </summary>
+    Public Sub isiOperator(kategori As String, daftar As Control)
+        daftar.Controls.Clear()
+        Try
+            For Each operasi In GetOperator(kategori)
+                Dim NumIcon As New UserControl2
+                NumIcon.Name = operasi.GetValue("kode").ToString
+                NumIcon.Label1.Text = operasi.GetValue("nama").ToString.ToUpper
+                NumIcon.kode.Text = operasi.GetValue("kode").ToString
+                NumIcon.btnTranswhite.Visible = False
+                daftar.Controls.Add(NumIcon)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Sends a purchase and handles its "message|status" answer as UserControl3.Button9_Click does.
     ''' </summary>
     Public Async Function bayarTRX(kodeProd As String, tujuan As String, harga As String, voucher As String) As Task
