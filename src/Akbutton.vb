@@ -34,7 +34,10 @@ Public Class Akbutton
         Me.OnClick(e)
     End Sub
 
-    Private Sub Panel1_Click(sender As Object, e As EventArgs) Handles Panel1.Click, Button2.Click
+    ''' <summary>
+    ''' Panel1's own clicks are passed on by ChildControls_Click, which Load adds.
+    ''' </summary>
+    Private Sub Panel1_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.OnClick(e)
     End Sub
 End Class

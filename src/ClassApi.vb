@@ -67,9 +67,6 @@ Public Class ClassApi
         ServicePointManager.DefaultConnectionLimit = Integer.MaxValue
 
         Try
-            ' Decoding runs before the split, so an encoded "%3D" becomes "=" and acts as a
-            ' separator.
-            data = HttpUtility.UrlDecode(data)
             If ssl = True Then
                 ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
                 ServicePointManager.Expect100Continue = False
@@ -86,9 +83,14 @@ Public Class ClassApi
                     request.AddHeader(header.GetKey(index), header(index))
                 Next
             End If
-            ' Only one form field is sent. "a=b" sends field a with value b, and "a=b=c" sends a=b
-            ' and drops "=c". With no "=", index 1 throws, and the catch returns the message.
-            request.AddParameter(data.Split("=")(0).ToString, data.Split("=")(1).ToString)
+            ' Each "&"-joined field is sent, split at its first "=", so "a=b=c" sends field a with
+            ' value "b=c". Names and values are decoded after the split: an encoded "%3D" or "%26"
+            ' stays inside its value, and a "+" stays a plus sign. With no "=", index 1 throws,
+            ' and the catch returns the message.
+            For Each field As String In data.Split("&"c)
+                Dim pair As String() = field.Split(New Char() {"="c}, 2)
+                request.AddParameter(Uri.UnescapeDataString(pair(0)), Uri.UnescapeDataString(pair(1)))
+            Next
   
             request.Timeout = timeout
             client.ReadWriteTimeout = timeout

@@ -31,14 +31,15 @@ Public Class ClassDB
             connOdbc.ConnectionString = sqlstringOdbc
             connOdbc.Open()
 
-            ' The command is only replaced after Open succeeds. Failures are swallowed, so callers
-            ' can detect them only through connOdbc.State.
+            ' The command is only replaced after Open succeeds. Failures are written to the error
+            ' log, and callers can detect them through connOdbc.State.
             If connOdbc.State = ConnectionState.Open Then
                 commandOdbc = New SQLiteCommand
                 commandOdbc.Connection = connOdbc
                 commandOdbc.CommandTimeout = 60
             End If
         Catch ex As Exception
+            ErrorLog("ClassDB", ex.Message, ex.ToString)
         End Try
     End Sub
 End Class

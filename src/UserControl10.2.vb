@@ -487,13 +487,14 @@ Partial Public Class UserControl10
                     'menu pilihan  --------------------
                     Try
 
-                        ' Or evaluates all five operands, so a single favourite left as Nothing
-                        ' makes .ToLower throw for every tile, even one that already matched. For
+                        ' OrElse stops at the first match, so a tile that matches a saved favourite
+                        ' reaches the top row even when a later favourite is left as Nothing. For
                         ' example, a saved value "x|pulsa|pln|ovo" fills three favourites, then
-                        ' arr(4) throws, and no tile reaches the top row. The catch below only
-                        ' skips the favourites step; the tile stays in its category panel. id_menu
-                        ' is lowered but not trimmed, while the saved names are trimmed.
-                        If id_menu.ToLower() = menupilihan.ToLower.Trim() Or id_menu.ToLower() = menupilihan1.ToLower.Trim() Or id_menu.ToLower() = menupilihan2.ToLower.Trim() Or id_menu.ToLower() = menupilihan3.ToLower.Trim() Or id_menu.ToLower() = menupilihan4.ToLower.Trim() Then
+                        ' arr(4) throws; pulsa, pln and ovo still reach the top row. For any other
+                        ' tile the unset favourite throws, and the catch below only skips the
+                        ' favourites step; the tile stays in its category panel. id_menu is lowered
+                        ' but not trimmed, while the saved names are trimmed.
+                        If id_menu.ToLower() = menupilihan.ToLower.Trim() OrElse id_menu.ToLower() = menupilihan1.ToLower.Trim() OrElse id_menu.ToLower() = menupilihan2.ToLower.Trim() OrElse id_menu.ToLower() = menupilihan3.ToLower.Trim() OrElse id_menu.ToLower() = menupilihan4.ToLower.Trim() Then
 
                             ' A control has only one parent, so adding the tile here takes it out
                             ' of the category panel it was just added to. A favourite therefore
@@ -513,7 +514,7 @@ Partial Public Class UserControl10
             Next
 
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
 
     End Sub

@@ -168,7 +168,7 @@ Partial Public Class UserControl10
             HalamanTukarpoin.Visible = True
             Button1.Text = "Menu Profil"
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
 
     End Sub
@@ -177,52 +177,56 @@ Partial Public Class UserControl10
         ' Placeholder text is restored on every open, replacing any earlier input.
         txTujuan.Text = "Masukan nomer rekening tujuan"
         txNominal.Text = "Masukan nominal transaksi"
-        Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-            .patch = "/api/v1/product/operator/TRF-DANA/products",
-            .url = PublicVar.apisvc,
-            .body = "get",
-            .aksi = "getProddetail"
-        })
-        Dim TransaksiType = "TRF-DANA"
-        Dim MyJson As Object = JsonConvert.DeserializeObject(strHasil)
-        Dim ObjectA As Object = MyJson.getvalue("data").ToString
-        Dim myString As String = ObjectA.ToString()
+        Try
+            Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
+                .patch = "/api/v1/product/operator/TRF-DANA/products",
+                .url = PublicVar.apisvc,
+                .body = "get",
+                .aksi = "getProddetail"
+            })
+            Dim TransaksiType = "TRF-DANA"
+            Dim MyJson As Object = JsonConvert.DeserializeObject(strHasil)
+            Dim ObjectA As Object = MyJson.getvalue("data").ToString
+            Dim myString As String = ObjectA.ToString()
 
-        Dim jsonArray = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(myString)
+            Dim jsonArray = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(myString)
 
-        ' Products are sorted by ascending "harga", so the cheapest comes first; ties keep server
-        ' order.
-        Dim ordered2dArray = jsonArray.EnumerateArray().OrderBy(Function(prod) prod.GetProperty("harga").GetDouble()).ToList()
+            ' Products are sorted by ascending "harga", so the cheapest comes first; ties keep server
+            ' order.
+            Dim ordered2dArray = jsonArray.EnumerateArray().OrderBy(Function(prod) prod.GetProperty("harga").GetDouble()).ToList()
 
-        Dim sortedJsonString As String = System.Text.Json.JsonSerializer.Serialize(ordered2dArray, New JsonSerializerOptions With {.WriteIndented = True})
+            Dim sortedJsonString As String = System.Text.Json.JsonSerializer.Serialize(ordered2dArray, New JsonSerializerOptions With {.WriteIndented = True})
 
-        Dim MyJsonarray As Object = JsonConvert.DeserializeObject(sortedJsonString)
+            Dim MyJsonarray As Object = JsonConvert.DeserializeObject(sortedJsonString)
 
-        Dim count = MyJsonarray.count
-        Dim syarat = 0
+            Dim count = MyJsonarray.count
+            Dim syarat = 0
 
-        daftarprodukbank.Controls.Clear()
+            daftarprodukbank.Controls.Clear()
 
-        If count > 1 Then
-            For x = 0 To count - 1
-                Dim uc As New UserControl13()
-                ' The control name carries the product code, so a card can be looked up by its
-                ' code.
-                uc.Name = MyJsonarray(x).GetValue("kode").ToString
-                uc.txNamaPeoduk.Text = "REGGULER" + " " + MyJsonarray(x).GetValue("nama").ToString.ToUpper
-                uc.TextBox1.Text = "Rp " + MyJsonarray(x).GetValue("harga").ToString
-                uc.TextBox2.Text = MyJsonarray(x).GetValue("poin").ToString + " POIN"
-                Dim gangguan As String = MyJsonarray(x).getvalue("gangguan").ToString
+            If count >= 1 Then
+                For x = 0 To count - 1
+                    Dim uc As New UserControl13()
+                    ' The control name carries the product code, so a card can be looked up by its
+                    ' code.
+                    uc.Name = MyJsonarray(x).GetValue("kode").ToString
+                    uc.txNamaPeoduk.Text = "REGGULER" + " " + MyJsonarray(x).GetValue("nama").ToString.ToUpper
+                    uc.TextBox1.Text = "Rp " + MyJsonarray(x).GetValue("harga").ToString
+                    uc.TextBox2.Text = MyJsonarray(x).GetValue("poin").ToString + " POIN"
+                    Dim gangguan As String = MyJsonarray(x).getvalue("gangguan").ToString
 
-                daftarprodukbank.Controls.Add(uc)
-                daftarprodukbank.Visible = True
-            Next
-        End If
+                    daftarprodukbank.Controls.Add(uc)
+                    daftarprodukbank.Visible = True
+                Next
+            End If
 
-        resetHalaman()
-        Halamantariksaldo.Visible = True
-        Tariksaldo.Visible = True
-        KONFIRMASITRXNONPPOB.Visible = False
-        Button1.Text = "Menu Profil"
+            resetHalaman()
+            Halamantariksaldo.Visible = True
+            Tariksaldo.Visible = True
+            KONFIRMASITRXNONPPOB.Visible = False
+            Button1.Text = "Menu Profil"
+        Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
+        End Try
     End Sub
 End Class

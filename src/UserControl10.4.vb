@@ -58,7 +58,7 @@ Partial Public Class UserControl10
             End If
 
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
     End Sub
 
@@ -189,6 +189,9 @@ Partial Public Class UserControl10
             callMsgbox("Silahkan pilih produk yang akan " & vbNewLine &
                        " di transaksikan !", "Informasi", vbOK, "")
             Exit Sub
+        ElseIf Not Integer.TryParse(txNominal.Text, Nothing) Then
+            callMsgbox("Nominal hanya menerima " & vbNewLine & "input dalam bentuk angka !", "Informasi", vbOK, "")
+            Exit Sub
         End If
 
         ' The selected product is stored as "code|name|price|points", with the price written as
@@ -253,7 +256,7 @@ Partial Public Class UserControl10
                 End If
 
             Catch ex As Exception
-
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
             End Try
         End If
     End Sub

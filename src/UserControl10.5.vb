@@ -24,7 +24,7 @@ Partial Public Class UserControl10
             myParam.voucher = txVoucher.TextBox1.Text.Trim
             Dim resp As String = Await fungsiTRXBUY(myParam)
             ' The response is expected as "message|code"; a reply without "|" throws here and the
-            ' click ends with no message shown.
+            ' click ends with the maintenance message.
             Dim res() = resp.Split("|")
             Dim msg = res(0).ToString
             Dim code = res(1).ToString
@@ -43,7 +43,7 @@ Partial Public Class UserControl10
                 callMsgbox(msg.ToString, "Sellezo Informasi Transaksi#" + code, "infoTRX", "OKE")
             End If
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
     End Sub
 
@@ -111,6 +111,7 @@ Partial Public Class UserControl10
             End If
 
         Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
             Halamancetakstruk.Visible = True
             HalamanHistoryTransaksi.Visible = False
             Halamanhistorydatanotif.Visible = True

@@ -8,6 +8,10 @@ Partial Public Class UserControl10
     Inherits System.Windows.Forms.UserControl
 
     Private Async Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If txPin1.Text <> txPin2.Text Then
+            callMsgbox(vbCrLf & "PIN dan ulangi PIN tidak sama", "Sellezo daftar downline", "info", "OKE")
+            Exit Sub
+        End If
         Try
             ' Integer.Parse throws on an empty or non-numeric markup, so such input is never sent
             ' and ends in the Catch message instead.

@@ -46,7 +46,7 @@ Public Class UserControl16
 
 
         ' The product code is the text before the first dot, and the destination is the text after
-        ' it. Without a dot, the destination lookup throws and the receipt is not finished.
+        ' it. Without a dot, the receipt shows an empty destination.
         Str = Me.cmbKet.Text.Split(".")(0)
 
         Try
@@ -95,17 +95,17 @@ Public Class UserControl16
         pdfDocument.SetMargins(marginLeft, marginTop, marginRight, marginBottom)
 
         ' Membuka objek PdfWriter dan menentukan nama file PDF
-        Dim outputPath As String = "output1.pdf"
+        Dim outputPath As String = Path.Combine(fileSetting, "output1.pdf")
         Dim writer As PdfWriter
         Try
             Try
 
 
                 ' FileMode.Create overwrites the file on every selection. If it cannot be opened,
-                ' the receipt is written to output.pdf instead.
+                ' the receipt is written to output.pdf instead, and the viewer shows that file.
                 writer = PdfWriter.GetInstance(pdfDocument, New FileStream(outputPath, FileMode.Create))
             Catch ex As Exception
-                outputPath = "output.pdf"
+                outputPath = Path.Combine(fileSetting, "output.pdf")
                 writer = PdfWriter.GetInstance(pdfDocument, New FileStream(outputPath, FileMode.Create))
 
 
@@ -161,7 +161,7 @@ Public Class UserControl16
             p24.Alignment = Element.ALIGN_LEFT
             pdfDocument.Add(p24)
 
-            Dim p25 As Paragraph = New Paragraph("Tujuan       :" + Me.cmbKet.Text.Split(".")(1), pdfFont)
+            Dim p25 As Paragraph = New Paragraph("Tujuan       :" + Me.cmbKet.Text.Split(".").ElementAtOrDefault(1), pdfFont)
             p25.Alignment = Element.ALIGN_LEFT
             pdfDocument.Add(p25)
 
@@ -205,7 +205,7 @@ Public Class UserControl16
 
 
         Catch ex As Exception
-            Console.WriteLine(ex.Message)
+            callMsgbox("Struk transaksi tidak dapat dibuat: " & ex.Message, "Informasi", "info", "OKE")
         Finally
             ' Runs even when a step above throws, so the document is always closed.
             pdfDocument.Close()
@@ -213,7 +213,7 @@ Public Class UserControl16
 
 
         Try
-            detailtrx.WebView22.Source = New System.Uri(fileSetting + "\output1.pdf")
+            detailtrx.WebView22.Source = New System.Uri(outputPath)
             ' Reload makes the viewer fetch the rewritten file again when the URI has not changed.
             detailtrx.WebView22.Reload()
             detailtrx.WebView21.Visible = False

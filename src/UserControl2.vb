@@ -69,11 +69,10 @@ Public Class UserControl2
                         ' of the status request below.
                         Dim jsonbuy2 = jsonbuy1.getvalue("data").ToString
                         ' Tunggu selama 5 detik sebelum melanjutkan eksekusi berikutnya
-                        System.Threading.Thread.Sleep(5000)
+                        Await Task.Delay(5000)
 
-                        ' This runs only after the fixed 5000 ms Thread.Sleep above. Because the
-                        ' handler resumes on the UI thread after Await, the form does not repaint
-                        ' or take input during that pause.
+                        ' This runs only after the fixed 5000 ms delay above, during which the form
+                        ' keeps repainting.
                         Try
                             Dim param4 As New MyParameters()
                             param4.patch = "/api/v1/ppob/buy/" & jsonbuy2
@@ -88,12 +87,12 @@ Public Class UserControl2
 
                             callMsgbox(jsonbuy4, "Informasi", 1, "")
                         Catch ex As Exception
-
+                            callMsgbox("Silahkan cek status transaksi anda pada halaman histori transaksi", "Informasi", 1, "")
                         End Try
 
 
                     Catch ex As Exception
-
+                        callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", 1, "")
                     End Try
                 End If
 
@@ -106,71 +105,75 @@ Public Class UserControl2
         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("token") = True Then
             ' The rewritten header still contains "token", so a later click on a tile whose label
             ' contains "cek" takes the buy branch above.
-            transaksiFix.txHeadertrx.Text = "PLN TOKEN" & " - " & Label1.Text.ToUpper
-            Dim param As New MyParameters()
+            Try
+                transaksiFix.txHeadertrx.Text = "PLN TOKEN" & " - " & Label1.Text.ToUpper
+                Dim param As New MyParameters()
 
-            param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
-            param.url = apisvc
-            param.body = "get"
+                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.url = apisvc
+                param.body = "get"
 
-            param.aksi = "getProddetail"
+                param.aksi = "getProddetail"
 
-            Dim classauth As String = Await fungsiAuth(param)
-            ' Mendeserialize token menjadi objek JSON
-            Dim jsondt1 = JsonConvert.DeserializeObject(classauth)
-            Dim jsondata = jsondt1.getvalue("data").ToString
-            Dim cekjsondata As String = jsondata.ToString
+                Dim classauth As String = Await fungsiAuth(param)
+                ' Mendeserialize token menjadi objek JSON
+                Dim jsondt1 = JsonConvert.DeserializeObject(classauth)
+                Dim jsondata = jsondt1.getvalue("data").ToString
+                Dim cekjsondata As String = jsondata.ToString
 
-            ' Mengurutkan data JSON array berdasarkan harga
-            Dim produkElements As JsonElement = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(cekjsondata)
-            ' Sorts ascending by harga. GetDouble throws if harga is missing, null or a JSON
-            ' string. OrderBy is stable, so prices 10000, 5000, 5000 come out as 5000, 5000,
-            ' 10000, with the two 5000 entries in their API order.
-            Dim sortedProduk As List(Of JsonElement) = produkElements.EnumerateArray().OrderBy(Function(prod) prod.GetProperty("harga").GetDouble()).ToList()
+                ' Mengurutkan data JSON array berdasarkan harga
+                Dim produkElements As JsonElement = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(cekjsondata)
+                ' Sorts ascending by harga. GetDouble throws if harga is missing, null or a JSON
+                ' string. OrderBy is stable, so prices 10000, 5000, 5000 come out as 5000, 5000,
+                ' 10000, with the two 5000 entries in their API order.
+                Dim sortedProduk As List(Of JsonElement) = produkElements.EnumerateArray().OrderBy(Function(prod) prod.GetProperty("harga").GetDouble()).ToList()
 
-            ' Menyimpan data JSON array yang sudah diurutkan kembali menjadi string JSON
-            Dim sortedProdukJson As String = System.Text.Json.JsonSerializer.Serialize(sortedProduk, New JsonSerializerOptions With {.WriteIndented = True})
+                ' Menyimpan data JSON array yang sudah diurutkan kembali menjadi string JSON
+                Dim sortedProdukJson As String = System.Text.Json.JsonSerializer.Serialize(sortedProduk, New JsonSerializerOptions With {.WriteIndented = True})
 
-            ' Mendeserialize token menjadi objek JSON
-            Dim jsondt4 = JsonConvert.DeserializeObject(sortedProdukJson)
+                ' Mendeserialize token menjadi objek JSON
+                Dim jsondt4 = JsonConvert.DeserializeObject(sortedProdukJson)
 
-            'hitung jumlah data array
-            Dim batas As Integer = jsondt4.count 'mengetahui batas Getproduk array json data
-            Dim baris As Integer = 0
+                'hitung jumlah data array
+                Dim batas As Integer = jsondt4.count 'mengetahui batas Getproduk array json data
+                Dim baris As Integer = 0
 
-            If batas > 1 Then
-                For baris = 0 To batas - 1
-                    Dim UserControl4 As New UserControl4()
+                If batas >= 1 Then
+                    For baris = 0 To batas - 1
+                        Dim UserControl4 As New UserControl4()
 
-                    ' The tile's Name carries the product code, while the visible texts carry
-                    ' name, price and points.
-                    UserControl4.Name = jsondt4(baris).GetValue("kode").ToString
-                    UserControl4.txNamaPeoduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
-                    UserControl4.TextBox1.Text = "Rp" & " " & jsondt4(baris).GetValue("harga").ToString
-                    UserControl4.TextBox2.Text = jsondt4(baris).GetValue("poin").ToString & " POIN"
+                        ' The tile's Name carries the product code, while the visible texts carry
+                        ' name, price and points.
+                        UserControl4.Name = jsondt4(baris).GetValue("kode").ToString
+                        UserControl4.txNamaPeoduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
+                        UserControl4.TextBox1.Text = "Rp" & " " & jsondt4(baris).GetValue("harga").ToString
+                        UserControl4.TextBox2.Text = jsondt4(baris).GetValue("poin").ToString & " POIN"
 
-                    Dim gangguan = jsondt4(baris).getvalue("gangguan").ToString
+                        Dim gangguan = jsondt4(baris).getvalue("gangguan").ToString
 
-                    ' Token tiles go to the postpaid page's Daftarproduk. This branch adds to it
-                    ' without clearing it first.
-                    transaksiFix.TransaksiPostpaid.Daftarproduk.Controls.Add(UserControl4)
+                        ' Token tiles go to the postpaid page's Daftarproduk. This branch adds to it
+                        ' without clearing it first.
+                        transaksiFix.TransaksiPostpaid.Daftarproduk.Controls.Add(UserControl4)
 
-                    ' Visibility is set on every pass. After the loop the product list stays shown
-                    ' and the category list is hidden.
-                    transaksiFix.TransaksiPostpaid.Daftarproduk.Visible = True
+                        ' Visibility is set on every pass. After the loop the product list stays shown
+                        ' and the category list is hidden.
+                        transaksiFix.TransaksiPostpaid.Daftarproduk.Visible = True
 
-                Next
-                transaksiFix.TransaksiPostpaid.btnLanjuttrx.Visible = True
-                transaksiFix.TransaksiPostpaid.Halamanhlrkosong.Visible = False
+                    Next
+                    transaksiFix.TransaksiPostpaid.btnLanjuttrx.Visible = True
+                    transaksiFix.TransaksiPostpaid.Halamanhlrkosong.Visible = False
 
-                transaksiFix.TransaksiPostpaid.Daftarkategori.Visible = False
-            Else
-                ' When the count check fails, only the empty page remains visible, and neither the
-                ' category nor the product list is shown.
-                transaksiFix.TransaksiPostpaid.Halamanhlrkosong.Visible = True
-                transaksiFix.TransaksiPostpaid.Daftarkategori.Visible = False
-                transaksiFix.TransaksiPostpaid.Daftarproduk.Visible = False
-            End If
+                    transaksiFix.TransaksiPostpaid.Daftarkategori.Visible = False
+                Else
+                    ' When the count check fails, only the empty page remains visible, and neither the
+                    ' category nor the product list is shown.
+                    transaksiFix.TransaksiPostpaid.Halamanhlrkosong.Visible = True
+                    transaksiFix.TransaksiPostpaid.Daftarkategori.Visible = False
+                    transaksiFix.TransaksiPostpaid.Daftarproduk.Visible = False
+                End If
+            Catch ex As Exception
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", 1, "")
+            End Try
 
         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("pln pascabayar") Then
             ' From here the header is the label and operator code joined by "|", so it no longer
@@ -245,7 +248,7 @@ Public Class UserControl2
                 Dim batas As Integer = jsondt4.count 'mengetahui batas Getproduk array json data
                 Dim baris As Integer = 0
 
-                If batas > 1 Then
+                If batas >= 1 Then
                     For baris = 0 To batas - 1
                         Dim UserControl4 As New UserControl4()
 
@@ -276,7 +279,7 @@ Public Class UserControl2
                 End If
 
             Catch ex As Exception
-
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", 1, "")
             End Try
         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("paket data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("telepon dan sms") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("voucher data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") = True Then
 
@@ -358,7 +361,7 @@ Public Class UserControl2
                 transaksiFix.Transaksiprepaid.Daftarproduk1.Visible = True
 
             Catch ex As Exception
-
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", 1, "")
             End Try
 
         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("flashsale") = True Then

@@ -130,7 +130,7 @@ Public Class UserControl3
             txTujuan.ForeColor = Color.Silver
         ElseIf (txTujuan.Text = "" Or txTujuan.Text.Trim.Contains("Masukan Nomor Kartu Anda")) And Label1.Text.ToLower.Contains("kartu") Then
             txTujuan.Text = "Masukan Nomor Kartu Anda"
-            txTujuan.ForeColor = Color.Black
+            txTujuan.ForeColor = Color.Silver
         End If
     End Sub
 
@@ -160,10 +160,16 @@ Public Class UserControl3
 
 
     ''' <summary>
+    ''' The product page's header, kept while the confirmation shows its own.
+    ''' </summary>
+    Private headerProduk As String
+
+    ''' <summary>
     ''' This returns from confirmation to the product panel. The tiles already loaded stay as they
     ''' were.
     ''' </summary>
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        transaksiFix.txHeadertrx.Text = headerProduk
         KONFIRMASITRX.Visible = False
         panelutamaproduk.Visible = True
     End Sub
@@ -183,7 +189,7 @@ Public Class UserControl3
             Dim custName As String
             Dim tujuans As String
             txTujuan.ForeColor = Color.Black
-            If transaksiFix.txHeadertrx.Text = "PULSA" Or (transaksiFix.txHeadertrx.Text = "PULSA TRANSFER") Or (transaksiFix.txHeadertrx.Text.Contains("PAKET DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("TELEPON DAN SMS")) Or (transaksiFix.txHeadertrx.Text.Contains("VOUCHER DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("MASA AKTIF")) Then
+            If transaksiFix.txHeadertrx.Text = "PULSA" Or (transaksiFix.txHeadertrx.Text = "PULSA TRANSFER") Or (transaksiFix.txHeadertrx.Text = "ORBIT") Or (transaksiFix.txHeadertrx.Text.Contains("PAKET DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("TELEPON DAN SMS")) Or (transaksiFix.txHeadertrx.Text.Contains("VOUCHER DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("MASA AKTIF")) Then
                 ' The lookup fires only when exactly four characters are present, treated as the
                 ' prefix. Further digits do not refetch. Going below four shows the empty page.
                 If pafixsd.Length = 4 Then
@@ -295,7 +301,7 @@ Public Class UserControl3
                         Else
                             Halamanhlrkosong.Visible = True
                             Daftarproduk1.Visible = False
-                            Daftarkategori1.Visible = True
+                            Daftarkategori1.Visible = False
                         End If
                     End If
                 ElseIf pafixsd.Length < 4 Then
@@ -322,6 +328,10 @@ Public Class UserControl3
 
     Private Async Sub btnLanjuttrx_Click(sender As Object, e As EventArgs) Handles btnLanjuttrx.Click
         If transaksiFix.txHeadertrx.Text.ToLower.Contains("aktivasi") Then
+            If tampungantrx.Text.Trim = "" Then
+                callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "Oke")
+                Exit Sub
+            End If
             ProdukAktivasiTerpilih.Controls.Clear()
             ' tampungantrx holds "kode|nama|harga|poin" and needs at least four fields. Example:
             ' "SM100|PULSA 10.000|Rp 10500|1" gives kode SM100, harga 10500, poin 1.
@@ -364,7 +374,9 @@ Public Class UserControl3
                 Dim hargapro As String = Integer.Parse(pafixsd(2).ToString.Replace("Rp ", ""))
                 Try
                     ' This header text is what the TextChanged lookup and this button test. Once
-                    ' it is set, typing in txTujuan no longer matches any category.
+                    ' it is set, typing in txTujuan no longer matches any category, so Button10
+                    ' puts back the header kept here.
+                    headerProduk = transaksiFix.txHeadertrx.Text
                     transaksiFix.txHeadertrx.Text = "KONFIRMASI TRANSAKSI"
                     txTujuankonfirmasi.Text = txTujuan.Text
                     txKodekonfirmasi.Text = kodepro.ToUpper
@@ -418,7 +430,7 @@ Public Class UserControl3
             End If
 
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
 
     End Sub

@@ -91,10 +91,10 @@ Public Class UserControl9
                             Dim timer = 6
                             My.Forms.topup.txMessage.Text = message
                             My.Forms.topup.txKodebayar.Text = kodebayar
-                            ' The "#,###" format renders 0 as an empty string. It takes the group
-                            ' separator from the current culture.
-                            My.Forms.topup.txAdmin.Text = "Rp " & Integer.Parse(fee).ToString("#,###")
-                            My.Forms.topup.txPotonganadmin.Text = "Rp" & Integer.Parse(potongan).ToString("#,###")
+                            ' The "#,##0" format renders 0 as "0". It takes the group separator from
+                            ' the current culture.
+                            My.Forms.topup.txAdmin.Text = "Rp " & Integer.Parse(fee).ToString("#,##0")
+                            My.Forms.topup.txPotonganadmin.Text = "Rp" & Integer.Parse(potongan).ToString("#,##0")
                             My.Forms.topup.txNomreq.Text = "Rp " & Integer.Parse(Amount).ToString("#,###")
                             ' For example, 100000 + 2500 + 1000 shows as "103,500", with no "Rp"
                             ' prefix.
@@ -120,8 +120,8 @@ Public Class UserControl9
                             Dim timer = 6
                             My.Forms.topup.txMessage.Text = message
                             My.Forms.topup.txKodebayar.Text = kodebayar
-                            My.Forms.topup.txAdmin.Text = "Rp " & Integer.Parse(fee).ToString("#,###")
-                            My.Forms.topup.txPotonganadmin.Text = "Rp" & Integer.Parse(potongan).ToString("#,###")
+                            My.Forms.topup.txAdmin.Text = "Rp " & Integer.Parse(fee).ToString("#,##0")
+                            My.Forms.topup.txPotonganadmin.Text = "Rp" & Integer.Parse(potongan).ToString("#,##0")
                             My.Forms.topup.txNomreq.Text = "Rp " & Integer.Parse(Amount).ToString("#,###")
                             My.Forms.topup.txTotalbayar.Text = (Integer.Parse(Amount) + Integer.Parse(fee) + Integer.Parse(potongan)).ToString("#,###")
                             My.Forms.topup.txReff.Text = kdbayar
@@ -141,7 +141,7 @@ Public Class UserControl9
                 cnw.readerOdbc.Close()
             End If
         Catch ex As Exception
-
+            callMsgbox("Tiket tidak dapat ditampilkan: " & ex.Message, "Informasi Topup ", "info", "OKE")
         End Try
         cnw.connOdbc.Close()
 

@@ -71,12 +71,11 @@ Public Class detailtrx
                 Y_axis = Y_axis + 20
                 e.Graphics.DrawString("Produk       :" & UserControl161.txNamaproduk.Text, fontBody, textBrush, 0, Y_axis)
                 Y_axis = Y_axis + 20
-                ' cmbKet text must contain a "." character. The product code is the part before
-                ' the first dot and the destination the part after it. Without a dot, the
-                ' Split(...)(1) on the next line throws.
+                ' The product code is the part of cmbKet before the first dot and the destination
+                ' the part after it. Without a dot, the destination is left empty.
                 e.Graphics.DrawString("Kode produk  :" & UserControl161.cmbKet.Text.Split(".")(0), fontBody, textBrush, 0, Y_axis)
                 Y_axis = Y_axis + 20
-                e.Graphics.DrawString("Tujuan       :" & UserControl161.cmbKet.Text.Split(".")(1), fontBody, textBrush, 0, Y_axis)
+                e.Graphics.DrawString("Tujuan       :" & UserControl161.cmbKet.Text.Split(".").ElementAtOrDefault(1), fontBody, textBrush, 0, Y_axis)
                 Y_axis = Y_axis + 20
                 e.Graphics.DrawString("-------------------------------------------", fontBody, textBrush, 0, Y_axis)
                 Y_axis = Y_axis + 20
@@ -86,10 +85,10 @@ Public Class detailtrx
                 e.Graphics.DrawString("-------------------------------------------", fontBody, textBrush, 0, Y_axis)
                 Y_axis = Y_axis + 20
                 Dim totalbayar As Integer
-                ' Strips "Rp" and thousands commas, then adds the fee to the selling price.
-                ' Example: "Rp 1,500" + "Rp 10,000" gives 11500, printed as "Rp 11,500". The group
-                ' separator follows the current culture.
-                totalbayar = Integer.Parse(UserControl161.TxFee.Text.Trim().Replace("Rp", "").Replace(",", "")) + Integer.Parse(UserControl161.TxHargajual.Text.Trim().Replace("Rp", "").Replace(",", ""))
+                ' Strips "Rp" and the thousands separators (comma or dot), then adds the fee to the
+                ' selling price. Example: "Rp 1,500" + "Rp 10,000" gives 11500, printed as
+                ' "Rp 11,500". The group separator follows the current culture.
+                totalbayar = Integer.Parse(UserControl161.TxFee.Text.Trim().Replace("Rp", "").Replace(",", "").Replace(".", "")) + Integer.Parse(UserControl161.TxHargajual.Text.Trim().Replace("Rp", "").Replace(",", "").Replace(".", ""))
                 e.Graphics.DrawString("Harga       : Rp " & String.Format("{0:N0}", Integer.Parse(totalbayar)), fontBody, textBrush, 0, Y_axis)
 
                 Y_axis = Y_axis + 20
@@ -97,6 +96,9 @@ Public Class detailtrx
 
                 Y_axis = Y_axis + 20
                 e.Graphics.DrawString("Terimakasih telah mempercayakan transaksi anda kepada kami", fontBody, textBrush, 0, Y_axis)
+                fontBody.Dispose()
+                fontSN.Dispose()
+                font2.Dispose()
             Catch ex As Exception
 
             End Try
@@ -176,7 +178,7 @@ Public Class detailtrx
             paragraph8.Alignment = Element.ALIGN_LEFT
             pdfDocument.Add(paragraph8)
 
-            Dim paragraph9 As New Paragraph("Tujuan       :" & UserControl161.cmbKet.Text.Split(".")(1), bodyFont)
+            Dim paragraph9 As New Paragraph("Tujuan       :" & UserControl161.cmbKet.Text.Split(".").ElementAtOrDefault(1), bodyFont)
             paragraph9.Alignment = Element.ALIGN_LEFT
             pdfDocument.Add(paragraph9)
 
@@ -193,7 +195,7 @@ Public Class detailtrx
             paragraph07.Alignment = Element.ALIGN_JUSTIFIED
             pdfDocument.Add(paragraph07)
             Dim totalbayar As Integer
-            totalbayar = Integer.Parse(UserControl161.TxFee.Text.Trim().Replace("Rp", "").Replace(",", "")) + Integer.Parse(UserControl161.TxHargajual.Text.Trim().Replace("Rp", "").Replace(",", ""))
+            totalbayar = Integer.Parse(UserControl161.TxFee.Text.Trim().Replace("Rp", "").Replace(",", "").Replace(".", "")) + Integer.Parse(UserControl161.TxHargajual.Text.Trim().Replace("Rp", "").Replace(",", "").Replace(".", ""))
             Dim paragraph03 As New Paragraph("Harga       : Rp " & String.Format("{0:N0}", Integer.Parse(totalbayar)), bodyFont)
             paragraph03.Alignment = Element.ALIGN_LEFT
             pdfDocument.Add(paragraph03)
@@ -208,8 +210,7 @@ Public Class detailtrx
             ' Close the document
             pdfDocument.Close()
         Catch ex As Exception
-            ' The failure is written to the console only, and no message is shown to the user.
-            Console.WriteLine(ex.Message)
+            callMsgbox("Struk transaksi tidak dapat dibuat: " & ex.Message, "Informasi", "info", "OKE")
         Finally
             ' Close the document in a finally block
             pdfDocument.Close()

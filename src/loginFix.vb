@@ -120,7 +120,7 @@ Public Class loginFix
     End Sub
     Private Sub txUlangi_KeyDown(sender As Object, e As KeyEventArgs) Handles txUlangi.KeyDown
         If e.KeyCode = Keys.Enter Then
-            Me.txUlangi.TextBox1.Select()
+            btnDaftar.PerformClick()
         End If
     End Sub
     Private Sub txUlangi_Enter(sender As Object, e As EventArgs) Handles txUlangi.Enter
@@ -548,7 +548,7 @@ Public Class loginFix
             myparam.aksi = "verify"
             verifyreceived = Await fungsiAuth(myparam)
             verifycode = JsonConvert.DeserializeObject(verifyreceived)
-            My.Settings.pin = Me.txPass.TextBox1.Text
+            pinTersimpan = Me.txPass.TextBox1.Text
             Try
                 My.Settings.token = verifycode.GetValue("token").ToString
                 bearerToken = verifycode.GetValue("token").ToString
@@ -588,7 +588,7 @@ Public Class loginFix
                     End If
 
                 Catch ex2 As Exception
-                    'DO NOTHINGS
+                    callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Peringatan login error ", "info", "OKE")
                 End Try
                 My.Settings.Save()
             Catch ex3 As Exception

@@ -199,6 +199,7 @@ Module PublicVar
         Try
             regKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\" & "SELLEZO", True)
             regKey.SetValue(key & "", val & "")
+            regKey.Close()
             Return True
         Catch ex As Exception
             ErrorLog("PublicVariable", ex.Message, ex.ToString)
@@ -210,6 +211,7 @@ Module PublicVar
         Try
             regKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\" & "SELLEZO", True)
             Hasilreg = regKey.GetValue(key & "")
+            regKey.Close()
         Catch ex As Exception
             Hasilreg = ""
             ErrorLog("PublicVariable", ex.Message, ex.ToString)
@@ -230,7 +232,7 @@ Module PublicVar
                 Dim dirInfo As New System.IO.DirectoryInfo(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\")
                 dirInfo.Create()
 
-                Dim savepath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\Log-" & DateTime.Now.Year.ToString & DateTime.Now.Month.ToString & DateTime.Now.Day.ToString & ".log"
+                Dim savepath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\Log-" & DateTime.Now.ToString("yyyyMMdd") & ".log"
                 Dim errorstring As String = "Waktu : " & Now.ToString("") & "Location : " & location & vbCrLf & "Message : " & message & vbCrLf & "Coordinate : " & coordinate
                 Dim writer As System.IO.StreamWriter
                 If System.IO.File.Exists(savepath) Then
@@ -248,7 +250,7 @@ Module PublicVar
             Dim dirInfo As New System.IO.DirectoryInfo(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\")
             dirInfo.Create()
 
-            Dim savepath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\Log-" & DateTime.Now.Year.ToString & DateTime.Now.Month.ToString & DateTime.Now.Day.ToString & ".log"
+            Dim savepath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\ErrorLog\Log-" & DateTime.Now.ToString("yyyyMMdd") & ".log"
             Dim errorstring As String = "location : " & location & vbCrLf & "Message : " & message & vbCrLf & "Coordinate : " & coordinate
             Dim writer As System.IO.StreamWriter
             If System.IO.File.Exists(savepath) Then
@@ -265,14 +267,17 @@ Module PublicVar
 #End Region
 
     Public Async Function insertDB(query) As Task(Of Boolean)
+        Dim clstrx As New ClassDB
         Try
-            Dim clstrx As New ClassDB
             clstrx.KoneksiOdbc(koneksiLite)
             clstrx.sqlstringOdbc = query
             clstrx.commandOdbc.CommandText = clstrx.sqlstringOdbc
             clstrx.commandOdbc.ExecuteNonQuery()
-            clstrx.connOdbc.Close()
         Catch ex As Exception
+            ErrorLog("insertDB", ex.Message, ex.ToString)
+            Return False
+        Finally
+            If clstrx.connOdbc IsNot Nothing Then clstrx.connOdbc.Close()
         End Try
         Return True
     End Function
@@ -305,7 +310,7 @@ Module PublicVar
                 Return hasil
             End If
         Catch ex As Exception
-            If IsNothing(objekjsonsaldo) Then
+            If IsNothing(objekjsonsaldo) OrElse IsNothing(objekjsonsaldo.GetValue("error")) Then
                 hasil = "Mohon periksa koneksi jaringan internet anda !|201"
                 Return hasil
             End If
@@ -336,7 +341,7 @@ Module PublicVar
             Dim pars2 = JsonConvert.DeserializeObject(requestBuy)
             Dim TRXID = pars2.getvalue("data").ToString
 
-            Thread.Sleep(5000)
+            Await Task.Delay(5000)
 
             insertDB("insert into outbox (dateinsert,jenis, pesan) values ('" & Now.ToString("yyyy-MM-dd HH:mm:ss") & "','outboxtrx','" & Replace(kodeProd, "'", "''") & "." & Replace(accountnumberbuy, "'", "''") & "')")
 
@@ -371,6 +376,18 @@ Module PublicVar
     End Function
 
     ''' <summary>
+    ''' The transaction PIN saved in the user settings, kept encrypted for the current user.
+    ''' </summary>
+    Public Property pinTersimpan As String
+        Get
+            Return Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.pin), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        End Get
+        Set(value As String)
+            My.Settings.pin = Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(Text.Encoding.UTF8.GetBytes(value), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        End Set
+    End Property
+
+    ''' <summary>
     ''' Hides the transaction window and shows the login form on its phone and PIN panel.
     ''' </summary>
     Public Sub kembaliLogin()
@@ -379,6 +396,17 @@ Module PublicVar
         loginFix.pilihanotp.Visible = False
         loginFix.verifOTP.Visible = False
         loginFix.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Empties a list panel and disposes the controls taken out of it, so their handles are freed.
+    ''' </summary>
+    Public Sub kosongkan(daftar As Control)
+        Dim lama = daftar.Controls.Cast(Of Control).ToArray()
+        daftar.Controls.Clear()
+        For Each c In lama
+            c.Dispose()
+        Next
     End Sub
 
     ''' <summary>
@@ -433,6 +461,7 @@ Module PublicVar
                 callMsgbox(datx(0), "Sellezo Informasi Transaksi#" + datx(1), "infoTRX", "OKE")
             End If
         Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
     End Function
 

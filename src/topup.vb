@@ -171,6 +171,7 @@ Public Class topup
         Halamanlisttiket.Visible = False
     End Sub
     Private Sub CloseIcon_Click(sender As Object, e As EventArgs) Handles CloseIcon.Click
+        timer.Dispose()
         MyBase.Dispose()
     End Sub
 
@@ -254,6 +255,7 @@ Public Class topup
                 KLASSDB.readerOdbc.Close()
             End If
         Catch ex As Exception
+            callMsgbox("Tiket tidak dapat ditampilkan: " & ex.Message, "Informasi Topup ", "info", "OKE")
         End Try
 
         KLASSDB.connOdbc.Close()
@@ -352,7 +354,7 @@ Public Class topup
                 Dim jsonData As String = postBuy
                 Dim json As Object = JsonConvert.DeserializeObject(jsonData)
                 Dim jsonString As String = json.getvalue("data").ToString()
-                Thread.Sleep(5000)
+                Await Task.Delay(5000)
                 Try
                     Dim paramPOSGETDATA As New MyParameters
                     paramPOSGETDATA.patch = "/api/v1/topup/request/" & jsonString
@@ -405,6 +407,7 @@ Public Class topup
                     End If
 
                 Catch ex As Exception
+                    callMsgbox("Mohon periksa kembali koneksi jaringan internet anda", "Sellezo Jaringan Error", "info", "OKE")
                 End Try
 
             ElseIf BTNPILIHAN2.Visible = True Then
@@ -458,8 +461,8 @@ Public Class topup
 
                         txMessage.Text = pesan_
                     txKodebayar.Text = va_
-                    txAdmin.Text = "Rp " + Integer.Parse(fadmin_).ToString("#,###")
-                    txPotonganadmin.Text = "Rp" + Integer.Parse(fsellezo_).ToString("#,###")
+                    txAdmin.Text = "Rp " + Integer.Parse(fadmin_).ToString("#,##0")
+                    txPotonganadmin.Text = "Rp" + Integer.Parse(fsellezo_).ToString("#,##0")
                     txNomreq.Text = "Rp " + Integer.Parse(amount_).ToString("#,###")
                     txTotalbayar.Text = (Integer.Parse(amount_) + Integer.Parse(fadmin_) + Integer.Parse(fsellezo_)).ToString("#,###")
                     txReff.Text = reff_
@@ -526,8 +529,8 @@ Public Class topup
 
                         txMessageindo.Text = pesan_
                         txKodebayarindo.Text = va_
-                        txAdminindomaret.Text = "Rp " + Integer.Parse(fadmin_).ToString("#,###")
-                        txPotadminindomaret.Text = "Rp" + Integer.Parse(fsellezo_).ToString("#,###")
+                        txAdminindomaret.Text = "Rp " + Integer.Parse(fadmin_).ToString("#,##0")
+                        txPotadminindomaret.Text = "Rp" + Integer.Parse(fsellezo_).ToString("#,##0")
                         txNomreqindomaret.Text = "Rp " + Integer.Parse(amount_).ToString("#,###")
                         txTotbayarindomaret.Text = (Integer.Parse(amount_) + Integer.Parse(fadmin_) + Integer.Parse(fsellezo_)).ToString("#,###")
                         txreffindo.Text = reff_
@@ -558,7 +561,7 @@ Public Class topup
             End If
 
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance" & vbCrLf & "/cek koneksi internet anda", "Informasi Topup ", "info", "OKE")
         End Try
 
 

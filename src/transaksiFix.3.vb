@@ -77,7 +77,7 @@ Partial Public Class transaksiFix
         SidePanel.Height = btnHome.Height
         SidePanel.Top = btnHome.Top
         txHeadertrx.Text = "NOTIFIKASI"
-        datanotif.Controls.Clear()
+        kosongkan(datanotif)
         If cmbPesan.SelectedIndex = 0 Then loadInboxtrx() Else cmbPesan.SelectedIndex = 0
 
     End Sub
@@ -106,7 +106,7 @@ Partial Public Class transaksiFix
         End Try
     End Sub
     Public Sub loadInboxtrx()
-        datanotif.Controls.Clear()
+        kosongkan(datanotif)
         Dim db As New ClassDB
         db.KoneksiOdbc(koneksiLite)
         db.sqlstringOdbc = "select * from inbox where jenis='inboxtrx' order by id asc"
@@ -136,7 +136,7 @@ Partial Public Class transaksiFix
     End Sub
 
     Public Sub loadOutboxtrx()
-        datanotif.Controls.Clear()
+        kosongkan(datanotif)
         Dim db As New ClassDB
         db.KoneksiOdbc(koneksiLite)
         db.sqlstringOdbc = "select * from outbox  order by id asc"
@@ -166,7 +166,7 @@ Partial Public Class transaksiFix
     ''' Despite its name, this reads inbox rows of jenis 'inboxnotif'.
     ''' </summary>
     Public Sub loadOutboxnotif()
-        datanotif.Controls.Clear()
+        kosongkan(datanotif)
         Dim db As New ClassDB
         db.KoneksiOdbc(koneksiLite)
         db.sqlstringOdbc = "select * from inbox where jenis='inboxnotif' order by id asc"
@@ -197,7 +197,7 @@ Partial Public Class transaksiFix
     ''' jenis 'inboxnotif'. Button5_Click relies on the same mapping, so both must change together.
     ''' </summary>
     Private Sub cmbPesan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPesan.SelectedIndexChanged
-        datanotif.Controls.Clear()
+        kosongkan(datanotif)
         Try
             If cmbPesan.SelectedIndex = 0 Then
 
@@ -209,7 +209,7 @@ Partial Public Class transaksiFix
 
             End If
         Catch ex As Exception
-
+            callMsgbox("Pesan tidak dapat ditampilkan: " & ex.Message, "Informasi", "info", "OKE")
         End Try
     End Sub
     ''' <summary>
@@ -226,10 +226,10 @@ Partial Public Class transaksiFix
                 Dim id As String = oneItem.idNotif.Text
                 If oneItem.CheckBox1.Checked Then
 
-                    ' Each checked row opens its own connection. A failed delete is swallowed, and
-                    ' the loop goes on with the next item.
+                    ' Each checked row opens its own connection. A failed delete is reported, its
+                    ' connection closed, and the loop goes on with the next item.
+                    Dim db As New ClassDB
                     Try
-                        Dim db As New ClassDB
                         db.KoneksiOdbc(koneksiLite)
                         ' Doubling quotes keeps the id inside the quoted literal, e.g. 12'3
                         ' becomes 12''3.
@@ -249,7 +249,8 @@ Partial Public Class transaksiFix
                         db.connOdbc.Close()
 
                     Catch ex As Exception
-
+                        If db.connOdbc IsNot Nothing Then db.connOdbc.Close()
+                        callMsgbox("Pesan gagal di hapus: " & ex.Message, "Informasi", "info", "OKE")
                     End Try
                 End If
 
@@ -327,7 +328,7 @@ Partial Public Class transaksiFix
             If autoPin Then
                 UserControl101.btnOnpin.Visible = True
                 ' The stored pin is copied only when autoPin is on.
-                PinTransaksi = My.Settings.pin
+                PinTransaksi = pinTersimpan
             Else
                 UserControl101.btnOffpin.Visible = True
             End If
@@ -335,9 +336,9 @@ Partial Public Class transaksiFix
         Catch ex As Exception
         End Try
         Try
-            ' "#,###" groups thousands: 1500000 gives "Rp 1,500,000" with the current culture's
-            ' separator. A zero balance formats to an empty string, leaving "Rp ".
-            txSaldoress.Text = "Rp " & saldo.ToString("#,###")
+            ' "#,##0" groups thousands: 1500000 gives "Rp 1,500,000" with the current culture's
+            ' separator, and a zero balance gives "Rp 0".
+            txSaldoress.Text = "Rp " & saldo.ToString("#,##0")
             ' Each news string holds image|title|id, and the part after the first '#' is the list
             ' number. For "a.jpg|Promo|7#2", idNews gets "7#2" and listNumbeer gets "2". A missing
             ' part throws, and the Catch skips every news item after it.

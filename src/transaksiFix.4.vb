@@ -150,7 +150,7 @@ Partial Public Class transaksiFix
             ' The window starts at midnight two days before the current local date. A call made on
             ' the 10th asks for messages from the 8th at 00:00.
             Dim getBroadcast = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00") & "&bctype=notif",
+                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=notif",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getBroadcast"
@@ -164,7 +164,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getBroadcast = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00") & "&bctype=outbox",
+                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=outbox",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getBroadcast"
@@ -312,9 +312,7 @@ Partial Public Class transaksiFix
             Dim msg = obj.GetValue("claims").ToString
             Dim objmsg As Object = JsonConvert.DeserializeObject(msg)
             PublicVar.Phone = objmsg.GetValue("sellezo:Phone").ToString
-            ' Name is not qualified here, so it is the form's own Name property, not a PublicVar
-            ' field.
-            Name = objmsg.GetValue("sellezo:Name").ToString
+            PublicVar.namaagen = objmsg.GetValue("sellezo:Name").ToString
             PublicVar.Id = objmsg.GetValue("sellezo:Id").ToString
             PublicVar.KodeReseller = objmsg.GetValue("sellezo:KodeReseller").ToString
             PublicVar.Level = objmsg.GetValue("sellezo:Level").ToString
@@ -325,7 +323,7 @@ Partial Public Class transaksiFix
             txKoderess.Text = PublicVar.KodeReseller
             ' The PIN and phone saved at login are read only after all claims parse. The PIN is
             ' trimmed before it is stored, but the phone is stored as read.
-            Dim pintrs As String = My.Settings.pin
+            Dim pintrs As String = PublicVar.pinTersimpan
             Dim phonee As String = My.Settings.Phone
             PublicVar.PinTransaksi = pintrs.Trim()
             PublicVar.phoneNumber = phonee

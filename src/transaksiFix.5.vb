@@ -29,18 +29,20 @@ Partial Public Class transaksiFix
             Dim items = objekss2.count
             ' Cleared before the count check so an empty range leaves no earlier cards behind; if
             ' an entry fails mid-loop, the cards added so far stay.
-            HalamanHistoryTransaksi.Controls.Clear()
+            kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
                 For x As Object = 0 To items - 1
                     Dim msguser = New UserControl7()
                     msguser.Name = objekss2(x).GetValue("kode_transaksi").ToString()
-                    ' keterangan is expected as "product.target"; with no "." the index 1 on the
-                    ' next line throws and the whole list falls to the Catch.
-                    msguser.txKodeproduk.Text = objekss2(x).GetValue("keterangan").ToString().Split(".")(0)
-                    msguser.txtujuan.Text = objekss2(x).GetValue("keterangan").ToString().Split(".")(1)
+                    ' keterangan is expected as "product.target"; with no "." the target is left
+                    ' empty.
+                    Dim keterangan As String() = objekss2(x).GetValue("keterangan").ToString().Split(".")
+                    msguser.txKodeproduk.Text = keterangan(0)
+                    msguser.txtujuan.Text = keterangan.ElementAtOrDefault(1)
                     ' Integer.Parse rejects decimals and values over Integer.MaxValue; N0 groups
                     ' thousands by the current culture, e.g. 15000 gives "Rp 15,000" under en-US.
+                    ' The remaining balance is read as a Decimal, so large or decimal values show.
                     msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(objekss2(x).GetValue("jumlah").ToString()))
                     ' The status string is converted to a number for these comparisons: 20 is
                     ' success, above 20 is failed, below 20 is in process; a non-numeric status
@@ -58,7 +60,7 @@ Partial Public Class transaksiFix
 
                     ' Turns the ISO timestamp separator into a space for display.
                     msguser.txTgltransaksi.Text = objekss2(x).GetValue("tanggal").ToString().Replace("T", " ")
-                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(objekss2(x).GetValue("saldo_akhir").ToString()))
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Decimal.Parse(objekss2(x).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                     ' Every card holds the whole result array, not only its own entry.
                     msguser.txtampungandatatrx.Text = objekss2.ToString
 
@@ -75,6 +77,7 @@ Partial Public Class transaksiFix
                 HistoriTransaksi.Visible = True
             End If
         Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
             MenuHistori.Visible = False
             Halamanhistorydatanotif.Visible = True
             HistoriTransaksi.Visible = True
@@ -100,7 +103,7 @@ Partial Public Class transaksiFix
             Dim datakey As String = info.GetValue("data").ToString()
             Dim info2 = JsonConvert.DeserializeObject(datakey)
             Dim items = info2.count()
-            HalamanHistoryTransaksi.Controls.Clear()
+            kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
                 For x As Object = 0 To items - 1
@@ -109,7 +112,7 @@ Partial Public Class transaksiFix
                     msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)
                     msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("jumlah").ToString()))
                     msguser.txTgltransaksi.Text = info2(x).GetValue("tanggal").ToString().Replace("T", " ")
-                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("saldo_akhir").ToString()))
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Decimal.Parse(info2(x).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                     msguser.txtampungandatatrx.Text = info2.ToString
 
                     HalamanHistoryTransaksi.Controls.Add(msguser)
@@ -125,6 +128,7 @@ Partial Public Class transaksiFix
                 HistoriTransaksi.Visible = True
             End If
         Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
             MenuHistori.Visible = False
             Halamanhistorydatanotif.Visible = True
             HistoriTransaksi.Visible = True
@@ -146,7 +150,7 @@ Partial Public Class transaksiFix
             Dim datakey As String = info.GetValue("data").ToString()
             Dim info2 = JsonConvert.DeserializeObject(datakey)
             Dim items = info2.count()
-            HalamanHistoryTransaksi.Controls.Clear()
+            kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
                 For x As Object = 0 To items - 1
@@ -155,7 +159,7 @@ Partial Public Class transaksiFix
                     msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)
                     msguser.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("jumlah").ToString()))
                     msguser.txTgltransaksi.Text = info2(x).GetValue("tanggal").ToString().Replace("T", " ")
-                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Integer.Parse(info2(x).GetValue("saldo_akhir").ToString()))
+                    msguser.txsaldo.Text = "Sisa saldo " & "Rp " & String.Format("{0:N0}", Decimal.Parse(info2(x).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                     msguser.txtampungandatatrx.Text = info2.ToString
 
                     HalamanHistoryTransaksi.Controls.Add(msguser)
@@ -171,6 +175,7 @@ Partial Public Class transaksiFix
                 HistoriTransaksi.Visible = True
             End If
         Catch ex As Exception
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
             MenuHistori.Visible = False
             Halamanhistorydatanotif.Visible = True
             HistoriTransaksi.Visible = True

@@ -35,7 +35,7 @@ Partial Public Class transaksiFix
 
                 ' Old rows are cleared only after a successful parse. A failed request leaves them
                 ' in the panel.
-                HalamanHistoryTransaksi.Controls.Clear()
+                kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
                     For ii As Object = 0 To jumlahTagihan - 1 Step 1
@@ -44,10 +44,11 @@ Partial Public Class transaksiFix
                         addTagihan.Name = arraysaldodata(ii).GetValue("kode_transaksi").ToString
 
                         ' The description is split on '.'. Part 0 is shown as the product code and
-                        ' part 1 as the target. A description without a dot makes index 1 throw,
-                        ' and the catch then shows the empty-state page for the whole list.
-                        addTagihan.txKodeproduk.Text = arraysaldodata(ii).GetValue("keterangan").ToString.Split("."c)(0)
-                        addTagihan.txtujuan.Text = arraysaldodata(ii).GetValue("keterangan").ToString.Split("."c)(1)
+                        ' part 1 as the target. A description without a dot leaves the target
+                        ' empty.
+                        Dim keterangan As String() = arraysaldodata(ii).GetValue("keterangan").ToString.Split("."c)
+                        addTagihan.txKodeproduk.Text = keterangan(0)
+                        addTagihan.txtujuan.Text = keterangan.ElementAtOrDefault(1)
                         ' Integer.Parse throws on a decimal or out-of-range amount. N0 groups
                         ' digits by the current culture, so 15000 shows as "Rp 15,000" or "Rp
                         ' 15.000".
@@ -67,7 +68,7 @@ Partial Public Class transaksiFix
                         End If
 
                         addTagihan.txTgltransaksi.Text = arraysaldodata(ii).GetValue("tanggal").ToString.Replace("T", " ")
-                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Integer.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString()))
+                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Decimal.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                         ' Each row holds the JSON of the whole result array, not only its own
                         ' entry.
                         addTagihan.txtampungandatatrx.Text = arraysaldodata.ToString
@@ -90,8 +91,9 @@ Partial Public Class transaksiFix
                 End If
 
             Catch ex As Exception
-                ' Any failure, whether network, parse or a missing field, shows the same
-                ' empty-state page as an empty result.
+                ' Any failure, whether network, parse or a missing field, shows the empty-state
+                ' page with a message.
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
                 MenuHistori.Visible = False
                 Halamanhistorydatanotif.Visible = True
                 HistoriTransaksi.Visible = True
@@ -115,7 +117,7 @@ Partial Public Class transaksiFix
                 Dim arraysaldodata As Object = JsonConvert.DeserializeObject(dataNotif)
                 Dim jumlahTagihan As Object = arraysaldodata.count
 
-                HalamanHistoryTransaksi.Controls.Clear()
+                kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
                     For ii As Object = 0 To jumlahTagihan - 1 Step 1
@@ -126,7 +128,7 @@ Partial Public Class transaksiFix
                         addTagihan.txKodeproduk.Text = arraysaldodata(ii).GetValue("keterangan").ToString.Split("."c)(0)
                         addTagihan.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(arraysaldodata(ii).GetValue("jumlah").ToString))
                         addTagihan.txTgltransaksi.Text = arraysaldodata(ii).GetValue("tanggal").ToString.Replace("T", " ")
-                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Integer.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString()))
+                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Decimal.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                         addTagihan.txtampungandatatrx.Text = arraysaldodata.ToString
 
                         HalamanHistoryTransaksi.Controls.Add(addTagihan)
@@ -147,6 +149,7 @@ Partial Public Class transaksiFix
                 End If
 
             Catch ex As Exception
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
                 MenuHistori.Visible = False
                 Halamanhistorydatanotif.Visible = True
                 HistoriTransaksi.Visible = True
@@ -169,7 +172,7 @@ Partial Public Class transaksiFix
                 Dim arraysaldodata As Object = JsonConvert.DeserializeObject(dataNotif)
                 Dim jumlahTagihan As Object = arraysaldodata.count
 
-                HalamanHistoryTransaksi.Controls.Clear()
+                kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
                     For ii As Object = 0 To jumlahTagihan - 1 Step 1
@@ -181,7 +184,7 @@ Partial Public Class transaksiFix
                         addTagihan.txhargaproduk.Text = "Rp " & String.Format("{0:N0}", Integer.Parse(arraysaldodata(ii).GetValue("jumlah").ToString))
 
                         addTagihan.txTgltransaksi.Text = arraysaldodata(ii).GetValue("tanggal").ToString.Replace("T", " ")
-                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Integer.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString()))
+                        addTagihan.txsaldo.Text = "Sisa saldo Rp " & String.Format("{0:N0}", Decimal.Parse(arraysaldodata(ii).GetValue("saldo_akhir").ToString(), Globalization.CultureInfo.InvariantCulture))
                         addTagihan.txtampungandatatrx.Text = arraysaldodata.ToString
 
                         HalamanHistoryTransaksi.Controls.Add(addTagihan)
@@ -202,6 +205,7 @@ Partial Public Class transaksiFix
                 End If
 
             Catch ex As Exception
+                callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
                 MenuHistori.Visible = False
                 Halamanhistorydatanotif.Visible = True
                 HistoriTransaksi.Visible = True

@@ -30,7 +30,7 @@ Partial Public Class transaksiFix
 
             Dim lengtharray = mainValue.count
 
-            If lengtharray > 1 Then
+            If lengtharray >= 1 Then
                 Me.daftarvoucher.Controls.Clear()
                 For i = 0 To lengtharray - 1
                     ' Only vouchers whose start date has been reached are listed. A date that
@@ -57,7 +57,7 @@ Partial Public Class transaksiFix
             End If
 
         Catch ex As Exception
-
+            callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")
         End Try
     End Sub
 End Class

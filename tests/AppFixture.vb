@@ -52,6 +52,12 @@ Public Class AppFixture
         Find(Of Button)(parent, name).PerformClick()
     End Sub
 
+    ''' <summary>Clicks a button whose handler waits 5 s for a purchase or top-up answer, and lets it finish.</summary>
+    Public Shared Sub ClickAndWait(parent As Control, name As String)
+        Click(parent, name)
+        Pump(5600)
+    End Sub
+
     ''' <summary>Clicks a tile (a user control with no button of its own).</summary>
     Public Shared Sub ClickTile(tile As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tile, {EventArgs.Empty})

@@ -22,7 +22,14 @@ Public Class HistoryTests
     <Fact>
     Public Sub HistoryListsEachKindByDateRange()
         AppFixture.Ui(Sub()
+                          ShowHistory("btnTransaksihist", #11/30/2026#, #11/30/2026#)
+                          Assert.Equal({"TRX900000"}, Shown())
+                          Assert.Equal("", CType(Main.HalamanHistoryTransaksi.Controls(0), mainForm.UserControl7).txtujuan.Text)
+                          AppFixture.Click(Main, "btnCariproduk")
+                          Assert.Equal({"TRX900000"}, Shown())
+                          Dim card = Main.HalamanHistoryTransaksi.Controls(0)
                           ShowHistory("btnTransaksihist", #12/2/2026#, #12/3/2026#)
+                          Assert.True(card.IsDisposed)
                           Assert.Equal("Riwayat Transaksi", Main.txHeadertrx.Text)
                           Assert.Equal({"TRX900002", "TRX900001"}, Shown())
                           ShowHistory("btnHisttransfersal", #12/1/2026#, #12/3/2026#)
@@ -56,6 +63,13 @@ Public Class HistoryTests
                           uc.cmbKet.SelectedIndex = 0
                           Assert.Equal("TRX900002", uc.TxKodetrx.Text)
                           Assert.True(IO.File.Exists("output1.pdf"), "output1.pdf")
+                          ' the receipt's own stream is left to the collector; then the file is held as a viewer would
+                          GC.Collect()
+                          GC.WaitForPendingFinalizers()
+                          Using held As New IO.FileStream("output1.pdf", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+                              uc.cmbKet.SelectedIndex = 1
+                          End Using
+                          Assert.EndsWith("output.pdf", detail.WebView22.Source.ToString())
                           IO.File.Delete("output.pdf")
                           Dim own = Function(name As String) CType(detail.Controls.Find(name, True).First(Function(b) Not uc.Contains(b)), Button)
                           ' the designer keeps the pdf and printer buttons hidden: their clicks are raised directly

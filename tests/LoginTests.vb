@@ -28,6 +28,8 @@ Public Class LoginTests
             Assert.Equal(AppFixture.Phone, mainForm.My.Settings.Phone)
             Assert.Equal("SZ0001", mainForm.My.Settings.KodeReseller)
             Assert.Equal("Toko Maju", mainForm.My.Settings.Name)
+            Assert.NotEqual(AppFixture.Pin, mainForm.My.Settings.pin)
+            Assert.Equal(AppFixture.Pin, mainForm.PublicVar.pinTersimpan)
             Assert.False(String.IsNullOrEmpty(mainForm.PublicVar.bearerToken))
                       End Sub)
     End Sub

@@ -39,7 +39,7 @@ Public Class PostpaidTests
                           Assert.Equal("Budi", pasca.txIsi1.Text)
                           Assert.Equal({"Periode", "Tagihan", "Denda", "Admin"}, {pasca.txParam2, pasca.txParam3, pasca.txParam4, pasca.txParam5}.Select(Function(t) t.Text))
                           Assert.Equal("Rp 102500", pasca.Txtottag.Text)
-                          AppFixture.Click(pasca, "Button7")
+                          AppFixture.ClickAndWait(pasca, "Button7")
                           Assert.StartsWith("SUKSES Bayar PDAM Kota Bandung ke 1234567 Rp 102500", Message())
                           Page("pdam")
                           AppFixture.Click(pasca.HalamanProdukPPOB.Controls("PDAMBDG"), "Button5")
@@ -57,15 +57,21 @@ Public Class PostpaidTests
                           AppFixture.Click(pln, "btnKategori1")
                           Assert.Equal("PLN TOKEN", Main.txHeadertrx.Text)
                           pln.txTujuan.Text = "14000001111"
-                          AppFixture.Click(pln.Daftarkategori.Controls("PLNCEK"), "Button5")
+                          AppFixture.ClickAndWait(pln.Daftarkategori.Controls("PLNCEK"), "Button5")
                           Assert.Equal("Nama:Siti" & vbLf & "Daya:R1/1300VA" & vbLf & "Total:0", Message())
+                          Dim token = mainForm.PublicVar.bearerToken
+                          mainForm.PublicVar.bearerToken = "expired"
                           AppFixture.Click(pln.Daftarkategori.Controls("PLNTOKEN"), "Button5")
+                          mainForm.PublicVar.bearerToken = token
+                          Assert.Equal("Sistem masih dalam maintenance /cek koneksi internet anda", Message())
+                          AppFixture.Click(pln.Daftarkategori.Controls("PLNTOKEN"), "Button5")
+                          Assert.Equal({"PLN20"}, pln.Daftarproduk.Controls.Cast(Of Control).Select(Function(c) c.Name))
                           AppFixture.ClickTile(pln.Daftarproduk.Controls("PLN20"))
                           AppFixture.Click(pln, "btnLanjuttrx")
                           Assert.True(pln.KONFIRMASITRXNONPPOB.Visible)
                           Assert.Equal("Rp 21500", pln.txHargakonfirmasi.Text)
                           Assert.Equal("14000001111", pln.txTujuankonfirmasi.Text)
-                          AppFixture.Click(pln, "Button9")
+                          AppFixture.ClickAndWait(pln, "Button9")
                           Assert.StartsWith("SUKSES Token 20.000 ke 14000001111 Rp 21500", Message())
                       End Sub)
     End Sub

@@ -84,13 +84,13 @@ Public Class ProfileTests
         AppFixture.Ui(Sub()
                           AppFixture.Click(Profil, "Button6")
                           Assert.Contains("SZ0002", Profil.daftardownline.Controls.Cast(Of Control).Select(Function(c) c.Name))
-                          For Each expected In {"berhasil di daftarkan", "sudah terdaftar"}
+                          For Each expected In {"tidak sama", "berhasil di daftarkan", "sudah terdaftar"}
                               If Profil.Button1.Text = "Menu Profil" Then Profil.Button1.PerformClick()
                               Profil.Button41.PerformClick()
                               Profil.txNohpdaftar.Text = "085611112222"
                               Profil.Txnamadaftar.Text = "Toko Baru"
                               Profil.txPin1.Text = "222222"
-                              Profil.txPin2.Text = "222222"
+                              Profil.txPin2.Text = If(expected = "tidak sama", "222223", "222222")
                               Profil.Button4.PerformClick()
                               Assert.Contains(expected, Message())
                           Next
@@ -121,14 +121,21 @@ Public Class ProfileTests
     <Fact>
     Public Sub WithdrawToABankAccount()
         AppFixture.Ui(Sub()
+                          Dim token = mainForm.PublicVar.bearerToken
+                          mainForm.PublicVar.bearerToken = "expired"
                           AppFixture.Click(Profil, "Button44")
-                          Assert.Equal({"BCA", "BRI"}, Profil.daftarprodukbank.Controls.Cast(Of Control).Select(Function(c) c.Name))
+                          mainForm.PublicVar.bearerToken = token
+                          Assert.Equal("Sistem masih dalam maintenance /cek koneksi internet anda", Message())
+                          AppFixture.Click(Profil, "Button44")
+                          Assert.Equal({"BCA"}, Profil.daftarprodukbank.Controls.Cast(Of Control).Select(Function(c) c.Name))
                           AppFixture.ClickTile(Profil.daftarprodukbank.Controls("BCA"))
                           Profil.txTujuan.Text = "1234567890"
+                          AppFixture.Click(Profil, "Button7")
+                          Assert.Equal("Nominal hanya menerima " & vbNewLine & "input dalam bentuk angka !", Message())
                           Profil.txNominal.Text = "50000"
                           AppFixture.Click(Profil, "Button7")
                           Assert.Equal("Rp 52500", Profil.txHargakonfirmasi.Text)
-                          AppFixture.Click(Profil, "Button22")
+                          AppFixture.ClickAndWait(Profil, "Button22")
                           Assert.StartsWith("SUKSES Transfer BCA ke 1234567890 Rp 52500", Message())
                       End Sub)
     End Sub

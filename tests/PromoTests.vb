@@ -29,7 +29,7 @@ Public Class PromoTests
                           Assert.True(page.KONFIRMASITRX.Visible)
                           Assert.Equal("Rp 22000", page.txHargakonfirmasi.Text)
                           page.txVoucher.Text = "HEMAT2"
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.StartsWith("SUKSES Cuan Axis 5GB ke 083100004444 Rp 20000", Forms.popUp.TextBox1.Text)
                           Assert.False(page.KONFIRMASITRX.Visible)
                       End Sub)
@@ -40,7 +40,7 @@ Public Class PromoTests
         AppFixture.Ui(Sub()
                           Assert.Equal({"CI1", "CI2"}, Names(Promo("cuan-indosat").produkCuan))
                           Assert.Equal({"DG1", "DG2"}, Names(Promo("digi").produkDigipost))
-                          Assert.Equal({"BCA", "BRI"}, Names(Promo("transfer").produkTransfer))
+                          Assert.Equal({"BCA"}, Names(Promo("transfer").produkTransfer))
                           Dim page = Promo("omni")
                           Assert.True(page.PageOmniChannel.Visible)
                           Assert.Equal("https://www.telkomsel.com/shops/channel/o2o", page.WebView21.Source.ToString())

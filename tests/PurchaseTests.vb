@@ -38,7 +38,10 @@ Public Class PurchaseTests
                           AppFixture.Click(page, "btnLanjuttrx")
                           Assert.True(page.KONFIRMASITRX.Visible)
                           Assert.Equal("Rp 10500", page.txHargakonfirmasi.Text)
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.Click(page, "Button10")
+                          Assert.Equal("PULSA - TELKOMSEL", Main.txHeadertrx.Text)
+                          AppFixture.Click(page, "btnLanjuttrx")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.StartsWith("SUKSES Pulsa 10.000 ke 081200001111 Rp 10500", Message())
                           Assert.Contains(Message(), AppFixture.Rows("select pesan from inbox where jenis='inboxtrx'"))
                           Assert.Contains("S10.081200001111", AppFixture.Rows("select pesan from outbox where jenis='outboxtrx'"))
@@ -59,12 +62,26 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub OrbitPrefixListsItsOperators()
+        AppFixture.Ui(Sub()
+                          AppFixture.Click(Main.UserControl101.Controls.Find("modem-orbit", True).First(), "Button11")
+                          Dim page = Main.Transaksiprepaid
+                          page.txTujuan.Text = "0812"
+                          Assert.Equal({"ORBIT"}, page.Daftarkategori1.Controls.Cast(Of mainForm.UserControl2).Select(Function(t) t.kode.Text))
+                          page.txTujuan.Text = "0817"
+                          Assert.True(page.Halamanhlrkosong.Visible)
+                          Assert.False(page.Daftarkategori1.Visible)
+                      End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmoneyCategoryPurchaseGoesThrough()
         AppFixture.Ui(Sub()
+                          Assert.Equal("GRAB20", Choose("grab", Nothing, "GRAB", "GRAB20", "081355556666").txKodekonfirmasi.Text)
                           Dim page = Choose("dana", Nothing, "DANA", "DANA20", "081355556666")
                           Assert.Equal("DANA20", page.txKodekonfirmasi.Text)
                           Assert.True(page.KONFIRMASITRX.Visible)
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.StartsWith("SUKSES Dana 20.000 ke 081355556666", Message())
                       End Sub)
     End Sub
@@ -79,17 +96,23 @@ Public Class PurchaseTests
                           page.txTujuan.Text = "081200002222"
                           AppFixture.Click(page, "btnLanjuttrx")
                           Assert.Equal("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", Message())
+                          AppFixture.Click(Main.UserControl101.Controls.Find("aktivasi-axis", True).First(), "Button11")
+                          AppFixture.Click(page.Daftarkategori1.Controls.Cast(Of mainForm.UserControl2).First(Function(t) t.kode.Text = "AKAXIS"), "Button5")
+                          page.tampungantrx.Text = ""
+                          Forms.popUp.TextBox1.Text = ""
+                          AppFixture.Click(page, "btnLanjuttrx")
+                          Assert.Equal("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", Message())
                           page = Choose("pulsa", "0812", "TSEL", "S1000", "081200002222")
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.Equal("Saldo anda tidak cukup, silahkan lakukan penambahan saldo", Message())
                           page = Choose("pulsa", "0812", "TSEL", "S5", "081200002222")
                           page.txVoucher.TextBox1.Text = "NANTI"
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.Equal("Voucher tidak berlaku", Message())
                           page = Choose("pulsa", "0812", "TSEL", "S5", "081200002222")
                           page.txVoucher.TextBox1.Text = ""
                           mainForm.PublicVar.bearerToken = "expired"
-                          AppFixture.Click(page, "Button9")
+                          AppFixture.ClickAndWait(page, "Button9")
                           Assert.False(Main.Visible)
                           Assert.True(Forms.loginFix.Visible)
                           Assert.True(Forms.loginFix.login.Visible)

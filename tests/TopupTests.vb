@@ -40,6 +40,7 @@ Public Class TopupTests
                           Choose(1)
                           Topup.txNominal.Text = "100000"
                           Topup.Button1.PerformClick()
+                          AppFixture.Pump(5600)
                           Assert.True(Topup.HalamanResponBank.Visible)
                           Assert.Equal("1234567890", Topup.txBca.Text)
                           Assert.StartsWith("1000", Topup.txNomtrf.Text)
@@ -113,6 +114,10 @@ Public Class TopupTests
                           Topup.txNominal.Text = ""
                           Topup.Button1.PerformClick()
                           Assert.Equal("Nominal deposit kosong,silahkan isi nominal deposit anda terlebih dahulu !", Message())
+                          Choose(1)
+                          Topup.txNominal.Text = "100.000"
+                          Topup.Button1.PerformClick()
+                          Assert.Equal("Sistem masih dalam maintenance" & vbCrLf & "/cek koneksi internet anda", Message())
                           Dim key As New KeyPressEventArgs("x"c)
                           GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Topup.txNominal, {key})
                           Assert.True(key.Handled)
