@@ -10,10 +10,10 @@ Public Class MenuPilihan
         PilihanBawah.Controls.Clear()
         Dim dipilih As String() = {}
         Dim db As New ClassDB
-        db.KoneksiOdbc(koneksiLite)
-        db.commandOdbc.CommandText = "select nilai from param where param='menupilihan'"
-        Dim nilai = db.commandOdbc.ExecuteScalar()
-        db.connOdbc.Close()
+        db.KoneksiSQLite(koneksiLite)
+        db.commandLite.CommandText = "select nilai from param where param='menupilihan'"
+        Dim nilai = db.commandLite.ExecuteScalar()
+        db.connLite.Close()
         If nilai IsNot Nothing Then dipilih = nilai.ToString.ToLower.Split("|")
         For i = 0 To PublicVar.MenuAll.Count - 1
             If PublicVar.MenuAll(i).GetValue("value").ToString = True Then
@@ -34,11 +34,11 @@ Public Class MenuPilihan
             nilai &= "|" & If(i < PilihanAtas.Controls.Count, PilihanAtas.Controls(i).Name, "")
         Next
         Dim db As New ClassDB
-        db.KoneksiOdbc(koneksiLite)
-        db.commandOdbc.CommandText = "update param set nilai=? where param='menupilihan'"
-        db.commandOdbc.Parameters.Add(New SQLiteParameter With {.Value = nilai})
-        db.commandOdbc.ExecuteNonQuery()
-        db.connOdbc.Close()
+        db.KoneksiSQLite(koneksiLite)
+        db.commandLite.CommandText = "update param set nilai=? where param='menupilihan'"
+        db.commandLite.Parameters.Add(New SQLiteParameter With {.Value = nilai})
+        db.commandLite.ExecuteNonQuery()
+        db.connLite.Close()
         With transaksiFix.UserControl101
             For Each panel As Control In { .menuPilihanTrxAtas, .PanelProdukPasca, .PanelProdukaktivasi, .menuProdukCuan, .panelProdukEwallet, .panelProdukPrabayar, .panelProdukvoucher}
                 panel.Controls.Clear()

@@ -47,9 +47,9 @@ Partial Public Class UserControl10
 
 
             Dim db As New ClassDB
-            ' Opens the local ODBC connection once. It is closed right after the favourites read,
+            ' Opens the local SQLite connection once. It is closed right after the favourites read,
             ' before any tile is built.
-            db.KoneksiOdbc(PublicVar.koneksiLite)
+            db.KoneksiSQLite(PublicVar.koneksiLite)
 
 
             'pilihan menu #############################
@@ -66,16 +66,16 @@ Partial Public Class UserControl10
                 ' Expects one pipe-separated row. Index 0 is skipped and indexes 1 to 5 hold the
                 ' five favourite menu ids, so "x|pulsa|pln|ovo|dana|bpjs" gives pulsa, pln, ovo,
                 ' dana and bpjs. If several rows match, the last one read wins.
-                db.sqlstringOdbc = "select nilai from param where param='menupilihan' "
-                db.commandOdbc.CommandText = db.sqlstringOdbc
+                db.sqlstringLite = "select nilai from param where param='menupilihan' "
+                db.commandLite.CommandText = db.sqlstringLite
 
-                db.readerOdbc = db.commandOdbc.ExecuteReader
-                If db.readerOdbc.HasRows Then
-                    Do While db.readerOdbc.Read
+                db.readerLite = db.commandLite.ExecuteReader
+                If db.readerLite.HasRows Then
+                    Do While db.readerLite.Read
                         ' Fewer than six pieces makes one of the index reads below throw.
                         ' Favourites assigned before that keep their values, the rest stay
                         ' Nothing, and the catch hides the error.
-                        arr = db.readerOdbc("nilai").ToString().Split("|")
+                        arr = db.readerLite("nilai").ToString().Split("|")
                         menupilihan = arr(1).ToString
                         menupilihan1 = arr(2).ToString
                         menupilihan2 = arr(3).ToString
@@ -83,14 +83,14 @@ Partial Public Class UserControl10
                         menupilihan4 = arr(5).ToString
                     Loop
                 End If
-                db.readerOdbc.Close()
+                db.readerLite.Close()
 
             Catch ex As Exception
 
             End Try
             ' Runs whether or not the favourites read failed, because the inner catch swallows
             ' that failure. If the read throws, the reader is not closed at this point.
-            db.connOdbc.Close()
+            db.connLite.Close()
 
 
             'looping menu all -> panel atas

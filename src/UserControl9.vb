@@ -1,5 +1,4 @@
 Imports System.Threading
-Imports System.Data.Odbc
 Imports Newtonsoft.Json.Linq
 Imports Newtonsoft.Json
 ''' <summary>
@@ -14,22 +13,22 @@ Public Class UserControl9
     ''' handler silently through the empty Catch.
     ''' </summary>
     Private Sub btnStatus_Click(sender As Object, e As EventArgs) Handles btnStatus.Click
-        Dim cnw As New ClassDB
+        Dim db As New ClassDB
         Try
-            cnw.KoneksiOdbc(koneksiLite)
-            If cnw.connOdbc.State = ConnectionState.Open Then
-                ' ODBC parameters are positional, so the "id" name passed below is not used to
+            db.KoneksiSQLite(koneksiLite)
+            If db.connLite.State = ConnectionState.Open Then
+                ' SQLite "?" parameters are positional, so the "id" name passed below is not used to
                 ' bind. If several rows share the id, each row overwrites the same form, so the
                 ' last row read decides what is shown.
-                cnw.sqlstringOdbc = "select * from tiket where id=? order by id desc limit 8"
-                cnw.commandOdbc.CommandText = cnw.sqlstringOdbc
-                cnw.commandOdbc.Parameters.Clear()
-                cnw.commandOdbc.Parameters.AddWithValue("id", txIdtopup.Text)
-                cnw.readerOdbc = cnw.commandOdbc.ExecuteReader
-                If cnw.readerOdbc.HasRows Then
-                    While cnw.readerOdbc.Read
-                        If cnw.readerOdbc("tiket").ToString.ToUpper = "BANK TRANSFER" Then
-                            Dim urutpesan = cnw.readerOdbc("pesan").ToString
+                db.sqlstringLite = "select * from tiket where id=? order by id desc limit 8"
+                db.commandLite.CommandText = db.sqlstringLite
+                db.commandLite.Parameters.Clear()
+                db.commandLite.Parameters.AddWithValue("id", txIdtopup.Text)
+                db.readerLite = db.commandLite.ExecuteReader
+                If db.readerLite.HasRows Then
+                    While db.readerLite.Read
+                        If db.readerLite("tiket").ToString.ToUpper = "BANK TRANSFER" Then
+                            Dim urutpesan = db.readerLite("pesan").ToString
                             ' A message without " || " makes index (1) throw, which ends the
                             ' handler with the form unchanged.
                             Dim pesan = urutpesan.Split(New String() {" || "}, StringSplitOptions.None)(0)
@@ -67,20 +66,20 @@ Public Class UserControl9
                             My.Forms.topup.HalamanResponBank.Visible = True
                             My.Forms.topup.HalamanRequest.Visible = False
                             ' DateTime.Parse reads dateinsert using the current culture.
-                            My.Forms.topup.targetDateTime = DateTime.Parse(cnw.readerOdbc("dateinsert").ToString).AddHours(Integer.Parse(timer))
+                            My.Forms.topup.targetDateTime = DateTime.Parse(db.readerLite("dateinsert").ToString).AddHours(Integer.Parse(timer))
                             My.Forms.topup.tmCountdown.Enabled = True
-                        ElseIf cnw.readerOdbc("tiket").ToString.ToUpper = "ALFAMART SELLEZO" Then
+                        ElseIf db.readerLite("tiket").ToString.ToUpper = "ALFAMART SELLEZO" Then
                             My.Forms.topup.resettampilan()
                             ' The Uri constructor throws on an empty or relative url.
-                            My.Forms.topup.WebBrowser1.Source = New Uri(cnw.readerOdbc("url").ToString)
+                            My.Forms.topup.WebBrowser1.Source = New Uri(db.readerLite("url").ToString)
                             My.Forms.topup.HalamanRequest.Visible = False
                             My.Forms.topup.Halamantiket.Visible = True
                             My.Forms.topup.Halamanlisttiket.Visible = False
                             My.Forms.topup.HalamanAlfamartFastpay.Visible = True
-                        ElseIf cnw.readerOdbc("tiket").ToString.ToUpper = "ALFAMART LINKKITA" Then
+                        ElseIf db.readerLite("tiket").ToString.ToUpper = "ALFAMART LINKKITA" Then
                             ' DeserializeObject returns Object, so GetValue is late bound. A
                             ' missing key yields Nothing, and the ToString call on it throws.
-                            Dim records = JsonConvert.DeserializeObject(cnw.readerOdbc("pesan".ToString))
+                            Dim records = JsonConvert.DeserializeObject(db.readerLite("pesan".ToString))
                             Dim message = records.GetValue("response_desc").ToString
                             Dim Amount = records.GetValue("amount").ToString
                             Dim fee = records.GetValue("feeadmin").ToString
@@ -100,7 +99,7 @@ Public Class UserControl9
                             ' prefix.
                             My.Forms.topup.txTotalbayar.Text = (Integer.Parse(Amount) + Integer.Parse(fee) + Integer.Parse(potongan)).ToString("#,###")
                             My.Forms.topup.txReff.Text = kdbayar
-                            My.Forms.topup.targetDateTime = DateTime.Parse(cnw.readerOdbc("dateinsert").ToString).AddHours(Integer.Parse(timer))
+                            My.Forms.topup.targetDateTime = DateTime.Parse(db.readerLite("dateinsert").ToString).AddHours(Integer.Parse(timer))
                             My.Forms.topup.tmCountdown.Enabled = True
 
                             My.Forms.topup.resettampilan()
@@ -109,8 +108,8 @@ Public Class UserControl9
                             My.Forms.topup.Halamantiket.Visible = True
 
                             My.Forms.topup.HalamanAlfamartLinkkita.Visible = True
-                        ElseIf cnw.readerOdbc("tiket").ToString.ToUpper = "INDOMARET" Then
-                            Dim records = JsonConvert.DeserializeObject(cnw.readerOdbc("pesan".ToString))
+                        ElseIf db.readerLite("tiket").ToString.ToUpper = "INDOMARET" Then
+                            Dim records = JsonConvert.DeserializeObject(db.readerLite("pesan".ToString))
                             Dim message = records.GetValue("response_desc").ToString
                             Dim Amount = records.GetValue("amount").ToString
                             Dim fee = records.GetValue("feeadmin").ToString
@@ -125,7 +124,7 @@ Public Class UserControl9
                             My.Forms.topup.txNomreq.Text = "Rp " & Integer.Parse(Amount).ToString("#,###")
                             My.Forms.topup.txTotalbayar.Text = (Integer.Parse(Amount) + Integer.Parse(fee) + Integer.Parse(potongan)).ToString("#,###")
                             My.Forms.topup.txReff.Text = kdbayar
-                            My.Forms.topup.targetDateTime = DateTime.Parse(cnw.readerOdbc("dateinsert").ToString).AddHours(Integer.Parse(timer))
+                            My.Forms.topup.targetDateTime = DateTime.Parse(db.readerLite("dateinsert").ToString).AddHours(Integer.Parse(timer))
                             My.Forms.topup.tmCountdown.Enabled = True
 
                             My.Forms.topup.resettampilan()
@@ -138,12 +137,12 @@ Public Class UserControl9
                         End If
                     End While
                 End If
-                cnw.readerOdbc.Close()
+                db.readerLite.Close()
             End If
         Catch ex As Exception
             callMsgbox("Tiket tidak dapat ditampilkan: " & ex.Message, "Informasi Topup ", "info", "OKE")
         End Try
-        cnw.connOdbc.Close()
+        db.connLite.Close()
 
     End Sub
 End Class

@@ -269,15 +269,15 @@ Module PublicVar
     Public Async Function insertDB(query) As Task(Of Boolean)
         Dim clstrx As New ClassDB
         Try
-            clstrx.KoneksiOdbc(koneksiLite)
-            clstrx.sqlstringOdbc = query
-            clstrx.commandOdbc.CommandText = clstrx.sqlstringOdbc
-            clstrx.commandOdbc.ExecuteNonQuery()
+            clstrx.KoneksiSQLite(koneksiLite)
+            clstrx.sqlstringLite = query
+            clstrx.commandLite.CommandText = clstrx.sqlstringLite
+            clstrx.commandLite.ExecuteNonQuery()
         Catch ex As Exception
             ErrorLog("insertDB", ex.Message, ex.ToString)
             Return False
         Finally
-            If clstrx.connOdbc IsNot Nothing Then clstrx.connOdbc.Close()
+            If clstrx.connLite IsNot Nothing Then clstrx.connLite.Close()
         End Try
         Return True
     End Function

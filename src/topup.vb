@@ -1,5 +1,4 @@
 Imports System.Data.Common
-Imports System.Data.Odbc
 Imports System.Linq.Expressions
 Imports System.Reflection.Emit
 Imports System.Runtime
@@ -191,54 +190,54 @@ Public Class topup
 
     Private Sub btnStatusTiket_Click(sender As Object, e As EventArgs) Handles btnStatusTiket.Click
         Halamanlisttiket.Controls.Clear()
-        Dim KLASSDB = New ClassDB
+        Dim db = New ClassDB
 
         Try
-            KLASSDB.KoneksiOdbc(koneksiLite)
+            db.KoneksiSQLite(koneksiLite)
 
-            If KLASSDB.connOdbc.State = ConnectionState.Open Then
-                KLASSDB.sqlstringOdbc = "select * from tiket order by id desc limit 8"
-                KLASSDB.commandOdbc.CommandText = KLASSDB.sqlstringOdbc
-                KLASSDB.readerOdbc = KLASSDB.commandOdbc.ExecuteReader()
-                If KLASSDB.readerOdbc.HasRows Then
-                    While KLASSDB.readerOdbc.Read
+            If db.connLite.State = ConnectionState.Open Then
+                db.sqlstringLite = "select * from tiket order by id desc limit 8"
+                db.commandLite.CommandText = db.sqlstringLite
+                db.readerLite = db.commandLite.ExecuteReader()
+                If db.readerLite.HasRows Then
+                    While db.readerLite.Read
                         Dim userconTrol As New UserControl9
-                        Dim dateParts As String = KLASSDB.readerOdbc("dateinsert").ToString
+                        Dim dateParts As String = db.readerLite("dateinsert").ToString
                         Dim dateTimeObj As DateTime = DateTime.Parse(dateParts)
-                        Dim tambahJam As Integer = Integer.Parse(KLASSDB.readerOdbc("exp").ToString())
+                        Dim tambahJam As Integer = Integer.Parse(db.readerLite("exp").ToString())
                         Dim tambahWaktu As DateTime = dateTimeObj.AddHours(tambahJam)
                         Dim sisaTimer As TimeSpan = tambahWaktu - DateTime.Now
 
-                        userconTrol.txIdtopup.Text = KLASSDB.readerOdbc("id").ToString()
-                        userconTrol.txMetodetopup.Text = KLASSDB.readerOdbc("tiket").ToString()
+                        userconTrol.txIdtopup.Text = db.readerLite("id").ToString()
+                        userconTrol.txMetodetopup.Text = db.readerLite("tiket").ToString()
 
-                        If KLASSDB.readerOdbc("tiket").ToString.ToLower.Contains("bank") = True Then
+                        If db.readerLite("tiket").ToString.ToLower.Contains("bank") = True Then
                             userconTrol.picTiket.BackgroundImage = My.Resources.Group_29
-                        ElseIf KLASSDB.readerOdbc("tiket").ToString.ToLower.Contains("qris") = True Then
+                        ElseIf db.readerLite("tiket").ToString.ToLower.Contains("qris") = True Then
                             userconTrol.picTiket.BackgroundImage = My.Resources.Group_28
-                        ElseIf KLASSDB.readerOdbc("tiket").ToString.ToLower.Contains("alfamart") = True And KLASSDB.readerOdbc("tiket").ToString.ToLower.Contains("sellezo") = True Then
+                        ElseIf db.readerLite("tiket").ToString.ToLower.Contains("alfamart") = True And db.readerLite("tiket").ToString.ToLower.Contains("sellezo") = True Then
                             userconTrol.picTiket.BackgroundImage = My.Resources.Group_30
-                        ElseIf KLASSDB.readerOdbc("tiket").ToString.ToLower.Contains("link") = True Then
+                        ElseIf db.readerLite("tiket").ToString.ToLower.Contains("link") = True Then
                             userconTrol.picTiket.BackgroundImage = My.Resources.Group_30
 
                         End If
 
-                        userconTrol.txNominaltopup.Text = "Rp " + Integer.Parse(KLASSDB.readerOdbc("nominal").ToString()).ToString("#,###")
+                        userconTrol.txNominaltopup.Text = "Rp " + Integer.Parse(db.readerLite("nominal").ToString()).ToString("#,###")
 
-                        If KLASSDB.readerOdbc("status").ToString() = "0" Then
+                        If db.readerLite("status").ToString() = "0" Then
                             If sisaTimer.TotalSeconds < 0 Then
 
-                                insertDB("update tiket set status=2 where id='" & KLASSDB.readerOdbc("id").ToString().Replace("'", "''") & "'")
+                                insertDB("update tiket set status=2 where id='" & db.readerLite("id").ToString().Replace("'", "''") & "'")
                                 userconTrol.btnStatus.BackColor = Color.DarkRed
                                 userconTrol.btnStatus.Text = "EXPIRED"
                             Else
                                 userconTrol.btnStatus.BackColor = Color.Gold
                                 userconTrol.btnStatus.Text = "OPEN"
                             End If
-                        ElseIf KLASSDB.readerOdbc("status").ToString() = "1" Then
+                        ElseIf db.readerLite("status").ToString() = "1" Then
                             userconTrol.btnStatus.BackColor = Color.DarkGreen
                             userconTrol.btnStatus.Text = "SUKSES"
-                        ElseIf KLASSDB.readerOdbc("status").ToString() = "2" Then
+                        ElseIf db.readerLite("status").ToString() = "2" Then
                             userconTrol.btnStatus.BackColor = Color.DarkRed
                             userconTrol.btnStatus.Text = "EXPIRED"
                         End If
@@ -252,13 +251,13 @@ Public Class topup
 
                 End If
 
-                KLASSDB.readerOdbc.Close()
+                db.readerLite.Close()
             End If
         Catch ex As Exception
             callMsgbox("Tiket tidak dapat ditampilkan: " & ex.Message, "Informasi Topup ", "info", "OKE")
         End Try
 
-        KLASSDB.connOdbc.Close()
+        db.connLite.Close()
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click

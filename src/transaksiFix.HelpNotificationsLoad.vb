@@ -108,20 +108,20 @@ Partial Public Class transaksiFix
     Public Sub loadInboxtrx()
         kosongkan(datanotif)
         Dim db As New ClassDB
-        db.KoneksiOdbc(koneksiLite)
-        db.sqlstringOdbc = "select * from inbox where jenis='inboxtrx' order by id asc"
-        db.commandOdbc.CommandText = db.sqlstringOdbc
-        db.readerOdbc = db.commandOdbc.ExecuteReader
+        db.KoneksiSQLite(koneksiLite)
+        db.sqlstringLite = "select * from inbox where jenis='inboxtrx' order by id asc"
+        db.commandLite.CommandText = db.sqlstringLite
+        db.readerLite = db.commandLite.ExecuteReader
 
         ' HasRows decides which view is shown: one notif per row in ascending id order, or the
         ' empty-page panel when nothing matches.
-        If db.readerOdbc.HasRows Then
+        If db.readerLite.HasRows Then
             halamannotifkosong.Visible = False
-            Do While db.readerOdbc.Read
+            Do While db.readerLite.Read
                 Dim noitem As New notif
-                noitem.Label1.Text = db.readerOdbc("dateinsert").ToString
-                noitem.idNotif.Text = db.readerOdbc("id").ToString
-                noitem.TextBox1.Text = db.readerOdbc("pesan").ToString
+                noitem.Label1.Text = db.readerLite("dateinsert").ToString
+                noitem.idNotif.Text = db.readerLite("id").ToString
+                noitem.TextBox1.Text = db.readerLite("pesan").ToString
                 datanotif.Controls.Add(noitem)
             Loop
 
@@ -131,25 +131,25 @@ Partial Public Class transaksiFix
 
         End If
 
-        db.readerOdbc.Close()
-        db.connOdbc.Close()
+        db.readerLite.Close()
+        db.connLite.Close()
     End Sub
 
     Public Sub loadOutboxtrx()
         kosongkan(datanotif)
         Dim db As New ClassDB
-        db.KoneksiOdbc(koneksiLite)
-        db.sqlstringOdbc = "select * from outbox  order by id asc"
-        db.commandOdbc.CommandText = db.sqlstringOdbc
-        db.readerOdbc = db.commandOdbc.ExecuteReader
+        db.KoneksiSQLite(koneksiLite)
+        db.sqlstringLite = "select * from outbox  order by id asc"
+        db.commandLite.CommandText = db.sqlstringLite
+        db.readerLite = db.commandLite.ExecuteReader
 
-        If db.readerOdbc.HasRows Then
+        If db.readerLite.HasRows Then
             halamannotifkosong.Visible = False
-            Do While db.readerOdbc.Read
+            Do While db.readerLite.Read
                 Dim noitem As New notif
-                noitem.Label1.Text = db.readerOdbc("dateinsert").ToString
-                noitem.idNotif.Text = db.readerOdbc("id").ToString
-                noitem.TextBox1.Text = db.readerOdbc("pesan").ToString
+                noitem.Label1.Text = db.readerLite("dateinsert").ToString
+                noitem.idNotif.Text = db.readerLite("id").ToString
+                noitem.TextBox1.Text = db.readerLite("pesan").ToString
                 datanotif.Controls.Add(noitem)
             Loop
 
@@ -159,8 +159,8 @@ Partial Public Class transaksiFix
 
         End If
 
-        db.readerOdbc.Close()
-        db.connOdbc.Close()
+        db.readerLite.Close()
+        db.connLite.Close()
     End Sub
     ''' <summary>
     ''' Despite its name, this reads inbox rows of jenis 'inboxnotif'.
@@ -168,18 +168,18 @@ Partial Public Class transaksiFix
     Public Sub loadOutboxnotif()
         kosongkan(datanotif)
         Dim db As New ClassDB
-        db.KoneksiOdbc(koneksiLite)
-        db.sqlstringOdbc = "select * from inbox where jenis='inboxnotif' order by id asc"
-        db.commandOdbc.CommandText = db.sqlstringOdbc
-        db.readerOdbc = db.commandOdbc.ExecuteReader
+        db.KoneksiSQLite(koneksiLite)
+        db.sqlstringLite = "select * from inbox where jenis='inboxnotif' order by id asc"
+        db.commandLite.CommandText = db.sqlstringLite
+        db.readerLite = db.commandLite.ExecuteReader
 
-        If db.readerOdbc.HasRows Then
+        If db.readerLite.HasRows Then
             halamannotifkosong.Visible = False
-            Do While db.readerOdbc.Read
+            Do While db.readerLite.Read
                 Dim noitem As New notif
-                noitem.Label1.Text = db.readerOdbc("dateinsert").ToString
-                noitem.idNotif.Text = db.readerOdbc("id").ToString
-                noitem.TextBox1.Text = db.readerOdbc("pesan").ToString
+                noitem.Label1.Text = db.readerLite("dateinsert").ToString
+                noitem.idNotif.Text = db.readerLite("id").ToString
+                noitem.TextBox1.Text = db.readerLite("pesan").ToString
                 datanotif.Controls.Add(noitem)
             Loop
 
@@ -189,8 +189,8 @@ Partial Public Class transaksiFix
 
         End If
 
-        db.readerOdbc.Close()
-        db.connOdbc.Close()
+        db.readerLite.Close()
+        db.connLite.Close()
     End Sub
     ''' <summary>
     ''' Index 0 lists inbox rows of jenis 'inboxtrx', 1 lists outbox rows, and 2 lists inbox rows of
@@ -230,26 +230,26 @@ Partial Public Class transaksiFix
                     ' connection closed, and the loop goes on with the next item.
                     Dim db As New ClassDB
                     Try
-                        db.KoneksiOdbc(koneksiLite)
+                        db.KoneksiSQLite(koneksiLite)
                         ' Doubling quotes keeps the id inside the quoted literal, e.g. 12'3
                         ' becomes 12''3.
                         Dim safeId As String = id.Replace("'", "''")
 
                         If cmbPesan.SelectedIndex = 0 Then
-                            db.sqlstringOdbc = "delete FROM  inbox where jenis='inboxtrx' and id='" & safeId & "'"
+                            db.sqlstringLite = "delete FROM  inbox where jenis='inboxtrx' and id='" & safeId & "'"
                         ElseIf cmbPesan.SelectedIndex = 1 Then
-                            db.sqlstringOdbc = "delete FROM  outbox where jenis='outboxtrx' and id='" & safeId & "'"
+                            db.sqlstringLite = "delete FROM  outbox where jenis='outboxtrx' and id='" & safeId & "'"
                         ElseIf cmbPesan.SelectedIndex = 2 Then
-                            db.sqlstringOdbc = "delete FROM  inbox where jenis='inboxnotif' and id='" & safeId & "' "
+                            db.sqlstringLite = "delete FROM  inbox where jenis='inboxnotif' and id='" & safeId & "' "
 
                         End If
 
-                        db.commandOdbc.CommandText = db.sqlstringOdbc
-                        db.commandOdbc.ExecuteNonQuery()
-                        db.connOdbc.Close()
+                        db.commandLite.CommandText = db.sqlstringLite
+                        db.commandLite.ExecuteNonQuery()
+                        db.connLite.Close()
 
                     Catch ex As Exception
-                        If db.connOdbc IsNot Nothing Then db.connOdbc.Close()
+                        If db.connLite IsNot Nothing Then db.connLite.Close()
                         callMsgbox("Pesan gagal di hapus: " & ex.Message, "Informasi", "info", "OKE")
                     End Try
                 End If

@@ -66,15 +66,15 @@ Public Class AppFixture
     ''' <summary>The first column of every row a query gives, from the program's local database.</summary>
     Public Shared Function Rows(query As String) As List(Of String)
         Dim db As New mainForm.ClassDB
-        db.KoneksiOdbc(mainForm.PublicVar.koneksiLite)
-        db.commandOdbc.CommandText = query
+        db.KoneksiSQLite(mainForm.PublicVar.koneksiLite)
+        db.commandLite.CommandText = query
         Dim result As New List(Of String)
-        Using reader = db.commandOdbc.ExecuteReader()
+        Using reader = db.commandLite.ExecuteReader()
             While reader.Read()
                 result.Add(reader(0).ToString())
             End While
         End Using
-        db.connOdbc.Close()
+        db.connLite.Close()
         Return result
     End Function
 
