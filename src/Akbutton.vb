@@ -26,7 +26,7 @@ Public Class Akbutton
         Me.BackColor = Color.FromArgb(84, 94, 117)
     End Sub
 
-    Private Sub Panel15_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave, Panel1.MouseLeave
+    Private Sub button_MouseLeave(sender As Object, e As EventArgs) Handles Label1.MouseLeave, Panel1.MouseLeave
         Me.BackColor = Color.FromArgb(99, 173, 242)
     End Sub
 

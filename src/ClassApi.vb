@@ -17,7 +17,7 @@ Public Class ClassApi
     ''' Certificate callback. It returns True only when the chain has no SSL policy errors, so any
     ''' certificate problem fails the request.
     ''' </summary>
-    Public Function AcceptAllCertifications(sender As Object, certification As X509Certificate, chain As X509Chain, sslPolicyErrors As SslPolicyErrors) As Boolean
+    Public Function ValidateServerCertificate(sender As Object, certification As X509Certificate, chain As X509Chain, sslPolicyErrors As SslPolicyErrors) As Boolean
         Return sslPolicyErrors = SslPolicyErrors.None
     End Function
 
@@ -30,7 +30,7 @@ Public Class ClassApi
             If ssl = True Then
                 ' These three ServicePointManager settings are global and stay set after the call
                 ' returns. Later requests also use them, including calls made with ssl = False.
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ' Assigning Tls12 replaces the whole protocol set, so other TLS versions are no
                 ' longer offered.
@@ -68,7 +68,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If
@@ -111,7 +111,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If
@@ -146,7 +146,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If
@@ -176,7 +176,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If
@@ -204,7 +204,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If
@@ -237,7 +237,7 @@ Public Class ClassApi
 
         Try
             If ssl = True Then
-                ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
+                ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateServerCertificate
                 ServicePointManager.Expect100Continue = False
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
             End If

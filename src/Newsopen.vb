@@ -5,12 +5,12 @@ Public Class Newsopen
     ''' <summary>
     ''' Stores where the cursor grabbed the header, so the window keeps that offset while it moves.
     ''' </summary>
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles header.MouseDown
+    Private Sub header_MouseDown(sender As Object, e As MouseEventArgs) Handles header.MouseDown
         drag = True
         start_point = New Point(e.X, e.Y)
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles header.MouseMove
+    Private Sub header_MouseMove(sender As Object, e As MouseEventArgs) Handles header.MouseMove
         If drag Then
             ' Treating header coordinates as form coordinates works only while header stays docked
             ' at the form's top-left corner.
@@ -18,7 +18,7 @@ Public Class Newsopen
             Me.Location = New Point(p.X - Me.start_point.X, p.Y - Me.start_point.Y)
         End If
     End Sub
-    Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles header.MouseUp
+    Private Sub header_MouseUp(sender As Object, e As MouseEventArgs) Handles header.MouseUp
         drag = False
     End Sub
 

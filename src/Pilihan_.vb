@@ -1,6 +1,6 @@
 Public Class Pilihan_
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
+    Private Sub btnPlus_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
         btnMinus.Visible = True
         btnPlus.Visible = False
         ' Adding the tile to another container removes it from its current parent, so it moves

@@ -191,14 +191,14 @@ Partial Public Class UserControl10
         End If
     End Sub
 
-    Private Sub txRekeningprofil_Leave(sender As Object, e As EventArgs) Handles txTujuan.Leave
+    Private Sub txTujuan_Leave(sender As Object, e As EventArgs) Handles txTujuan.Leave
         If txTujuan.Text = "" Or txTujuan.Text.Trim.Contains("Masukan") Then
             txTujuan.Text = "Masukan nomer rekening tujuan"
             txTujuan.ForeColor = Color.Silver
         End If
     End Sub
 
-    Private Sub txRekeningprofil_Click(sender As Object, e As EventArgs) Handles txTujuan.Click
+    Private Sub txTujuan_Click(sender As Object, e As EventArgs) Handles txTujuan.Click
         If txTujuan.Text.Trim.Contains("Masukan") Then
             txTujuan.Text = ""
             txTujuan.ForeColor = Color.Black

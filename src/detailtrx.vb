@@ -107,7 +107,7 @@ Public Class detailtrx
         End Try
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         PrintPreviewDialog1.ShowDialog()
     End Sub
 

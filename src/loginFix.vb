@@ -4,19 +4,19 @@ Imports Newtonsoft
 Public Class loginFix
     Dim drag As Boolean = False
     Dim start_point As New Point(0, 0)
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles nameForm.MouseDown, header.MouseDown
+    Private Sub header_MouseDown(sender As Object, e As MouseEventArgs) Handles nameForm.MouseDown, header.MouseDown
         drag = True
         start_point = New Point(e.X, e.Y)
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles nameForm.MouseMove, header.MouseMove
+    Private Sub header_MouseMove(sender As Object, e As MouseEventArgs) Handles nameForm.MouseMove, header.MouseMove
         If drag Then
             Dim p As Point = PointToScreen(e.Location)
             Me.Location = New Point(p.X - start_point.X, p.Y - start_point.Y)
         End If
     End Sub
 
-    Private Sub Panel1_MouseUp(sender As Object, e As MouseEventArgs) Handles nameForm.MouseUp, header.MouseUp
+    Private Sub header_MouseUp(sender As Object, e As MouseEventArgs) Handles nameForm.MouseUp, header.MouseUp
         drag = False
     End Sub
 
@@ -249,11 +249,11 @@ Public Class loginFix
         End If
     End Sub
     'Control Program
-    Private Sub Panel2_MouseClick(sender As Object, e As MouseEventArgs) Handles minimizeIcon.MouseClick
+    Private Sub minimizeIcon_MouseClick(sender As Object, e As MouseEventArgs) Handles minimizeIcon.MouseClick
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Panel3_MouseClick(sender As Object, e As MouseEventArgs) Handles CloseIcon.MouseClick
+    Private Sub CloseIcon_MouseClick(sender As Object, e As MouseEventArgs) Handles CloseIcon.MouseClick
         Me.Close()
     End Sub
 
@@ -402,7 +402,7 @@ Public Class loginFix
         End Try
     End Sub
     '===========================================================================================================================================================================================-
-    Private Async Sub btnLogin_Click_1(sender As Object, e As EventArgs) Handles btnLogin.Click
+    Private Async Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
         Dim data As Newtonsoft.Json.Linq.JObject
         Dim bodyhapti As String
         Dim myparam As MyParameters
@@ -526,7 +526,7 @@ Public Class loginFix
         End Try
     End Sub
 
-    Private Async Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnKonfirmasiotp.Click
+    Private Async Sub btnKonfirmasiotp_Click(sender As Object, e As EventArgs) Handles btnKonfirmasiotp.Click
         Dim data As Newtonsoft.Json.Linq.JObject
         Dim bodyhapti As String
         Dim myparam As MyParameters

@@ -22,7 +22,7 @@ Partial Class news
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.idNews = New System.Windows.Forms.Label()
-        Me.listNumbeer = New System.Windows.Forms.Label()
+        Me.listNumber = New System.Windows.Forms.Label()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -52,17 +52,17 @@ Partial Class news
         Me.idNews.Name = "idNews"
         Me.idNews.Visible = False
         '
-        'listNumbeer
+        'listNumber
         '
-        Me.listNumbeer.Name = "listNumbeer"
-        Me.listNumbeer.Visible = False
+        Me.listNumber.Name = "listNumber"
+        Me.listNumber.Visible = False
         '
         'news
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.Controls.Add(Me.listNumbeer)
+        Me.Controls.Add(Me.listNumber)
         Me.Controls.Add(Me.idNews)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.PictureBox1)
@@ -77,5 +77,5 @@ Partial Class news
     Public WithEvents PictureBox1 As PictureBox
     Public WithEvents TextBox1 As TextBox
     Public WithEvents idNews As Label
-    Public WithEvents listNumbeer As Label
+    Public WithEvents listNumber As Label
 End Class

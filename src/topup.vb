@@ -36,13 +36,13 @@ Public Class topup
     End Sub
     Dim drag As Boolean = False
     Dim start_point As New Point(0, 0)
-    Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) _
+    Private Sub header_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) _
         Handles nameForm.MouseDown, header.MouseDown
 
         drag = True
         start_point = New Point(e.X, e.Y)
     End Sub
-    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) _
+    Private Sub header_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) _
             Handles nameForm.MouseMove, header.MouseMove
 
         If drag Then
@@ -50,7 +50,7 @@ Public Class topup
             Location = New Point(p.X - start_point.X, p.Y - start_point.Y)
         End If
     End Sub
-    Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) _
+    Private Sub header_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) _
         Handles nameForm.MouseUp, header.MouseUp
 
         drag = False

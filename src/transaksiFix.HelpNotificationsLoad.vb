@@ -162,10 +162,7 @@ Partial Public Class transaksiFix
         db.readerLite.Close()
         db.connLite.Close()
     End Sub
-    ''' <summary>
-    ''' Despite its name, this reads inbox rows of jenis 'inboxnotif'.
-    ''' </summary>
-    Public Sub loadOutboxnotif()
+    Public Sub loadInboxnotif()
         kosongkan(datanotif)
         Dim db As New ClassDB
         db.KoneksiSQLite(koneksiLite)
@@ -205,7 +202,7 @@ Partial Public Class transaksiFix
             ElseIf cmbPesan.SelectedIndex = 1 Then
                 loadOutboxtrx()
             ElseIf cmbPesan.SelectedIndex = 2 Then
-                loadOutboxnotif()
+                loadInboxnotif()
 
             End If
         Catch ex As Exception
@@ -261,7 +258,7 @@ Partial Public Class transaksiFix
             ElseIf cmbPesan.SelectedIndex = 1 Then
                 loadOutboxtrx()
             ElseIf cmbPesan.SelectedIndex = 2 Then
-                loadOutboxnotif()
+                loadInboxnotif()
 
             End If
         Catch ex As Exception
@@ -340,21 +337,21 @@ Partial Public Class transaksiFix
             ' separator, and a zero balance gives "Rp 0".
             txSaldoress.Text = "Rp " & saldo.ToString("#,##0")
             ' Each news string holds image|title|id, and the part after the first '#' is the list
-            ' number. For "a.jpg|Promo|7#2", idNews gets "7#2" and listNumbeer gets "2". A missing
+            ' number. For "a.jpg|Promo|7#2", idNews gets "7#2" and listNumber gets "2". A missing
             ' part throws, and the Catch skips every news item after it.
             News1.PictureBox1.LoadAsync(newsTitle1.Split("|")(0))
             News1.TextBox1.Text = newsTitle1.Split("|")(1)
             News1.idNews.Text = newsTitle1.Split("|")(2)
-            News1.listNumbeer.Text = newsTitle1.Split("#")(1)
+            News1.listNumber.Text = newsTitle1.Split("#")(1)
             News2.PictureBox1.LoadAsync(newsTitle2.Split("|")(0))
             News2.TextBox1.Text = newsTitle2.Split("|")(1)
             News2.idNews.Text = newsTitle2.Split("|")(2)
-            News2.listNumbeer.Text = newsTitle2.Split("#")(1)
+            News2.listNumber.Text = newsTitle2.Split("#")(1)
 
             News3.PictureBox1.LoadAsync(newsTitle3.Split("|")(0))
             News3.TextBox1.Text = newsTitle3.Split("|")(1)
             News3.idNews.Text = newsTitle3.Split("|")(2)
-            News3.listNumbeer.Text = newsTitle3.Split("#")(1)
+            News3.listNumber.Text = newsTitle3.Split("#")(1)
         Catch ex As Exception
         End Try
         ' This block runs whatever happened above and sets the same fields, with the image name
@@ -364,16 +361,16 @@ Partial Public Class transaksiFix
             News1.PictureBox1.LoadAsync(apisvc & "/api/image/news?image=" & newsTitle1.Split("|")(0))
             News1.TextBox1.Text = newsTitle1.Split("|")(1)
             News1.idNews.Text = newsTitle1.Split("|")(2)
-            News1.listNumbeer.Text = newsTitle1.Split("#")(1)
+            News1.listNumber.Text = newsTitle1.Split("#")(1)
             News2.PictureBox1.LoadAsync(apisvc & "/api/image/news?image=" & newsTitle2.Split("|")(0))
             News2.TextBox1.Text = newsTitle2.Split("|")(1)
             News2.idNews.Text = newsTitle2.Split("|")(2)
-            News2.listNumbeer.Text = newsTitle2.Split("#")(1)
+            News2.listNumber.Text = newsTitle2.Split("#")(1)
 
             News3.PictureBox1.LoadAsync(apisvc & "/api/image/news?image=" & newsTitle3.Split("|")(0))
             News3.TextBox1.Text = newsTitle3.Split("|")(1)
             News3.idNews.Text = newsTitle3.Split("|")(2)
-            News3.listNumbeer.Text = newsTitle3.Split("#")(1)
+            News3.listNumber.Text = newsTitle3.Split("#")(1)
         Catch ex As Exception
         End Try
         ' Puts Label5's left edge at RunningText's width.

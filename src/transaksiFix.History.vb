@@ -9,7 +9,7 @@ Partial Public Class transaksiFix
     ''' Loads up to 500 transactions (type=T) for the chosen dates and shows one UserControl7 card
     ''' per entry, each with a status badge.
     ''' </summary>
-    Private Async Sub Button8_Click(sender As Object, e As EventArgs) Handles btnTransaksihist.Click
+    Private Async Sub btnTransaksihist_Click(sender As Object, e As EventArgs) Handles btnTransaksihist.Click
         Try
             txHeadertrx.Text = "Riwayat Transaksi"
             Dim mp As New PublicVar.MyParameters()

@@ -13,10 +13,10 @@ Partial Public Class transaksiFix
     ''' </summary>
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         Try
-            ' The number in News3.listNumbeer comes from the rightmost item on show, and it alone
+            ' The number in News3.listNumber comes from the rightmost item on show, and it alone
             ' decides where the window moves. If the text is not a whole number, Parse throws, the
             ' Catch swallows it and no slot changes.
-            Dim carouselCount As Integer = Integer.Parse(News3.listNumbeer.Text)
+            Dim carouselCount As Integer = Integer.Parse(News3.listNumber.Text)
             Dim carouselCounter As Integer = carouselCount + 1
 
             If carouselCounter = 4 Then
@@ -30,143 +30,143 @@ Partial Public Class transaksiFix
                 ' The part after "#" becomes this slot's number. If an entry lacks a "#" or has
                 ' fewer than three "|" fields, it throws. Slots set before the throw keep their
                 ' new values, and the rest keep their old ones.
-                News1.listNumbeer.Text = PublicVar.newsTitle2.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle2.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle3.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle3.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle3.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle3.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle3.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
                 ' Stepping stays in order only while the number after "#" in newsTitleK equals K,
                 ' because the next click in either direction reads this value back.
-                News3.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
             ElseIf carouselCounter = 5 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle3.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle3.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle3.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle3.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle3.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
             ElseIf carouselCounter = 6 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
             ElseIf carouselCounter = 7 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
             ElseIf carouselCounter = 8 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
             ElseIf carouselCounter = 9 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
             ElseIf carouselCounter = 10 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle10.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle10.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle10.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle10.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle10.Split("#")(1)
             ElseIf carouselCounter = 11 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle10.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle10.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle10.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle10.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle10.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle11.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle11.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle11.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle11.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle11.Split("#")(1)
             ElseIf carouselCounter = 12 Then
                 News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle10.Split("|")(0))
                 News1.TextBox1.Text = PublicVar.newsTitle10.Split("|")(1)
                 News1.idNews.Text = PublicVar.newsTitle10.Split("|")(2)
-                News1.listNumbeer.Text = PublicVar.newsTitle10.Split("#")(1)
+                News1.listNumber.Text = PublicVar.newsTitle10.Split("#")(1)
 
                 News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle11.Split("|")(0))
                 News2.TextBox1.Text = PublicVar.newsTitle11.Split("|")(1)
                 News2.idNews.Text = PublicVar.newsTitle11.Split("|")(2)
-                News2.listNumbeer.Text = PublicVar.newsTitle11.Split("#")(1)
+                News2.listNumber.Text = PublicVar.newsTitle11.Split("#")(1)
 
                 News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle12.Split("|")(0))
                 News3.TextBox1.Text = PublicVar.newsTitle12.Split("|")(1)
                 News3.idNews.Text = PublicVar.newsTitle12.Split("|")(2)
-                News3.listNumbeer.Text = PublicVar.newsTitle12.Split("#")(1)
+                News3.listNumber.Text = PublicVar.newsTitle12.Split("#")(1)
             End If
         Catch ex As Exception
         End Try
@@ -178,7 +178,7 @@ Partial Public Class transaksiFix
     ''' </summary>
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
         Try
-            Dim carouselCount As Integer = Integer.Parse(News3.listNumbeer.Text)
+            Dim carouselCount As Integer = Integer.Parse(News3.listNumber.Text)
             ' This handler adds no offset, unlike the forward one. The Case value is the current
             ' rightmost number, and each branch shows the three items that end one below it.
             Dim carouselCounter As Integer = carouselCount
@@ -190,145 +190,145 @@ Partial Public Class transaksiFix
                     News1.idNews.Text = PublicVar.newsTitle1.Split("|")(2)
                     ' Every field is split again on each access, so all four reads of an entry
                     ' must agree on the same "|" and "#" layout as in the forward handler.
-                    News1.listNumbeer.Text = PublicVar.newsTitle1.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle1.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle2.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle2.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle2.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle2.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle2.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle3.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle3.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle3.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle3.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle3.Split("#")(1)
 
                 Case 5
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle2.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle2.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle2.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle2.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle2.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle3.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle3.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle3.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle3.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle3.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
                 Case 6
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle3.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle3.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle3.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle3.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle3.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
                 Case 7
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle4.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle4.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle4.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle4.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle4.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
                 Case 8
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle5.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle5.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle5.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle5.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle5.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
 
                 Case 9
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle6.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle6.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle6.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle6.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle6.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
                 Case 10
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle7.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle7.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle7.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle7.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle7.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
 
                 Case 11
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle8.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle8.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle8.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle8.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle8.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle10.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle10.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle10.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle10.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle10.Split("#")(1)
 
                 Case 12
                     News1.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle9.Split("|")(0))
                     News1.TextBox1.Text = PublicVar.newsTitle9.Split("|")(1)
                     News1.idNews.Text = PublicVar.newsTitle9.Split("|")(2)
-                    News1.listNumbeer.Text = PublicVar.newsTitle9.Split("#")(1)
+                    News1.listNumber.Text = PublicVar.newsTitle9.Split("#")(1)
 
                     News2.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle10.Split("|")(0))
                     News2.TextBox1.Text = PublicVar.newsTitle10.Split("|")(1)
                     News2.idNews.Text = PublicVar.newsTitle10.Split("|")(2)
-                    News2.listNumbeer.Text = PublicVar.newsTitle10.Split("#")(1)
+                    News2.listNumber.Text = PublicVar.newsTitle10.Split("#")(1)
 
                     News3.PictureBox1.LoadAsync(PublicVar.apisvc + "/api/image/news?image=" + PublicVar.newsTitle11.Split("|")(0))
                     News3.TextBox1.Text = PublicVar.newsTitle11.Split("|")(1)
                     News3.idNews.Text = PublicVar.newsTitle11.Split("|")(2)
-                    News3.listNumbeer.Text = PublicVar.newsTitle11.Split("#")(1)
+                    News3.listNumber.Text = PublicVar.newsTitle11.Split("#")(1)
             End Select
         Catch ex As Exception
         End Try
@@ -419,7 +419,7 @@ Partial Public Class transaksiFix
     ''' Resets the history page to its menu and hides the transaction list and history detail panels
     ''' left from a previous visit.
     ''' </summary>
-    Private Sub btnInboxwhite_Click(sender As Object, e As EventArgs) Handles btnRiwayat.Click
+    Private Sub btnRiwayat_Click(sender As Object, e As EventArgs) Handles btnRiwayat.Click
         Notify.Visible = False
         Home.Visible = False
         Promo.Visible = False

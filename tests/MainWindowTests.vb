@@ -58,15 +58,15 @@ Public Class MainWindowTests
         AppFixture.Ui(Sub()
             AppFixture.Click(Main, "btnHome")
             For i = 1 To 20
-                If Main.News3.listNumbeer.Text = "12" Then Exit For
+                If Main.News3.listNumber.Text = "12" Then Exit For
                 AppFixture.Click(Main.Home, "Button31")
                 AppFixture.Pump(300)
             Next
-            Assert.Equal("12", Main.News3.listNumbeer.Text)
+            Assert.Equal("12", Main.News3.listNumber.Text)
             Assert.Equal("Berita 12", Main.News3.TextBox1.Text)
             Assert.Equal("Berita 11", Main.News2.TextBox1.Text)
             AppFixture.Click(Main.Home, "Button32")
-            Assert.Equal("11", Main.News3.listNumbeer.Text)
+            Assert.Equal("11", Main.News3.listNumber.Text)
             Main.News3.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.News3, {EventArgs.Empty})
             Assert.True(Forms.Newsopen.Visible)
             Assert.Equal("Berita 11", Forms.Newsopen.TxtNewstitle.Text)
