@@ -32,11 +32,11 @@ Partial Public Class UserControl10
             Dim Response As String = Await fungsiAuth(PAR)
             ' The result is typed Object, so the GetValue calls below bind at run time; a missing
             ' "statusCode" or "data" key throws and also ends in the Catch.
-            Dim jsones As Object = JsonConvert.DeserializeObject(Response)
+            Dim jsonHasil As Object = JsonConvert.DeserializeObject(Response)
             ' The status is compared as text, so only exactly "200" or "400" match; any other
             ' value falls to the generic branch.
-            If jsones.GetValue("statusCode").ToString = "200" Then
-                Dim kode As String = jsones.GetValue("data").GetValue("kode").ToString
+            If jsonHasil.GetValue("statusCode").ToString = "200" Then
+                Dim kode As String = jsonHasil.GetValue("data").GetValue("kode").ToString
                 txKotadaftar.Text = ""
                 Txnamadaftar.Text = ""
                 txKotadaftar.Text = ""
@@ -46,7 +46,7 @@ Partial Public Class UserControl10
                 ' The phone field is not cleared above, so this message still shows the number
                 ' that was registered.
                 callMsgbox(vbCrLf & "Nomor Hp " & txNohpdaftar.Text & " berhasil di daftarkan sebagai downline anda dengan kode agen " & kode.ToUpper, "Sellezo daftar downline", "info", "OKE")
-            ElseIf jsones.GetValue("statusCode").ToString = "400" Then
+            ElseIf jsonHasil.GetValue("statusCode").ToString = "400" Then
                 callMsgbox(vbCrLf & "Nomor handphone sudah terdaftar sebagai agen sellezo ", "Sellezo daftar downline", "info", "OKE")
                 txKotadaftar.Text = ""
                 Txnamadaftar.Text = ""

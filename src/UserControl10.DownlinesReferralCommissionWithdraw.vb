@@ -26,12 +26,12 @@ Partial Public Class UserControl10
             myPar.body = "get"
             myPar.aksi = "getProddetail"
             Dim oResult = Await fungsiAuth(myPar)
-            Dim deres = JsonConvert.DeserializeObject(oResult)
-            Dim hsldec = deres.getvalue("data").ToString
+            Dim jsonHasil = JsonConvert.DeserializeObject(oResult)
+            Dim dataTeks = jsonHasil.getvalue("data").ToString
             ' The data field holds JSON text rather than a nested object, so it is parsed a second
             ' time to get the list of sub-agents.
-            Dim dekrip = JsonConvert.DeserializeObject(hsldec)
-            Dim jmlprod = dekrip.Count
+            Dim downline = JsonConvert.DeserializeObject(dataTeks)
+            Dim jmlprod = downline.Count
             Dim i = 0
             ' Clearing first stops repeated clicks from adding the same sub-agents again; if a
             ' later step throws, the list stays empty.
@@ -43,11 +43,11 @@ Partial Public Class UserControl10
                     Dim ctlist As New UserControl15
                     ' The control is named after the agent code, so each entry can be found by
                     ' that code.
-                    ctlist.Name = dekrip(j).GetValue("kode").ToString
-                    ctlist.txKodeagen.Text = dekrip(j).GetValue("kode").ToString.ToUpper
+                    ctlist.Name = downline(j).GetValue("kode").ToString
+                    ctlist.txKodeagen.Text = downline(j).GetValue("kode").ToString.ToUpper
                     ' The balance must be a whole number here; a value like "1500.50" throws and
                     ' the rest of the list is not added.
-                    ctlist.txSaldo.Text = "Rp " & Integer.Parse(dekrip(j).GetValue("saldo"))
+                    ctlist.txSaldo.Text = "Rp " & Integer.Parse(downline(j).GetValue("saldo"))
                     Me.daftardownline.Controls.Add(ctlist)
                 Next
                 daftardownline.Visible = True
@@ -74,11 +74,10 @@ Partial Public Class UserControl10
             myPar.body = "get"
             myPar.aksi = "getProddetail"
             Dim oResult = Await fungsiAuth(myPar)
-            Dim deres = JsonConvert.DeserializeObject(oResult)
-            Dim refe = deres.getvalue("data").getvalue("referenceCode").ToString
+            Dim jsonHasil = JsonConvert.DeserializeObject(oResult)
+            Dim kodeReferal = jsonHasil.getvalue("data").getvalue("referenceCode").ToString
 
-            markup = deres.getvalue("data").getvalue("markup").ToString
-            Dim dekrip = refe.ToString
+            markup = jsonHasil.getvalue("data").getvalue("markup").ToString
             Dim barcodeWriter = New BarcodeWriter
             Dim encodingOptions As New ZXing.QrCode.QrCodeEncodingOptions With {
             .CharacterSet = "UTF-8"
@@ -89,9 +88,9 @@ Partial Public Class UserControl10
             ' so the QR code is still drawn at the picture box size.
             encodingOptions.Width = PictureBox1.Width
             encodingOptions.Height = PictureBox1.Height
-            Dim qr = barcodeWriter.Write(refe)
-            refferal = refe
-            TextBox7.Text = refe
+            Dim qr = barcodeWriter.Write(kodeReferal)
+            refferal = kodeReferal
+            TextBox7.Text = kodeReferal
             txMarkupreff.Text = markup
             PictureBox1.Image = New Bitmap(qr)
             ' The page opens in view mode, with only the edit buttons shown, until the user edits.
@@ -126,8 +125,8 @@ Partial Public Class UserControl10
                     myPar.body = jBody
                     myPar.aksi = "tukarkomisi"
                     Dim oResult = Await fungsiAuth(myPar)
-                    Dim deres = JsonConvert.DeserializeObject(oResult)
-                    Dim statusCode = deres.GetValue("statusCode").ToString
+                    Dim jsonHasil = JsonConvert.DeserializeObject(oResult)
+                    Dim statusCode = jsonHasil.GetValue("statusCode").ToString
                     If statusCode = "200" Then
                         callMsgbox("Komisi anda berhasil di tukarkan,Silahkan hubungi CS Sellezo Pulsa!", "Tukar komisi sellezo sukses", "info", "OKE")
                     Else
@@ -157,8 +156,8 @@ Partial Public Class UserControl10
                         myPar.body = jBody
                         myPar.aksi = "tukarkomisi"
                         Dim oResult = Await fungsiAuth(myPar)
-                        Dim deres = JsonConvert.DeserializeObject(oResult)
-                        Dim statusCode = deres.GetValue("statusCode").ToString
+                        Dim jsonHasil = JsonConvert.DeserializeObject(oResult)
+                        Dim statusCode = jsonHasil.GetValue("statusCode").ToString
                         ' On success in the confirmed branch, no message is shown.
                         If statusCode = "200" Then
 
@@ -196,19 +195,19 @@ Partial Public Class UserControl10
 
         ' The selected product is stored as "code|name|price|points", with the price written as
         ' "Rp 10000".
-        Dim dekrip = txTampungantrx.Text.Split("|")
-        Dim kodeProd = dekrip(0).ToString
-        Dim namaProd = dekrip(1).ToString
-        Dim pointProd = dekrip(3).ToString
+        Dim produkTerpilih = txTampungantrx.Text.Split("|")
+        Dim kodeProd = produkTerpilih(0)
+        Dim namaProd = produkTerpilih(1)
+        Dim pointProd = produkTerpilih(3)
         ' The shown price adds the nominal to the base price, so "Rp 10000" with nominal 2000
         ' gives "12000".
-        Dim hargaProd = CStr(Integer.Parse(dekrip(2).ToString.Replace("Rp ", "")) + Integer.Parse(txNominal.Text))
+        Dim hargaProd = CStr(Integer.Parse(produkTerpilih(2).Replace("Rp ", "")) + Integer.Parse(txNominal.Text))
         Dim tujuanProd = txTujuan.Text
 
 
         ' Only a product with a positive base price goes to the confirmation panel; zero or less
         ' is bought straight away.
-        If Integer.Parse(dekrip(2).ToString.Replace("Rp ", "")) > 0 Then
+        If Integer.Parse(produkTerpilih(2).Replace("Rp ", "")) > 0 Then
             Try
                 transaksiFix.txHeadertrx.Text = "KONFIRMASI TRANSAKSI"
                 txTujuankonfirmasi.Text = txTujuan.Text
@@ -232,15 +231,15 @@ Partial Public Class UserControl10
                 mypar.tujuan = tujuanProd
                 mypar.pin = PinTransaksi.Trim
                 ' The request sends the base price without the nominal.
-                mypar.harga = Integer.Parse(Integer.Parse(dekrip(2).ToString.Replace("Rp ", "")))
+                mypar.harga = Integer.Parse(produkTerpilih(2).Replace("Rp ", ""))
                 mypar.voucher = txVoucher.TextBox1.Text.Trim
 
                 Dim hasil = Await fungsiTRXBUY(mypar)
 
                 ' The purchase result is read as "response|statusCode".
-                Dim deres = hasil.Split("|")
-                Dim respon = deres(0).ToString
-                Dim kodestatus = deres(1).ToString
+                Dim bagianHasil = hasil.Split("|")
+                Dim respon = bagianHasil(0)
+                Dim kodestatus = bagianHasil(1)
                 ' A 204 only refreshes the history, without a message.
                 If kodestatus = "204" Then
                     transaksiFix.btnRiwayat.PerformClick()
@@ -251,7 +250,7 @@ Partial Public Class UserControl10
                 Else
                     transaksiFix.btnRiwayat.PerformClick()
                     transaksiFix.btnTransaksihist.PerformClick()
-                    callMsgbox(respon.ToString, "Sellezo Informasi Transaksi#" & kodestatus, "infoTRX", "OKE")
+                    callMsgbox(respon, "Sellezo Informasi Transaksi#" & kodestatus, "infoTRX", "OKE")
 
                 End If
 

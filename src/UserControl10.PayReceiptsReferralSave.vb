@@ -69,36 +69,36 @@ Partial Public Class UserControl10
             Dim response = Await fungsiAuth(myparam)
             ' Untyped deserialization gives a JObject, so GetValue is late bound; "data" is parsed
             ' again into the row array.
-            Dim objMarkinfo = JsonConvert.DeserializeObject(response)
-            Dim objData = objMarkinfo.GetValue("data").ToString
+            Dim jsonHasil = JsonConvert.DeserializeObject(response)
+            Dim objData = jsonHasil.GetValue("data").ToString
             Dim objdataTRX As Object = JsonConvert.DeserializeObject(objData)
             Dim counttrx = objdataTRX.count
-            Dim Trxda As String
+            Dim statusTrx As String
             HalamanHistoryTransaksi.Controls.Clear()
 
             ' This counts every returned row, not only status 20, so the list can be shown yet
             ' stay empty.
             If counttrx >= 1 Then
                 For i = 0 To (counttrx - 1) Step 1
-                    Trxda = objdataTRX(i).GetValue("status").ToString
+                    statusTrx = objdataTRX(i).GetValue("status").ToString
                     ' Only rows with status "20" are listed.
-                    If Trxda = "20" Then
-                        Dim xpitem = New UserControl14
+                    If statusTrx = "20" Then
+                        Dim struk = New UserControl14
 
-                        xpitem.Name = objdataTRX(i).GetValue("kode_transaksi").ToString
+                        struk.Name = objdataTRX(i).GetValue("kode_transaksi").ToString
                         ' The product name is the text before the first "."; "Pulsa 10K.0812"
                         ' gives "Pulsa 10K".
-                        xpitem.txNamaProduk.Text = objdataTRX(i).GetValue("keterangan").ToString.Split(".")(0)
+                        struk.txNamaProduk.Text = objdataTRX(i).GetValue("keterangan").ToString.Split(".")(0)
                         ' A jumlah of 15000 shows as "Rp 15,000", with the separator taken from
                         ' the current culture.
-                        xpitem.txHarga.Text = "Rp " & String.Format("{0:N0}", Int32.Parse(objdataTRX(i).GetValue("jumlah").ToString))
+                        struk.txHarga.Text = "Rp " & String.Format("{0:N0}", Int32.Parse(objdataTRX(i).GetValue("jumlah").ToString))
                         ' The whole row's JSON is kept on the item for later use.
-                        xpitem.txtampungandatatrx.Text = objdataTRX(i).ToString
-                        xpitem.txTujuan.Text = objdataTRX(i).GetValue("keterangan").ToString
-                        xpitem.txTgl.Text = objdataTRX(i).GetValue("tanggal").ToString.Replace("T", " ")
-                        xpitem.txSn.Text = objdataTRX(i).GetValue("sn").ToString
+                        struk.txtampungandatatrx.Text = objdataTRX(i).ToString
+                        struk.txTujuan.Text = objdataTRX(i).GetValue("keterangan").ToString
+                        struk.txTgl.Text = objdataTRX(i).GetValue("tanggal").ToString.Replace("T", " ")
+                        struk.txSn.Text = objdataTRX(i).GetValue("sn").ToString
 
-                        HalamanHistoryTransaksi.Controls.Add(xpitem)
+                        HalamanHistoryTransaksi.Controls.Add(struk)
                     End If
                 Next
                 Halamancetakstruk.Visible = True
@@ -133,9 +133,9 @@ Partial Public Class UserControl10
             myparam.body = stringdataproduk
             myparam.aksi = "reffedit"
             Dim response = Await fungsiAuth(myparam)
-            Dim objMarkinfo = JsonConvert.DeserializeObject(response)
+            Dim jsonHasil = JsonConvert.DeserializeObject(response)
             ' The status code is read from the response body, not from the HTTP status.
-            If objMarkinfo.GetValue("statusCode").ToString = "200" Then
+            If jsonHasil.GetValue("statusCode").ToString = "200" Then
                 btnEditreff.Visible = True
                 btnSimpanreff.Visible = False
                 TextBox7.ReadOnly = True
@@ -144,7 +144,7 @@ Partial Public Class UserControl10
                 ' from it.
                 refferal = TextBox7.Text
                 callMsgbox(vbNewLine + vbNewLine + "Kode refferal berhasil di ubah ", "Sellezo refferal kode", "info", "OKE")
-            ElseIf objMarkinfo.GetValue("statusCode").ToString = "400" Then
+            ElseIf jsonHasil.GetValue("statusCode").ToString = "400" Then
                 callMsgbox(vbNewLine + vbNewLine + "Kode refferal sudah di gunakan ", "Sellezo refferal kode", "info", "OKE")
                 btnEditreff.Visible = True
                 btnSimpanreff.Visible = False
@@ -178,8 +178,8 @@ Partial Public Class UserControl10
             myparam.body = stringdataproduk
             myparam.aksi = "reffedit"
             Dim response = Await fungsiAuth(myparam)
-            Dim objMarkinfo = JsonConvert.DeserializeObject(response)
-            If objMarkinfo.GetValue("statusCode").ToString = "200" Then
+            Dim jsonHasil = JsonConvert.DeserializeObject(response)
+            If jsonHasil.GetValue("statusCode").ToString = "200" Then
                 btnEditMarkup.Visible = True
                 btnSimpanMarkup.Visible = False
                 txMarkupreff.ReadOnly = True
@@ -187,7 +187,7 @@ Partial Public Class UserControl10
                 ' The shared markup value changes only on 200 and is stored as text.
                 markup = txMarkupreff.Text
                 callMsgbox(vbNewLine + vbNewLine + "Markup berhasil di ubah ", "Sellezo markup info", "info", "OKE")
-            ElseIf objMarkinfo.GetValue("statusCode").ToString = "400" Then
+            ElseIf jsonHasil.GetValue("statusCode").ToString = "400" Then
                 callMsgbox(vbNewLine + vbNewLine + "Nilai markup sama dengan sebelumnya ", "Sellezo markup info", "info", "OKE")
                 btnEditMarkup.Visible = True
                 btnSimpanMarkup.Visible = False

@@ -136,8 +136,7 @@ Partial Public Class UserControl10
             Dim MyJson As Object = JsonConvert.DeserializeObject(strHasil)
             ' The data array goes to text, is sorted with System.Text.Json, then is parsed back
             ' with Newtonsoft for late-bound indexing below.
-            Dim ObjectA As String = MyJson.GetValue("data").ToString
-            Dim myString As String = ObjectA.ToString()
+            Dim myString As String = MyJson.GetValue("data").ToString
 
             ' Parsing string JSON menjadi objek JsonElement
             Dim jsonArray = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(myString)
@@ -186,8 +185,7 @@ Partial Public Class UserControl10
             })
             Dim TransaksiType = "TRF-DANA"
             Dim MyJson As Object = JsonConvert.DeserializeObject(strHasil)
-            Dim ObjectA As Object = MyJson.getvalue("data").ToString
-            Dim myString As String = ObjectA.ToString()
+            Dim myString As String = MyJson.getvalue("data").ToString
 
             Dim jsonArray = System.Text.Json.JsonSerializer.Deserialize(Of JsonElement)(myString)
 

@@ -66,11 +66,11 @@ Public Class UserControl18
         ElseIf tampungantrx.Text.Trim = "" Then
             callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "Oke")
         Else
-            Dim pafixsd As String() = tampungantrx.Text.Split("|")
+            Dim produkTerpilih As String() = tampungantrx.Text.Split("|")
             txTujuankonfirmasi.Text = txTujuan.Text
-            txKodekonfirmasi.Text = pafixsd(0).ToUpper
-            txNamakonfirmasi.Text = pafixsd(1).ToUpper
-            txHargakonfirmasi.Text = "Rp " & Integer.Parse(pafixsd(2).Replace("Rp ", ""))
+            txKodekonfirmasi.Text = produkTerpilih(0).ToUpper
+            txNamakonfirmasi.Text = produkTerpilih(1).ToUpper
+            txHargakonfirmasi.Text = "Rp " & Integer.Parse(produkTerpilih(2).Replace("Rp ", ""))
             KONFIRMASITRX.Visible = True
             KONFIRMASITRX.BringToFront()
         End If

@@ -35,11 +35,11 @@ Public Class UserControl2
                 ' The response must have a "data" member, or the late-bound ToString throws. Its
                 ' JSON text is parsed again as an array.
                 Dim jsondt2 = jsondt1.getvalue("data").ToString
-                Dim dokjson3 = JsonConvert.DeserializeObject(jsondt2)
+                Dim produkOperator = JsonConvert.DeserializeObject(jsondt2)
 
                 ' Only the first product's kode is bought. An empty data array throws here, and
                 ' the enclosing Try ends the click with no message.
-                Dim dokkode = dokjson3(0).getvalue("kode").ToString()
+                Dim kodeProduk = produkOperator(0).getvalue("kode").ToString()
                 ' With no PIN, the user is only prompted and no request is sent.
                 If PinTransaksi = "" Then
                     callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "")
@@ -48,7 +48,7 @@ Public Class UserControl2
                         ' Price is always sent as 0 and VoucherCode as empty. AccountNo comes from
                         ' the postpaid page's txTujuan, not the prepaid one.
                         Dim dataSend2 As New JObject From {
-                                        New JProperty("ProductCode", dokkode),
+                                        New JProperty("ProductCode", kodeProduk),
                                         New JProperty("Price", 0),
                                         New JProperty("AccountNo", transaksiFix.TransaksiPostpaid.txTujuan.Text),
                                         New JProperty("Pin", PinTransaksi.Trim()),

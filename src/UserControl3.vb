@@ -50,7 +50,7 @@ Public Class UserControl3
     ''' </summary>
     Function Getkategori(kategoriProduk As String) As String
         Try
-            Dim custName As String
+            Dim dataOperator As String
             Dim namaIcon As Object
             Dim par As New PublicVar.MyParameters
             par.patch = "/api/v1/product/category/" + kategoriProduk + "/operators"
@@ -62,18 +62,18 @@ Public Class UserControl3
             Dim VarJson As Object = JsonConvert.DeserializeObject(hasilJson)
             ' "data" is re-serialised and parsed a second time, so the list is read from its own
             ' JSON text.
-            custName = VarJson.GetValue("data").ToString
-            Dim customerss As Object = JsonConvert.DeserializeObject(custName)
-            Dim jumlahx As Object = customerss.Count
+            dataOperator = VarJson.GetValue("data").ToString
+            Dim daftarOperator As Object = JsonConvert.DeserializeObject(dataOperator)
+            Dim jumlah As Object = daftarOperator.Count
             Dim batas As Integer = 0
             Dim baris As Integer = 0
-            If jumlahx >= 1 Then
-                For i = 0 To jumlahx - 1
+            If jumlah >= 1 Then
+                For i = 0 To jumlah - 1
                     Dim NumIcon As New UserControl2
-                    Dim nama As String = customerss(i).GetValue("nama").ToString
-                    Dim kode As String = customerss(i).GetValue("kode").ToString
-                    Dim produknama As String = customerss(i).GetValue("nama").ToString
-                    Dim produkharga As String = customerss(i).GetValue("nama").ToString
+                    Dim nama As String = daftarOperator(i).GetValue("nama").ToString
+                    Dim kode As String = daftarOperator(i).GetValue("kode").ToString
+                    Dim produknama As String = daftarOperator(i).GetValue("nama").ToString
+                    Dim produkharga As String = daftarOperator(i).GetValue("nama").ToString
                     NumIcon.Name = namaIcon
 
                     NumIcon.btnTranswhite.Visible = False
@@ -184,50 +184,49 @@ Public Class UserControl3
         ' caught, so the unlock at the end always runs.
         txTujuan.ReadOnly = True
         Try
-            Dim pafixsd As String = txTujuan.Text
-            Dim customers As Object
-            Dim custName As String
-            Dim tujuans As String
+            Dim prefix As String = txTujuan.Text
+            Dim daftarOperator As Object
+            Dim dataOperator As String
             txTujuan.ForeColor = Color.Black
             If transaksiFix.txHeadertrx.Text = "PULSA" Or (transaksiFix.txHeadertrx.Text = "PULSA TRANSFER") Or (transaksiFix.txHeadertrx.Text = "ORBIT") Or (transaksiFix.txHeadertrx.Text.Contains("PAKET DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("TELEPON DAN SMS")) Or (transaksiFix.txHeadertrx.Text.Contains("VOUCHER DATA")) Or (transaksiFix.txHeadertrx.Text.Contains("MASA AKTIF")) Then
                 ' The lookup fires only when exactly four characters are present, treated as the
                 ' prefix. Further digits do not refetch. Going below four shows the empty page.
-                If pafixsd.Length = 4 Then
+                If prefix.Length = 4 Then
                     If transaksiFix.txHeadertrx.Text = "PULSA" Then
                         ' ResetUc clears both tile panels, so entering a new prefix replaces the
                         ' old tiles instead of stacking onto them.
                         ResetUc()
                         Dim par As New PublicVar.MyParameters
-                        par.patch = "/api/v1/product/category/PREPAID/operators?prefix=" + pafixsd
+                        par.patch = "/api/v1/product/category/PREPAID/operators?prefix=" + prefix
 
                         par.url = apisvc
                         par.body = "GET"
                         par.aksi = "getProd"
                         Dim hasilJson As String = fungsiAuth2(par)
                         Dim VarJson As Object = JsonConvert.DeserializeObject(hasilJson)
-                        custName = VarJson.GetValue("data").ToString
-                        customers = JsonConvert.DeserializeObject(custName)
-                        Dim jumlahx As Object = customers.Count
+                        dataOperator = VarJson.GetValue("data").ToString
+                        daftarOperator = JsonConvert.DeserializeObject(dataOperator)
+                        Dim jumlah As Object = daftarOperator.Count
 
 
-                        If jumlahx >= 1 Then
-                            For i = 0 To jumlahx - 1
+                        If jumlah >= 1 Then
+                            For i = 0 To jumlah - 1
                                 Dim NumIcon As New UserControl2
                                 ' The operator code is kept twice on the tile, as the control Name
                                 ' and in the kode label.
-                                NumIcon.Name = customers(i).GetValue("kode").ToString
-                                NumIcon.Label1.Text = customers(i).GetValue("nama").ToString.ToUpper
+                                NumIcon.Name = daftarOperator(i).GetValue("kode").ToString
+                                NumIcon.Label1.Text = daftarOperator(i).GetValue("nama").ToString.ToUpper
 
                                 ' "gangguan" equal to "1" marks the operator CLOSE in dark red.
                                 ' Any other value shows OPEN in dark green.
-                                If customers(i).GetValue("gangguan").ToString = "1" Then
+                                If daftarOperator(i).GetValue("gangguan").ToString = "1" Then
                                     NumIcon.btnTranswhite.Text = "CLOSE"
                                     NumIcon.btnTranswhite.BackColor = System.Drawing.Color.DarkRed
                                 Else
                                     NumIcon.btnTranswhite.Text = "OPEN"
                                     NumIcon.btnTranswhite.BackColor = System.Drawing.Color.DarkGreen
                                 End If
-                                NumIcon.kode.Text = customers(i).GetValue("kode").ToString
+                                NumIcon.kode.Text = daftarOperator(i).GetValue("kode").ToString
                                 Daftarkategori1.Controls.Add(NumIcon)
                             Next
                             Daftarkategori1.Visible = True
@@ -245,17 +244,17 @@ Public Class UserControl3
                         ' The first matching keyword decides the category path. A header
                         ' containing two keywords uses whichever is tested first.
                         If transaksiFix.txHeadertrx.Text.ToLower.Contains("paket data") Then
-                            par.patch = "/api/v1/product/category/internet/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/internet/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("telepon dan sms") Then
-                            par.patch = "/api/v1/product/category/sms-telp/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/sms-telp/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("voucher data") Then
-                            par.patch = "/api/v1/product/category/vinternet/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/vinternet/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") Then
-                            par.patch = "/api/v1/product/category/maktif/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/maktif/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("pulsa transfer") Then
-                            par.patch = "/api/v1/product/category/pres/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/pres/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("orbit") Then
-                            par.patch = "/api/v1/product/category/orbit/operators?prefix=" + pafixsd
+                            par.patch = "/api/v1/product/category/orbit/operators?prefix=" + prefix
                         End If
 
                         par.url = apisvc
@@ -263,25 +262,24 @@ Public Class UserControl3
                         par.aksi = "getProd"
                         Dim hasilJson As String = fungsiAuth2(par)
                         Dim VarJson As Object = JsonConvert.DeserializeObject(hasilJson)
-                        custName = VarJson.GetValue("data").ToString
-                        tujuans = custName
-                        customers = JsonConvert.DeserializeObject(tujuans)
-                        Dim jumlahx As Object = customers.Count
+                        dataOperator = VarJson.GetValue("data").ToString
+                        daftarOperator = JsonConvert.DeserializeObject(dataOperator)
+                        Dim jumlah As Object = daftarOperator.Count
                         Dim batas As Integer = 0
                         Dim baris As Integer = 0
-                        If jumlahx >= 1 Then
-                            For i = 0 To jumlahx - 1
+                        If jumlah >= 1 Then
+                            For i = 0 To jumlah - 1
                                 Dim NumIcon As New UserControl2
-                                Dim nama As String = customers(i).GetValue("nama").ToString
-                                Dim kode As String = customers(i).GetValue("kode").ToString
-                                Dim produknama As String = customers(i).GetValue("nama").ToString
-                                Dim produkharga As String = customers(i).GetValue("nama").ToString
+                                Dim nama As String = daftarOperator(i).GetValue("nama").ToString
+                                Dim kode As String = daftarOperator(i).GetValue("kode").ToString
+                                Dim produknama As String = daftarOperator(i).GetValue("nama").ToString
+                                Dim produkharga As String = daftarOperator(i).GetValue("nama").ToString
 
                                 NumIcon.Label1.Text = produknama.ToUpper
                                 ' A closed operator's tile gets no kode and keeps its status
                                 ' button visible. An open tile gets the kode, and its status
                                 ' button is hidden.
-                                If customers(i).GetValue("gangguan").ToString = "1" Then
+                                If daftarOperator(i).GetValue("gangguan").ToString = "1" Then
                                     NumIcon.btnTranswhite.Text = "CLOSE"
                                     NumIcon.btnTranswhite.BackColor = System.Drawing.Color.DarkRed
                                     NumIcon.Text = produknama.ToString.ToUpper
@@ -304,7 +302,7 @@ Public Class UserControl3
                             Daftarkategori1.Visible = False
                         End If
                     End If
-                ElseIf pafixsd.Length < 4 Then
+                ElseIf prefix.Length < 4 Then
                     Halamanhlrkosong.Visible = True
                     Daftarproduk1.Visible = False
                     Daftarkategori1.Visible = False
@@ -335,13 +333,13 @@ Public Class UserControl3
             ProdukAktivasiTerpilih.Controls.Clear()
             ' tampungantrx holds "kode|nama|harga|poin" and needs at least four fields. Example:
             ' "SM100|PULSA 10.000|Rp 10500|1" gives kode SM100, harga 10500, poin 1.
-            Dim pafixsd As String() = tampungantrx.Text.Split("|")
-            Dim kodepro As String = pafixsd(0).ToString
-            Dim namapro As String = pafixsd(1).ToString
-            Dim poinpro As String = pafixsd(3).ToString
+            Dim produkTerpilih As String() = tampungantrx.Text.Split("|")
+            Dim kodepro As String = produkTerpilih(0)
+            Dim namapro As String = produkTerpilih(1)
+            Dim poinpro As String = produkTerpilih(3)
             ' The part after "Rp " must be plain digits. Integer.Parse rejects group separators
             ' and decimals.
-            Dim hargapro As String = Integer.Parse(pafixsd(2).ToString.Replace("Rp ", ""))
+            Dim hargapro As String = Integer.Parse(produkTerpilih(2).Replace("Rp ", ""))
             Try
                 Dim NumIcon1 As New UserControl5
                 NumIcon1.Name = kodepro
@@ -367,11 +365,11 @@ Public Class UserControl3
             ElseIf tampungantrx.Text.Trim = "" Then
                 callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "Oke")
             Else
-                Dim pafixsd As String() = tampungantrx.Text.Split("|")
-                Dim kodepro As String = pafixsd(0).ToString
-                Dim namapro As String = pafixsd(1).ToString
-                Dim poinpro As String = pafixsd(3).ToString
-                Dim hargapro As String = Integer.Parse(pafixsd(2).ToString.Replace("Rp ", ""))
+                Dim produkTerpilih As String() = tampungantrx.Text.Split("|")
+                Dim kodepro As String = produkTerpilih(0)
+                Dim namapro As String = produkTerpilih(1)
+                Dim poinpro As String = produkTerpilih(3)
+                Dim hargapro As String = Integer.Parse(produkTerpilih(2).Replace("Rp ", ""))
                 Try
                     ' This header text is what the TextChanged lookup and this button test. Once
                     ' it is set, typing in txTujuan no longer matches any category, so Button10

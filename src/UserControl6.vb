@@ -154,12 +154,12 @@ Public Class UserControl6
         ElseIf tampungantrx.Text.Trim = "" Then
             callMsgbox("Silahkan pilih produk yang akan " & vbCrLf & " di transaksikan !", "Informasi", 1, "Oke")
         Else
-            Dim pafixsd As String() = tampungantrx.Text.Split("|")
+            Dim produkTerpilih As String() = tampungantrx.Text.Split("|")
             txTujuankonfirmasi.Text = txTujuan.Text
-            txKodekonfirmasi.Text = pafixsd(0).ToUpper
-            txNamakonfirmasi.Text = pafixsd(1).ToUpper
-            txHargakonfirmasi.Text = "Rp " & Integer.Parse(pafixsd(2).Replace("Rp ", ""))
-            txPoinkonfirmasi.Text = pafixsd(3)
+            txKodekonfirmasi.Text = produkTerpilih(0).ToUpper
+            txNamakonfirmasi.Text = produkTerpilih(1).ToUpper
+            txHargakonfirmasi.Text = "Rp " & Integer.Parse(produkTerpilih(2).Replace("Rp ", ""))
+            txPoinkonfirmasi.Text = produkTerpilih(3)
             KONFIRMASITRXNONPPOB.Visible = True
             KONFIRMASITRXNONPPOB.BringToFront()
         End If

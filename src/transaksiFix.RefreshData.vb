@@ -298,13 +298,13 @@ Partial Public Class transaksiFix
         Catch ex As Exception
         End Try
         Try
-            Dim reses = New PublicVar.MyParameters With {
+            Dim getclaims = New PublicVar.MyParameters With {
                 .patch = "/api/v1/auth/claims",
                 .url = PublicVar.AuthSvc,
                 .body = "GET",
                 .aksi = "claim"
             }
-            Dim respon As String = Await PublicVar.fungsiAuth(reses)
+            Dim respon As String = Await PublicVar.fungsiAuth(getclaims)
             Dim obj As Object = JsonConvert.DeserializeObject(respon)
             ' The claims sit under "claims" rather than "data". The assignments below run in
             ' order, so a missing claim throws and leaves every later claim unset, along with the
@@ -323,10 +323,8 @@ Partial Public Class transaksiFix
             txKoderess.Text = PublicVar.KodeReseller
             ' The PIN and phone saved at login are read only after all claims parse. The PIN is
             ' trimmed before it is stored, but the phone is stored as read.
-            Dim pintrs As String = PublicVar.pinTersimpan
-            Dim phonee As String = My.Settings.Phone
-            PublicVar.PinTransaksi = pintrs.Trim()
-            PublicVar.phoneNumber = phonee
+            PublicVar.PinTransaksi = PublicVar.pinTersimpan.Trim()
+            PublicVar.phoneNumber = My.Settings.Phone
         Catch ex As Exception
         End Try
         Try
