@@ -100,7 +100,7 @@ Public Class ClassApi
             Dim body As String = response.Content
 
             ' Removes CRLF, CR and tab. A bare LF stays in the result.
-            Return body.ToString.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
+            Return body.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
         Catch ex As Exception
             PublicVar.ErrorLog("POST | Log Server", ex.Message(), ex.ToString)
             Return ex.Message()
@@ -193,7 +193,7 @@ Public Class ClassApi
             Dim response As RestResponse = client.Execute(request)
             Dim body As String = response.Content
 
-            Return body.ToString.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
+            Return body.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
         Catch ex As Exception
             PublicVar.ErrorLog("POST | Log Server", ex.Message(), ex.ToString)
             Return ex.Message()
@@ -220,7 +220,7 @@ Public Class ClassApi
             Dim response As RestResponse = client.Execute(request)
             Dim body As String = response.Content
 
-            Return body.ToString.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
+            Return body.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
         Catch ex As Exception
             ' PUT failures are logged under the "POST | Log Server" label.
             PublicVar.ErrorLog("POST | Log Server", ex.Message(), ex.ToString)
@@ -254,7 +254,7 @@ Public Class ClassApi
             Dim response As RestResponse = client.Execute(request)
             Dim body As String = response.Content
 
-            Return body.ToString.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
+            Return body.Replace(vbCrLf, "").Replace(vbCr, "").Replace(vbTab, "")
         Catch ex As Exception
             PublicVar.ErrorLog("POST | Log Server", ex.Message(), ex.ToString)
             Return ex.Message()

@@ -76,11 +76,11 @@ Partial Public Class UserControl10
                         ' Favourites assigned before that keep their values, the rest stay
                         ' Nothing, and the catch hides the error.
                         arr = db.readerLite("nilai").ToString().Split("|")
-                        menupilihan = arr(1).ToString
-                        menupilihan1 = arr(2).ToString
-                        menupilihan2 = arr(3).ToString
-                        menupilihan3 = arr(4).ToString
-                        menupilihan4 = arr(5).ToString
+                        menupilihan = arr(1)
+                        menupilihan1 = arr(2)
+                        menupilihan2 = arr(3)
+                        menupilihan3 = arr(4)
+                        menupilihan4 = arr(5)
                     Loop
                 End If
                 db.readerLite.Close()

@@ -26,8 +26,8 @@ Partial Public Class UserControl10
             ' The response is expected as "message|code"; a reply without "|" throws here and the
             ' click ends with the maintenance message.
             Dim res() = resp.Split("|")
-            Dim msg = res(0).ToString
-            Dim code = res(1).ToString
+            Dim msg = res(0)
+            Dim code = res(1)
             If code = "204" Then
                 ' Clicking these two buttons in this order reloads the history view after the
                 ' purchase.
@@ -40,7 +40,7 @@ Partial Public Class UserControl10
             Else
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
-                callMsgbox(msg.ToString, "Sellezo Informasi Transaksi#" + code, "infoTRX", "OKE")
+                callMsgbox(msg, "Sellezo Informasi Transaksi#" + code, "infoTRX", "OKE")
             End If
         Catch ex As Exception
             callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", "info", "OKE")

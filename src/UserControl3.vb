@@ -282,10 +282,10 @@ Public Class UserControl3
                                 If daftarOperator(i).GetValue("gangguan").ToString = "1" Then
                                     NumIcon.btnTranswhite.Text = "CLOSE"
                                     NumIcon.btnTranswhite.BackColor = System.Drawing.Color.DarkRed
-                                    NumIcon.Text = produknama.ToString.ToUpper
+                                    NumIcon.Text = produknama.ToUpper
                                 Else
                                     NumIcon.Visible = True
-                                    NumIcon.Text = produknama.ToString.ToUpper
+                                    NumIcon.Text = produknama.ToUpper
                                     NumIcon.kode.Text = kode
                                     NumIcon.btnTranswhite.Visible = False
                                 End If
@@ -413,8 +413,8 @@ Public Class UserControl3
             ' transaction form and shows the login form. Any other status refreshes history and
             ' then shows the message.
             Dim datx As String() = hasil.Split("|")
-            Dim hasil_aktivasi As String = datx(0).ToString
-            Dim statusx As String = datx(1).ToString
+            Dim hasil_aktivasi As String = datx(0)
+            Dim statusx As String = datx(1)
 
             If statusx = "204" Then
                 transaksiFix.btnRiwayat.PerformClick()
@@ -424,7 +424,7 @@ Public Class UserControl3
             Else
                 transaksiFix.btnRiwayat.PerformClick()
                 transaksiFix.btnTransaksihist.PerformClick()
-                callMsgbox(hasil_aktivasi.ToString, "Sellezo Informasi Transaksi#" + statusx, "infoTRX", "OKE")
+                callMsgbox(hasil_aktivasi, "Sellezo Informasi Transaksi#" + statusx, "infoTRX", "OKE")
             End If
 
         Catch ex As Exception

@@ -302,7 +302,7 @@ Public Class loginFix
     'cegah kode wrong input
 
     Private Sub txUser_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txUser.KeyPress
-        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(46) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then
+        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = vbBack Or e.KeyChar = vbCr) Then
             callMsgbox("Nomor Handphone hanya menerima  input dalam bentuk angka !", "Informasi", "info", "OKE")
             e.Handled = True
 
@@ -310,28 +310,28 @@ Public Class loginFix
 
     End Sub
     Private Sub txPass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPass.KeyPress
-        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(46) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then
+        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = vbBack Or e.KeyChar = vbCr) Then
             callMsgbox("Pin hanya menerima input   dalam bentuk angka !", "PeringInformasiatan", "info", "OKE")
             e.Handled = True
 
         End If
     End Sub
     Private Sub txHape_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txHape.KeyPress
-        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(46) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then
+        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = vbBack Or e.KeyChar = vbCr) Then
             callMsgbox("Nomor Handphone hanya menerima  input dalam bentuk angka !", "Informasi", "info", "OKE")
             e.Handled = True
 
         End If
     End Sub
     Private Sub txPin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txPin.KeyPress
-        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(46) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then
+        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = vbBack Or e.KeyChar = vbCr) Then
             callMsgbox("Pin hanya menerima input   dalam bentuk angka !", "Informasi", "info", "OKE")
             e.Handled = True
 
         End If
     End Sub
     Private Sub txUlangi_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txUlangi.KeyPress
-        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = Chr(46) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(13)) Then
+        If Not (IsNumeric(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = vbBack Or e.KeyChar = vbCr) Then
             callMsgbox("Pin hanya menerima input   dalam bentuk angka !", "Informasi", "info", "OKE")
             e.Handled = True
 
@@ -345,7 +345,7 @@ Public Class loginFix
 
         Try
             Me.btnDaftar.Enabled = False
-            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("NamaUsaha", Me.txUsaha.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Alamat", Me.txAlamat.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txHape.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPin.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("UlangiPin", Me.txUlangi.TextBox1.Text)})
+            data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("NamaUsaha", Me.txUsaha.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Alamat", Me.txAlamat.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txHape.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPin.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("UlangiPin", Me.txUlangi.TextBox1.Text))
             myparam = New MyParameters()
             myparam.patch = "/api/v1/auth/register"
             myparam.url = AuthSvc
@@ -416,7 +416,7 @@ Public Class loginFix
 
         Try
             Me.btnLogin.Enabled = False
-            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txUser.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPass.TextBox1.Text)})
+            data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txUser.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPass.TextBox1.Text))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.patch = "/api/v1/auth/login"
@@ -474,7 +474,7 @@ Public Class loginFix
         Dim hapi As Object
 
         Try
-            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp")})
+            data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.patch = "/api/v1/auth/sendotp"
@@ -504,7 +504,7 @@ Public Class loginFix
         Dim hapi As Object
 
         Try
-            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp")})
+            data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.patch = "/api/v1/auth/sendotp"
@@ -539,7 +539,7 @@ Public Class loginFix
         Dim objectdatas As Object
         Try
 
-            data = New Newtonsoft.Json.Linq.JObject(New Object() {New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text.Trim), New Newtonsoft.Json.Linq.JProperty("OTP", Me.txOtp.TextBox1.Text.Trim)})
+            data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text.Trim), New Newtonsoft.Json.Linq.JProperty("OTP", Me.txOtp.TextBox1.Text.Trim))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.patch = "/api/v1/auth/verifyotp"

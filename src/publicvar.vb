@@ -115,13 +115,13 @@ Module PublicVar
         Try
             For Each ctl In parent.Controls
                 If ctl.Name.Equals(ctlName) Then
-                    Return (ctl)
+                    Return ctl
                 Else
                     Dim found As Control = FindControl(ctl, ctlName)
                     If found IsNot Nothing Then Return found
                 End If
             Next
-            Return (Nothing)
+            Return Nothing
         Catch ex As Exception
         End Try
     End Function
@@ -133,7 +133,7 @@ Module PublicVar
         Dim patch As String = param.patch
         Dim datacontent As String = param.body
         Dim aks As String = param.aksi
-        Select Case aks.ToString
+        Select Case aks
             Case "login"
                 Dim client As New ClassApi
                 hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
@@ -474,7 +474,7 @@ Module PublicVar
         Dim patch As String = param.patch
         Dim datacontent As String = param.body
         Dim aks As String = param.aksi
-        Select Case aks.ToString
+        Select Case aks
             Case "getSaldo"
                 Dim client As New ClassApi
                 hasil = client.KirimGet(urlsvc & patch, False, 30000)

@@ -19,8 +19,7 @@ Partial Public Class transaksiFix
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"
-            Dim mx = Await PublicVar.fungsiAuth(mp)
-            Dim data As String = mx
+            Dim data As String = Await PublicVar.fungsiAuth(mp)
             ' Late-bound parse: the "data" member is turned back into text and parsed a second
             ' time, and its count drives the loop.
             Dim objekss = JsonConvert.DeserializeObject(data)
@@ -32,7 +31,7 @@ Partial Public Class transaksiFix
             kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
-                For x As Object = 0 To items - 1
+                For x As Integer = 0 To items - 1
                     Dim msguser = New UserControl7()
                     msguser.Name = objekss2(x).GetValue("kode_transaksi").ToString()
                     ' keterangan is expected as "product.target"; with no "." the target is left
@@ -97,8 +96,7 @@ Partial Public Class transaksiFix
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"
-            Dim mx = Await PublicVar.fungsiAuth(mp)
-            Dim data As String = mx
+            Dim data As String = Await PublicVar.fungsiAuth(mp)
             Dim info = JsonConvert.DeserializeObject(data)
             Dim datakey As String = info.GetValue("data").ToString()
             Dim info2 = JsonConvert.DeserializeObject(datakey)
@@ -106,7 +104,7 @@ Partial Public Class transaksiFix
             kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
-                For x As Object = 0 To items - 1
+                For x As Integer = 0 To items - 1
                     Dim msguser = New UserControl8()
                     msguser.Name = info2(x).GetValue("kode_transaksi").ToString()
                     msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)
@@ -144,8 +142,7 @@ Partial Public Class transaksiFix
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"
-            Dim mx = Await PublicVar.fungsiAuth(mp)
-            Dim data As String = mx
+            Dim data As String = Await PublicVar.fungsiAuth(mp)
             Dim info = JsonConvert.DeserializeObject(data)
             Dim datakey As String = info.GetValue("data").ToString()
             Dim info2 = JsonConvert.DeserializeObject(datakey)
@@ -153,7 +150,7 @@ Partial Public Class transaksiFix
             kosongkan(HalamanHistoryTransaksi)
             If items >= 1 Then
 
-                For x As Object = 0 To items - 1
+                For x As Integer = 0 To items - 1
                     Dim msguser = New UserControl8()
                     msguser.Name = info2(x).GetValue("kode_transaksi").ToString()
                     msguser.txKodeproduk.Text = info2(x).GetValue("keterangan").ToString().Split(".")(0)

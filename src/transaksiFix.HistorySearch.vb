@@ -38,7 +38,7 @@ Partial Public Class transaksiFix
                 kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
-                    For ii As Object = 0 To jumlahTagihan - 1 Step 1
+                    For ii As Integer = 0 To jumlahTagihan - 1
 
                         Dim addTagihan As New UserControl7
                         addTagihan.Name = arraysaldodata(ii).GetValue("kode_transaksi").ToString
@@ -120,7 +120,7 @@ Partial Public Class transaksiFix
                 kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
-                    For ii As Object = 0 To jumlahTagihan - 1 Step 1
+                    For ii As Integer = 0 To jumlahTagihan - 1
 
                         Dim addTagihan As New UserControl8
                         addTagihan.Name = arraysaldodata(ii).GetValue("kode_transaksi").ToString
@@ -175,7 +175,7 @@ Partial Public Class transaksiFix
                 kosongkan(HalamanHistoryTransaksi)
                 If jumlahTagihan >= 1 Then
 
-                    For ii As Object = 0 To jumlahTagihan - 1 Step 1
+                    For ii As Integer = 0 To jumlahTagihan - 1
 
                         Dim addTagihan As New UserControl8
                         addTagihan.Name = arraysaldodata(ii).GetValue("kode_transaksi").ToString
