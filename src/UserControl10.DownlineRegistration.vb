@@ -25,7 +25,7 @@ Partial Public Class UserControl10
                 )
             Dim jsonString As String = JsonConvert.SerializeObject(obj)
             Dim PAR As New MyParameters
-            PAR.patch = "/api/v1/downline"
+            PAR.path = "/api/v1/downline"
             PAR.url = apisvc
             PAR.body = jsonString
             PAR.aksi = "reffedit"

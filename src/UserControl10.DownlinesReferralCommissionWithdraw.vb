@@ -21,7 +21,7 @@ Partial Public Class UserControl10
 
         Try
             Dim myPar = New MyParameters
-            myPar.patch = "/api/v1/downline"
+            myPar.path = "/api/v1/downline"
             myPar.url = apisvc
             myPar.body = "get"
             myPar.aksi = "getProddetail"
@@ -69,7 +69,7 @@ Partial Public Class UserControl10
             Button1.Text = "Menu Profil"
 
             Dim myPar = New MyParameters
-            myPar.patch = "/api/v1/refcode"
+            myPar.path = "/api/v1/refcode"
             myPar.url = apisvc
             myPar.body = "get"
             myPar.aksi = "getProddetail"
@@ -120,7 +120,7 @@ Partial Public Class UserControl10
                     New JProperty("Pin", PinTransaksi))
                     Dim jBody = JsonConvert.SerializeObject(jObject)
                     Dim myPar = New MyParameters
-                    myPar.patch = "/api/v1/komisi/request"
+                    myPar.path = "/api/v1/komisi/request"
                     myPar.url = apisvc
                     myPar.body = jBody
                     myPar.aksi = "tukarkomisi"
@@ -151,7 +151,7 @@ Partial Public Class UserControl10
                             New JProperty("Pin", PinTransaksi))
                         Dim jBody = JsonConvert.SerializeObject(jObject)
                         Dim myPar = New MyParameters
-                        myPar.patch = "/api/v1/komisi/request"
+                        myPar.path = "/api/v1/komisi/request"
                         myPar.url = apisvc
                         myPar.body = jBody
                         myPar.aksi = "tukarkomisi"

@@ -22,7 +22,7 @@ Partial Public Class UserControl10
     Friend Async Sub UserControl10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim paramAuth As New PublicVar.MyParameters With {
-            .patch = "/api/v1/MobileMenu/Find?os=windows",
+            .path = "/api/v1/MobileMenu/Find?os=windows",
             .url = PublicVar.AdmSvc,
             .body = "GET",
             .aksi = "getMenu"
@@ -105,19 +105,18 @@ Partial Public Class UserControl10
                 ' outer catch turns into a silent stop of the whole loop.
                 If stat_value = True Then
 
-                    Dim cBT_Name As String = ""
                     Dim id_menu As String = PublicVar.MenuAll(i).GetValue("id").ToString
-                    Dim Utama = New menuTrx()
+                    Dim tile = New menuTrx()
                     ' The tile keeps the id exactly as the server sent it. Matching below is done
                     ' on a lowered, trimmed copy, so ids that differ only in case or surrounding
                     ' spaces still reach the same case.
-                    Utama.Name = id_menu
+                    tile.Name = id_menu
                     Try
 
 
                         ' The image file name uses the raw id. A missing file only leaves the tile
                         ' without an image.
-                        Utama.Button11.Image = System.Drawing.Image.FromFile(PublicVar.myPath & "image\" & id_menu & ".png")
+                        tile.Button11.Image = System.Drawing.Image.FromFile(PublicVar.myPath & "image\" & id_menu & ".png")
                     Catch ex As Exception
                     End Try
 
@@ -126,357 +125,303 @@ Partial Public Class UserControl10
                     ' is one of the saved five.
                     Select Case PublicVar.MenuAll(i).GetValue("id").ToString.ToLower().Trim()
                         Case "aktivasi-axis"
-                            cBT_Name = "AKTIVASI" & vbCrLf & "AXIS/XL"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "AKTIVASI" & vbCrLf & "AXIS/XL"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
                         Case "aktivasi-indosat"
-                            cBT_Name = "AKTIVASI" & vbCrLf & "INDOSAT"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "AKTIVASI" & vbCrLf & "INDOSAT"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
                         Case "aktivasi-telkomsel"
-                            cBT_Name = "AKTIVASI" & vbCrLf & "TELKOMSEL"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "AKTIVASI" & vbCrLf & "TELKOMSEL"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
                         Case "aktivasi-three"
-                            cBT_Name = "AKTIVASI" & vbCrLf & "THREE"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "AKTIVASI" & vbCrLf & "THREE"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
                         Case "aktivasi-smartfren"
-                            cBT_Name = "AKTIVASI" & vbCrLf & "SMARTFREN"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "AKTIVASI" & vbCrLf & "SMARTFREN"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
                         Case "voucher"
-                            cBT_Name = "CEK VOUCHER"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "aktivasi"
-                            PanelProdukaktivasi.Controls.Add(Utama)
+                            tile.Button11.Text = "CEK VOUCHER"
+                            tile.txGroup.Text = "aktivasi"
+                            PanelProdukaktivasi.Controls.Add(tile)
                             PanelProdukaktivasi.Refresh()
 
                         '------------------emoney ----------------
                         Case "gojek"
-                            cBT_Name = "GOJEK" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "GOJEK" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "grab"
-                            cBT_Name = "GRAP" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "GRAP" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "link"
-                            cBT_Name = "LINK AJA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "LINK AJA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "brizzi"
-                            cBT_Name = "BRIZZI" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "BRIZZI" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "bukalapak"
-                            cBT_Name = "BUKALAPAK" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "BUKALAPAK" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "maxim"
-                            cBT_Name = "MAXIM" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "MAXIM" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "ovo"
-                            cBT_Name = "OVO" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "OVO" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "dana"
-                            cBT_Name = "DANA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "DANA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "sakuku"
-                            cBT_Name = "SAKUKU" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "SAKUKU" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "shop"
-                            cBT_Name = "I SAKU" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "I SAKU" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "shopeepay"
-                            cBT_Name = "SHOOPEEPAY" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "SHOOPEEPAY" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "tix-id"
-                            cBT_Name = "TIX-ID" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "TIX-ID" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "cinema"
-                            cBT_Name = "CINEMA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "CINEMA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
 
                         Case "mitra-shopee"
-                            cBT_Name = "MITRA" & vbCrLf & "SHOPEE"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "MITRA" & vbCrLf & "SHOPEE"
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "tapcash"
-                            cBT_Name = "TAPCASH BNI" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "TAPCASH BNI" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
                         Case "i-saku"
-                            cBT_Name = "I-SAKU" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "emoney"
-                            panelProdukEwallet.Controls.Add(Utama)
+                            tile.Button11.Text = "I-SAKU" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "emoney"
+                            panelProdukEwallet.Controls.Add(tile)
                             panelProdukEwallet.Refresh()
 
                         'cuan
                         Case "cuan-axis"
-                            cBT_Name = "CUAN " & vbCrLf & "AXIS"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "CUAN " & vbCrLf & "AXIS"
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
                         Case "cuan-indosat"
-                            cBT_Name = "CUAN " & vbCrLf & "INDOSAT"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "CUAN " & vbCrLf & "INDOSAT"
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
                         Case "cuan-xl"
-                            cBT_Name = "CUAN " & vbCrLf & "XL"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "CUAN " & vbCrLf & "XL"
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
                         Case "digi"
-                            cBT_Name = "DIGI" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "DIGI" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
                         Case "flash-sale"
-                            cBT_Name = "FLASHSALE" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "FLASHSALE" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
                         Case "omni"
-                            cBT_Name = "OMNI" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "cuan"
-                            menuProdukCuan.Controls.Add(Utama)
+                            tile.Button11.Text = "OMNI" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "cuan"
+                            menuProdukCuan.Controls.Add(tile)
                             menuProdukCuan.Refresh()
 
                         ' Prabayar -----------------
                         Case "modem-orbit"
-                            cBT_Name = "MODEM" & vbCrLf & "ORBIT"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "MODEM" & vbCrLf & "ORBIT"
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "call-chat"
-                            cBT_Name = "TELP dan SMS" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "TELP dan SMS" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "voucher-data"
-                            cBT_Name = "VOUCHER" & vbCrLf & "DATA"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "VOUCHER" & vbCrLf & "DATA"
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "pulsa-transfer"
-                            cBT_Name = "PULSA" & vbCrLf & "TRANSFER"
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "PULSA" & vbCrLf & "TRANSFER"
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
 
 
                         Case "masa-aktif"
-                            cBT_Name = "MASA AKTIF" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "MASA AKTIF" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "pulsa"
-                            cBT_Name = "PULSA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "PULSA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "paket-data"
-                            cBT_Name = "PAKET DATA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "PAKET DATA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                         Case "p-inter"
-                            cBT_Name = "PULSA INTER" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "prabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "PULSA INTER" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "prabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
 
                             'voucher
                         Case "v-game"
-                            cBT_Name = "VOUCHER" & vbCrLf & "GAME"
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Text = "VOUCHER" & vbCrLf & "GAME"
 
                             ' Setting txGroup after adding the tile to the panel gives the same
                             ' result as setting it before.
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
-                            Utama.txGroup.Text = "prabayar"
+                            tile.txGroup.Text = "prabayar"
 
                         'Pascabayar   ------------------------
                         Case "finance"
-                            cBT_Name = "FINANCE" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "FINANCE" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "pbb"
-                            cBT_Name = "PBB" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "PBB" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "pdam"
-                            cBT_Name = "PDAM" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "PDAM" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "bpjs"
-                            cBT_Name = "BPJS" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "BPJS" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "pln"
-                            cBT_Name = "PLN" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            panelProdukPrabayar.Controls.Add(Utama)
+                            tile.Button11.Text = "PLN" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            panelProdukPrabayar.Controls.Add(tile)
                             panelProdukPrabayar.Refresh()
                             ' The PLN tile was first added to the prepaid panel. Adding it again
                             ' here moves it, so it ends up only in the postpaid panel.
-                            PanelProdukPasca.Controls.Add(Utama)
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "telkom"
-                            cBT_Name = "INDIHOME" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "INDIHOME" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "simpospaid"
-                            cBT_Name = "SIMPOSTPAID" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "SIMPOSTPAID" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "carlife"
-                            cBT_Name = "CARLIFE" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "CARLIFE" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "cbn-fiber"
-                            cBT_Name = "CBN" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "CBN" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "gas"
-                            cBT_Name = "GAS" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "GAS" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "jiwasraya"
-                            cBT_Name = "JIWASRAYA" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "JIWASRAYA" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
                         Case "tv"
-                            cBT_Name = "TV" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
-                            Utama.txGroup.Text = "pascabayar"
-                            PanelProdukPasca.Controls.Add(Utama)
+                            tile.Button11.Text = "TV" & vbCrLf & vbCrLf
+                            tile.txGroup.Text = "pascabayar"
+                            PanelProdukPasca.Controls.Add(tile)
                             PanelProdukPasca.Refresh()
 
                         'transfer
                         Case "transfer"
                             ' The transfer, travel, TV voucher, shopping voucher and WIFI ID tiles
                             ' leave txGroup at the value the tile already had.
-                            cBT_Name = "TRANSFER" & vbCrLf & "UANG"
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Text = "TRANSFER" & vbCrLf & "UANG"
 
-                            panelProdukvoucher.Controls.Add(Utama)
+                            panelProdukvoucher.Controls.Add(tile)
                             panelProdukvoucher.Refresh()
 
                         Case "travel"
-                            cBT_Name = "TIKET" & vbCrLf & "PESAWAT"
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Text = "TIKET" & vbCrLf & "PESAWAT"
 
-                            panelProdukvoucher.Controls.Add(Utama)
+                            panelProdukvoucher.Controls.Add(tile)
                             panelProdukvoucher.Refresh()
                         Case "v-other"
 
                         Case "v-tv"
-                            cBT_Name = "VOUCHER TV" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Text = "VOUCHER TV" & vbCrLf & vbCrLf
 
-                            panelProdukvoucher.Controls.Add(Utama)
+                            panelProdukvoucher.Controls.Add(tile)
                             panelProdukvoucher.Refresh()
                         Case "kupon-belanja"
-                            cBT_Name = "VOUCHER" & vbCrLf & "BELANJA"
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Text = "VOUCHER" & vbCrLf & "BELANJA"
 
-                            panelProdukvoucher.Controls.Add(Utama)
+                            panelProdukvoucher.Controls.Add(tile)
                             panelProdukvoucher.Refresh()
                         '------------------------------------------- emoney  ---------------------
                         Case "e-money"
-                            Utama.Button11.Image = System.Drawing.Image.FromFile(IO.Path.Combine(PublicVar.myPath, "image", "wifiid.png"))
-                            cBT_Name = "WIFI ID" & vbCrLf & vbCrLf
-                            Utama.Button11.Text = cBT_Name
+                            tile.Button11.Image = System.Drawing.Image.FromFile(IO.Path.Combine(PublicVar.myPath, "image", "wifiid.png"))
+                            tile.Button11.Text = "WIFI ID" & vbCrLf & vbCrLf
 
-                            panelProdukvoucher.Controls.Add(Utama)
+                            panelProdukvoucher.Controls.Add(tile)
                             panelProdukvoucher.Refresh()
                         Case "e-wallet"
 
@@ -500,7 +445,7 @@ Partial Public Class UserControl10
                             ' of the category panel it was just added to. A favourite therefore
                             ' shows only in this top row. Tiles are added in menu order, not in
                             ' the order of the five saved entries.
-                            menuPilihanTrxAtas.Controls.Add(Utama)
+                            menuPilihanTrxAtas.Controls.Add(tile)
                             menuPilihanTrxAtas.Refresh()
 
                         End If

@@ -62,7 +62,7 @@ Partial Public Class UserControl10
             Dim myparam As New PublicVar.MyParameters
             ' Only the date part of each picker is sent, and at most the first 1000 rows of type T
             ' are fetched.
-            myparam.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=T"
+            myparam.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=T"
             myparam.url = apisvc
             myparam.body = "GET"
             myparam.aksi = "GetHistori"
@@ -128,7 +128,7 @@ Partial Public Class UserControl10
 
             Dim stringdataproduk = JsonConvert.SerializeObject(dataproduk)
             Dim myparam As New PublicVar.MyParameters
-            myparam.patch = "/api/v1/refcode"
+            myparam.path = "/api/v1/refcode"
             myparam.url = apisvc
             myparam.body = stringdataproduk
             myparam.aksi = "reffedit"
@@ -173,7 +173,7 @@ Partial Public Class UserControl10
 
             Dim stringdataproduk = JsonConvert.SerializeObject(dataproduk)
             Dim myparam As New PublicVar.MyParameters
-            myparam.patch = "/api/v1/defmarkup"
+            myparam.path = "/api/v1/defmarkup"
             myparam.url = apisvc
             myparam.body = stringdataproduk
             myparam.aksi = "reffedit"

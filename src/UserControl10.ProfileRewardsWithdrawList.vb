@@ -28,7 +28,7 @@ Partial Public Class UserControl10
         Dim totPoint As Integer
         Try
             Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-            .patch = "/api/v1/cashback",
+            .path = "/api/v1/cashback",
             .url = PublicVar.apisvc,
             .body = "GET",
             .aksi = "GetReward"
@@ -45,7 +45,7 @@ Partial Public Class UserControl10
 
         Try
             Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-            .patch = "/api/v1/profile",
+            .path = "/api/v1/profile",
             .url = PublicVar.apisvc,
             .body = "GET",
             .aksi = "GetReward"
@@ -73,7 +73,7 @@ Partial Public Class UserControl10
         End Try
         Try
             Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-            .patch = "/api/v1/point",
+            .path = "/api/v1/point",
             .url = PublicVar.apisvc,
             .body = "GET",
             .aksi = "GetReward"
@@ -126,7 +126,7 @@ Partial Public Class UserControl10
     Private Async Sub Button40_Click(sender As Object, e As EventArgs) Handles Button40.Click
         Try
             Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-            .patch = "/api/v1/rewards?find=",
+            .path = "/api/v1/rewards?find=",
             .url = PublicVar.apisvc,
             .body = "GET",
             .aksi = "GetReward"
@@ -178,7 +178,7 @@ Partial Public Class UserControl10
         txNominal.Text = "Masukan nominal transaksi"
         Try
             Dim strHasil = Await PublicVar.fungsiAuth(New PublicVar.MyParameters() With {
-                .patch = "/api/v1/product/operator/TRF-DANA/products",
+                .path = "/api/v1/product/operator/TRF-DANA/products",
                 .url = PublicVar.apisvc,
                 .body = "get",
                 .aksi = "getProddetail"

@@ -21,7 +21,7 @@ Public Class UserControl11
                 Dim part1 = New JObject(New JProperty("code", Me.txKodereward.Text), New JProperty("points", Integer.Parse(Me.txPoinreward.Text)), New JProperty("name", Me.txNamareward.Text))
                 Dim payload = JsonConvert.SerializeObject(part1)
                 Dim Req As New PublicVar.MyParameters()
-                Req.patch = "/api/v1/rewards"
+                Req.path = "/api/v1/rewards"
                 Req.url = PublicVar.apisvc
                 Req.body = payload
                 Req.aksi = "tukarpoin"
@@ -33,7 +33,7 @@ Public Class UserControl11
                     Dim dev = New JObject(New JProperty("code", Me.txKodereward.Text))
                     Dim payload2 = JsonConvert.SerializeObject(dev)
                     Dim Req2 As New PublicVar.MyParameters()
-                    Req2.patch = "/api/v1/rewards/redeem"
+                    Req2.path = "/api/v1/rewards/redeem"
                     Req2.url = PublicVar.apisvc
                     Req2.body = payload2
                     Req2.aksi = "reedempoin"

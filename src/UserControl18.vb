@@ -39,7 +39,7 @@ Public Class UserControl18
         KONFIRMASITRX.Visible = False
         For Each operasi In GetOperator(kategori)
             Dim par As New PublicVar.MyParameters
-            par.patch = "/api/v1/product/operator/" & operasi.GetValue("kode").ToString & "/products"
+            par.path = "/api/v1/product/operator/" & operasi.GetValue("kode").ToString & "/products"
             par.url = apisvc
             par.body = "GET"
             par.aksi = "getProd"

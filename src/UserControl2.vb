@@ -24,7 +24,7 @@ Public Class UserControl2
                 Dim param As New MyParameters()
                 ' kode is a hidden TextBox, and its text goes into the URL path as is. An empty
                 ' kode yields ".../operator//products".
-                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.path = "/api/v1/product/operator/" & kode.Text & "/products"
                 param.url = apisvc
                 param.body = "get"
                 param.aksi = "getProddetail"
@@ -57,7 +57,7 @@ Public Class UserControl2
                         Dim bodyData As String = JsonConvert.SerializeObject(dataSend2)
 
                         Dim param2 As New MyParameters()
-                        param2.patch = "/api/v1/ppob/buy"
+                        param2.path = "/api/v1/ppob/buy"
                         param2.url = apisvc
                         param2.body = bodyData
                         param2.aksi = "RequestBuy"
@@ -75,7 +75,7 @@ Public Class UserControl2
                         ' keeps repainting.
                         Try
                             Dim param4 As New MyParameters()
-                            param4.patch = "/api/v1/ppob/buy/" & jsonbuy2
+                            param4.path = "/api/v1/ppob/buy/" & jsonbuy2
                             param4.url = apisvc
                             param4.body = "get"
                             param4.aksi = "Getbuydata"
@@ -109,7 +109,7 @@ Public Class UserControl2
                 transaksiFix.txHeadertrx.Text = "PLN TOKEN" & " - " & Label1.Text.ToUpper
                 Dim param As New MyParameters()
 
-                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.path = "/api/v1/product/operator/" & kode.Text & "/products"
                 param.url = apisvc
                 param.body = "get"
 
@@ -222,7 +222,7 @@ Public Class UserControl2
 
                 Dim param As New MyParameters()
 
-                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.path = "/api/v1/product/operator/" & kode.Text & "/products"
                 param.url = apisvc
                 param.body = "get"
 
@@ -302,7 +302,7 @@ Public Class UserControl2
 
                 Dim param As New MyParameters()
 
-                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.path = "/api/v1/product/operator/" & kode.Text & "/products"
                 param.url = apisvc
                 param.body = "get"
 
@@ -372,7 +372,7 @@ Public Class UserControl2
                 transaksiFix.Transaksiprepaid.ResetUc()
                 Dim param As New MyParameters()
 
-                param.patch = "/api/v1/product/operator/" & kode.Text & "/products"
+                param.path = "/api/v1/product/operator/" & kode.Text & "/products"
                 param.url = apisvc
                 param.body = "get"
 

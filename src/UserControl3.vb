@@ -53,7 +53,7 @@ Public Class UserControl3
             Dim dataOperator As String
             Dim namaIcon As Object
             Dim par As New PublicVar.MyParameters
-            par.patch = "/api/v1/product/category/" + kategoriProduk + "/operators"
+            par.path = "/api/v1/product/category/" + kategoriProduk + "/operators"
 
             par.url = apisvc
             par.body = "GET"
@@ -197,7 +197,7 @@ Public Class UserControl3
                         ' old tiles instead of stacking onto them.
                         ResetUc()
                         Dim par As New PublicVar.MyParameters
-                        par.patch = "/api/v1/product/category/PREPAID/operators?prefix=" + prefix
+                        par.path = "/api/v1/product/category/PREPAID/operators?prefix=" + prefix
 
                         par.url = apisvc
                         par.body = "GET"
@@ -244,17 +244,17 @@ Public Class UserControl3
                         ' The first matching keyword decides the category path. A header
                         ' containing two keywords uses whichever is tested first.
                         If transaksiFix.txHeadertrx.Text.ToLower.Contains("paket data") Then
-                            par.patch = "/api/v1/product/category/internet/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/internet/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("telepon dan sms") Then
-                            par.patch = "/api/v1/product/category/sms-telp/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/sms-telp/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("voucher data") Then
-                            par.patch = "/api/v1/product/category/vinternet/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/vinternet/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") Then
-                            par.patch = "/api/v1/product/category/maktif/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/maktif/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("pulsa transfer") Then
-                            par.patch = "/api/v1/product/category/pres/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/pres/operators?prefix=" + prefix
                         ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("orbit") Then
-                            par.patch = "/api/v1/product/category/orbit/operators?prefix=" + prefix
+                            par.path = "/api/v1/product/category/orbit/operators?prefix=" + prefix
                         End If
 
                         par.url = apisvc

@@ -38,7 +38,7 @@ Public Class UserControl6
     Sub CekTagPPOB(kode As String, nama As String)
         Try
             Dim par As New MyParameters()
-            par.patch = "/api/v1/product/operator/" & kode & "/products"
+            par.path = "/api/v1/product/operator/" & kode & "/products"
             par.url = apisvc
             par.body = "get"
             par.aksi = "getProd"
@@ -75,13 +75,13 @@ Public Class UserControl6
                 New JProperty("Pin", PinTransaksi.Trim()),
                 New JProperty("VoucherCode", "")}
             Dim param As New MyParameters()
-            param.patch = "/api/v1/ppob/buy"
+            param.path = "/api/v1/ppob/buy"
             param.url = apisvc
             param.body = JsonConvert.SerializeObject(dataSend)
             param.aksi = "RequestBuy"
             Dim idCek = JsonConvert.DeserializeObject(Await fungsiAuth(param)).getvalue("data").ToString
             Dim param2 As New MyParameters()
-            param2.patch = "/api/v1/ppob/buy/" & idCek
+            param2.path = "/api/v1/ppob/buy/" & idCek
             param2.url = apisvc
             param2.body = "get"
             param2.aksi = "Getbuydata"

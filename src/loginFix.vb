@@ -347,7 +347,7 @@ Public Class loginFix
             Me.btnDaftar.Enabled = False
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("NamaUsaha", Me.txUsaha.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Alamat", Me.txAlamat.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txHape.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPin.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("UlangiPin", Me.txUlangi.TextBox1.Text))
             myparam = New MyParameters()
-            myparam.patch = "/api/v1/auth/register"
+            myparam.path = "/api/v1/auth/register"
             myparam.url = AuthSvc
             myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "daftar"
@@ -419,7 +419,7 @@ Public Class loginFix
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txUser.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPass.TextBox1.Text))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
-            myparam.patch = "/api/v1/auth/login"
+            myparam.path = "/api/v1/auth/login"
             myparam.url = AuthSvc
             myparam.body = bodyhapti
             myparam.aksi = "login"
@@ -477,7 +477,7 @@ Public Class loginFix
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
-            myparam.patch = "/api/v1/auth/sendotp"
+            myparam.path = "/api/v1/auth/sendotp"
             myparam.url = AuthSvc
             myparam.body = bodyhapti
             myparam.aksi = "selectsender"
@@ -507,7 +507,7 @@ Public Class loginFix
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
-            myparam.patch = "/api/v1/auth/sendotp"
+            myparam.path = "/api/v1/auth/sendotp"
             myparam.url = AuthSvc
             myparam.body = bodyhapti
             myparam.aksi = "selectsender"
@@ -542,7 +542,7 @@ Public Class loginFix
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text.Trim), New Newtonsoft.Json.Linq.JProperty("OTP", Me.txOtp.TextBox1.Text.Trim))
             bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
-            myparam.patch = "/api/v1/auth/verifyotp"
+            myparam.path = "/api/v1/auth/verifyotp"
             myparam.url = AuthSvc
             myparam.body = bodyhapti
             myparam.aksi = "verify"
@@ -555,7 +555,7 @@ Public Class loginFix
                 Try
                     'claim request value
                     valueclaim = New MyParameters()
-                    valueclaim.patch = "/api/v1/auth/claims"
+                    valueclaim.path = "/api/v1/auth/claims"
 
                     valueclaim.url = AuthSvc
                     valueclaim.body = "GET"

@@ -9,7 +9,7 @@ Module PublicVar
 #Region "parameter di kirim serta request"
 
     Public Class MyParameters
-        Public Property patch As String
+        Public Property path As String
         Public Property url As String
         Public Property body As String
         Public Property aksi As String
@@ -130,43 +130,43 @@ Module PublicVar
         Dim param As MyParameters = datafungsiapihost
 
         Dim urlsvc As String = param.url
-        Dim patch As String = param.patch
+        Dim path As String = param.path
         Dim datacontent As String = param.body
         Dim aks As String = param.aksi
         Select Case aks
             Case "login"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "selectsender"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "verify"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "daftar"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "claim"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getSlider"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getBroadcast"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getNews"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getMenu"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getProd"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getProdukall"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
 
             Case Else
 
@@ -295,7 +295,7 @@ Module PublicVar
         Dim objekjsonsaldo As Object = Nothing
         Try
             Dim pars As New MyParameters
-            pars.patch = "/api/v1/balance"
+            pars.path = "/api/v1/balance"
             pars.url = apisvc
             pars.body = "GET"
             pars.aksi = "getSaldo"
@@ -332,7 +332,7 @@ Module PublicVar
 
             Dim jsonStr As String = JsonConvert.SerializeObject(obj_json)
             Dim param2 As New MyParameters
-            param2.patch = "/api/v1/ppob/buy"
+            param2.path = "/api/v1/ppob/buy"
             param2.url = apisvc
             param2.body = jsonStr
             param2.aksi = "RequestBuy"
@@ -347,7 +347,7 @@ Module PublicVar
 
             Try
                 Dim param3 As New MyParameters
-                param3.patch = "/api/v1/ppob/buy/" & TRXID
+                param3.path = "/api/v1/ppob/buy/" & TRXID
                 param3.url = apisvc
                 param3.body = "get"
                 param3.aksi = "Getbuydata"
@@ -414,7 +414,7 @@ Module PublicVar
     ''' </summary>
     Public Function GetOperator(kategori As String) As Object
         Dim par As New MyParameters
-        par.patch = "/api/v1/product/category/" + kategori + "/operators"
+        par.path = "/api/v1/product/category/" + kategori + "/operators"
         par.url = apisvc
         par.body = "GET"
         par.aksi = "getProd"
@@ -471,77 +471,77 @@ Module PublicVar
 
 
         Dim urlsvc As String = param.url
-        Dim patch As String = param.patch
+        Dim path As String = param.path
         Dim datacontent As String = param.body
         Dim aks As String = param.aksi
         Select Case aks
             Case "getSaldo"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "GetAlfaLK"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "RequestBuy"
                 Dim client As New ClassApi
-                hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPostTRX(urlsvc & path, datacontent, False, 30000)
             Case "tukarkomisi"
                 Dim client As New ClassApi
-                hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPostTRX(urlsvc & path, datacontent, False, 30000)
             Case "reedempoin"
                 Dim client As New ClassApi
-                hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPostTRX(urlsvc & path, datacontent, False, 30000)
             Case "tukarpoin"
                 Dim client As New ClassApi
-                hasil = client.Kirimput(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.Kirimput(urlsvc & path, datacontent, False, 30000)
             Case "login"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "Getbuydata"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "reffedit"
                 Dim client As New ClassApi
-                hasil = client.KirimPostTRX(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPostTRX(urlsvc & path, datacontent, False, 30000)
             Case "GetHistori"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "selectsender"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "verify"
                 Dim client As New ClassApi
-                hasil = client.KirimPost(urlsvc & patch, datacontent, False, 30000)
+                hasil = client.KirimPost(urlsvc & path, datacontent, False, 30000)
             Case "claim"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getSlider"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getBroadcast"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getNews"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getMenu"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getProd"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getProdukall"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case "getProddetail"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
 
             Case "GetAlfaFP"
                 Dim client As New ClassApi
-                hasil = client.KirimGetFP(urlsvc & patch, False, 30000)
+                hasil = client.KirimGetFP(urlsvc & path, False, 30000)
             Case "GetReward"
                 Dim client As New ClassApi
-                hasil = client.KirimGet(urlsvc & patch, False, 30000)
+                hasil = client.KirimGet(urlsvc & path, False, 30000)
             Case Else
 
         End Select

@@ -298,7 +298,7 @@ Public Class topup
         Try
 
             Dim paramsaldo As New MyParameters
-            paramsaldo.patch = "/api/v1/balance"
+            paramsaldo.path = "/api/v1/balance"
             paramsaldo.url = apisvc
             paramsaldo.body = "GET"
             paramsaldo.aksi = "getSaldo"
@@ -344,7 +344,7 @@ Public Class topup
                 Dim joStringPost As String = JsonConvert.SerializeObject(joPost)
 
                 Dim paramPost As New MyParameters
-                paramPost.patch = "/api/v1/topup/request"
+                paramPost.path = "/api/v1/topup/request"
                 paramPost.url = apisvc
                 paramPost.body = joStringPost
                 paramPost.aksi = "RequestBuy"
@@ -356,7 +356,7 @@ Public Class topup
                 Await Task.Delay(5000)
                 Try
                     Dim paramPOSGETDATA As New MyParameters
-                    paramPOSGETDATA.patch = "/api/v1/topup/request/" & jsonString
+                    paramPOSGETDATA.path = "/api/v1/topup/request/" & jsonString
                     paramPOSGETDATA.url = apisvc
                     paramPOSGETDATA.body = "get"
                     paramPOSGETDATA.aksi = "Getbuydata"
@@ -412,7 +412,7 @@ Public Class topup
             ElseIf BTNPILIHAN2.Visible = True Then
                 Dim param2 As New MyParameters
 
-                param2.patch = "/api/faspay?phone=" & phoneNumber & "&transid=" & Now.ToString("yyMMddHHmmss") & "-" & KodeReseller & "&bank=ALFA&amount=" & txNominal.Text.Trim() & "&charge=5000"
+                param2.path = "/api/faspay?phone=" & phoneNumber & "&transid=" & Now.ToString("yyMMddHHmmss") & "-" & KodeReseller & "&bank=ALFA&amount=" & txNominal.Text.Trim() & "&charge=5000"
                 param2.url = "http://gateway.example:8989"
                 param2.body = "get"
                 param2.aksi = "GetAlfaFP"
@@ -440,7 +440,7 @@ Public Class topup
                     Dim pushinputString As String = JsonConvert.SerializeObject(pushinput)
                     Dim param6 As New MyParameters
 
-                    param6.patch = "/sellezo/linkqu/creatertl/json"
+                    param6.path = "/sellezo/linkqu/creatertl/json"
                     param6.url = "http://link.gateway.example:17088"
                     param6.body = pushinputString
                     param6.aksi = "GetAlfaLK"
@@ -508,7 +508,7 @@ Public Class topup
                     Dim pushinputString As String = JsonConvert.SerializeObject(pushinput)
                     Dim param6 As New MyParameters
 
-                    param6.patch = "/sellezo/linkqu/creatertl/json"
+                    param6.path = "/sellezo/linkqu/creatertl/json"
                     param6.url = "http://link.gateway.example:17088"
                     param6.body = pushinputString
                     param6.aksi = "GetAlfaLK"

@@ -15,7 +15,7 @@ Partial Public Class transaksiFix
             Dim mp As New PublicVar.MyParameters()
             ' Only one page is requested (skip=0, take=500), so entries beyond the first 500 in
             ' the range are not shown.
-            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=500&skip=0&type=T"
+            mp.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=500&skip=0&type=T"
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"
@@ -92,7 +92,7 @@ Partial Public Class transaksiFix
         Try
             txHeadertrx.Text = "Mutasi Transfer Saldo"
             Dim mp As New PublicVar.MyParameters()
-            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=2"
+            mp.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=2"
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"
@@ -138,7 +138,7 @@ Partial Public Class transaksiFix
             txHeadertrx.Text = "Mutasi Saldo"
             Dim mp As New PublicVar.MyParameters()
             ' type is sent empty so that all balance movement types are listed.
-            mp.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type="
+            mp.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type="
             mp.url = PublicVar.apisvc
             mp.body = "GET"
             mp.aksi = "GetHistori"

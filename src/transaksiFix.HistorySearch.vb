@@ -19,7 +19,7 @@ Partial Public Class transaksiFix
                 Dim p As New MyParameters
                 ' Dates are sent as yyyy-MM-dd. With skip=0 and take=500, only the first 500
                 ' entries are loaded and no further page is requested.
-                p.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=500&skip=0&type=T"
+                p.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=500&skip=0&type=T"
 
                 p.url = apisvc
                 p.body = "GET"
@@ -105,7 +105,7 @@ Partial Public Class transaksiFix
                 Dim p As New MyParameters
                 ' Transfer mutations use type=2 and take up to 1000 entries. Only the code part of
                 ' the description is used, so a description without a dot is accepted here.
-                p.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=2"
+                p.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type=2"
 
                 p.url = apisvc
                 p.body = "GET"
@@ -160,7 +160,7 @@ Partial Public Class transaksiFix
             Try
                 Dim p As New MyParameters
                 ' The type parameter is sent with no value, with take up to 1000.
-                p.patch = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type="
+                p.path = "/api/v1/balance/history?from=" & tglawalmutasi.Value.ToString("yyyy-MM-dd") & "&to=" & tglakhirmutasi.Value.ToString("yyyy-MM-dd") & "&take=1000&skip=0&type="
 
                 p.url = apisvc
                 p.body = "GET"

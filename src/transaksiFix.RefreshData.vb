@@ -15,7 +15,7 @@ Partial Public Class transaksiFix
 	Public Async Function perbaharuidata() As Task(Of String)
         Try
             Dim getmenu = New PublicVar.MyParameters With {
-                .patch = "/api/v1/MobileMenu/Find?os=windows",
+                .path = "/api/v1/MobileMenu/Find?os=windows",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getMenu"
@@ -33,7 +33,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getsaldo = New PublicVar.MyParameters With {
-                .patch = "/api/v1/balance",
+                .path = "/api/v1/balance",
                 .url = PublicVar.apisvc,
                 .body = "GET",
                 .aksi = "getSaldo"
@@ -48,7 +48,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getSlider = New PublicVar.MyParameters With {
-                .patch = "/api/v1/AdminSetting/splashscreen?category=home",
+                .path = "/api/v1/AdminSetting/splashscreen?category=home",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getSlider"
@@ -150,7 +150,7 @@ Partial Public Class transaksiFix
             ' The window starts at midnight two days before the current local date. A call made on
             ' the 10th asks for messages from the 8th at 00:00.
             Dim getBroadcast = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=notif",
+                .path = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=notif",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getBroadcast"
@@ -164,7 +164,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getBroadcast = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=outbox",
+                .path = "/api/v1/Broadcast?from=" & Now.AddDays(-2).ToString("yyyy-MM-dd 00:00", Globalization.CultureInfo.InvariantCulture) & "&bctype=outbox",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getBroadcast"
@@ -178,7 +178,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getMarquee = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Marquee/find",
+                .path = "/api/v1/Marquee/find",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getBroadcast"
@@ -236,7 +236,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getnews = New PublicVar.MyParameters With {
-                .patch = "/api/v1/Post/get?category=news",
+                .path = "/api/v1/Post/get?category=news",
                 .url = PublicVar.AdmSvc,
                 .body = "GET",
                 .aksi = "getNews"
@@ -299,7 +299,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim getclaims = New PublicVar.MyParameters With {
-                .patch = "/api/v1/auth/claims",
+                .path = "/api/v1/auth/claims",
                 .url = PublicVar.AuthSvc,
                 .body = "GET",
                 .aksi = "claim"
@@ -329,7 +329,7 @@ Partial Public Class transaksiFix
         End Try
         Try
             Dim produkAll = New PublicVar.MyParameters With {
-                .patch = "/api/v1/product/catalog",
+                .path = "/api/v1/product/catalog",
                 .url = PublicVar.apisvc,
                 .body = "GET",
                 .aksi = "getProdukall"

@@ -14,7 +14,7 @@ Partial Public Class transaksiFix
     Private Async Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         Try
             Dim data As New PublicVar.MyParameters With {
-                .patch = "/api/v1/Voucher",
+                .path = "/api/v1/Voucher",
                 .url = PublicVar.AdmSvc,
                 .body = "get",
                 .aksi = "getProddetail"
