@@ -208,7 +208,7 @@ Partial Public Class UserControl10
                     ' The control name carries the product code, so a card can be looked up by its
                     ' code.
                     uc.Name = MyJsonarray(x).GetValue("kode").ToString
-                    uc.txNamaPeoduk.Text = "REGGULER" + " " + MyJsonarray(x).GetValue("nama").ToString.ToUpper
+                    uc.txNamaProduk.Text = "REGGULER" + " " + MyJsonarray(x).GetValue("nama").ToString.ToUpper
                     uc.TextBox1.Text = "Rp " + MyJsonarray(x).GetValue("harga").ToString
                     uc.TextBox2.Text = MyJsonarray(x).GetValue("poin").ToString + " POIN"
                     Dim gangguan As String = MyJsonarray(x).getvalue("gangguan").ToString

@@ -18,30 +18,30 @@ Public Class UserControl11
             Try
                 ' The reward code comes from the hidden txKodereward box, so it must be filled
                 ' before the tile is used.
-                Dim part1 = New JObject(New JProperty("code", Me.txKodereward.Text), New JProperty("points", Integer.Parse(Me.txPoinreward.Text)), New JProperty("name", Me.txNamareward.Text))
-                Dim payload = JsonConvert.SerializeObject(part1)
+                Dim jsonTukar = New JObject(New JProperty("code", Me.txKodereward.Text), New JProperty("points", Integer.Parse(Me.txPoinreward.Text)), New JProperty("name", Me.txNamareward.Text))
+                Dim payload = JsonConvert.SerializeObject(jsonTukar)
                 Dim Req As New PublicVar.MyParameters()
                 Req.path = "/api/v1/rewards"
                 Req.url = PublicVar.apisvc
                 Req.body = payload
                 Req.aksi = "tukarpoin"
-                Dim strconttrx_code As String = Await PublicVar.fungsiAuth(Req)
-                Dim rpon_trx_code = JsonConvert.DeserializeObject(strconttrx_code)
+                Dim hasilTukar As String = Await PublicVar.fungsiAuth(Req)
+                Dim jsonHasilTukar = JsonConvert.DeserializeObject(hasilTukar)
                 ' Redeem is sent only after the exchange call answers "200". A reply without
                 ' statusCode throws and is reported by the Catch.
-                If rpon_trx_code.GetValue("statusCode").ToString = "200" Then
-                    Dim dev = New JObject(New JProperty("code", Me.txKodereward.Text))
-                    Dim payload2 = JsonConvert.SerializeObject(dev)
+                If jsonHasilTukar.GetValue("statusCode").ToString = "200" Then
+                    Dim jsonRedeem = New JObject(New JProperty("code", Me.txKodereward.Text))
+                    Dim payload2 = JsonConvert.SerializeObject(jsonRedeem)
                     Dim Req2 As New PublicVar.MyParameters()
                     Req2.path = "/api/v1/rewards/redeem"
                     Req2.url = PublicVar.apisvc
                     Req2.body = payload2
                     Req2.aksi = "reedempoin"
-                    Dim strconttrxredem_code As String = Await PublicVar.fungsiAuth(Req2)
-                    Dim rponredem_trx_code = JsonConvert.DeserializeObject(strconttrxredem_code)
-                    If rponredem_trx_code.GetValue("statusCode").ToString = "200" Then
+                    Dim hasilRedeem As String = Await PublicVar.fungsiAuth(Req2)
+                    Dim jsonHasilRedeem = JsonConvert.DeserializeObject(hasilRedeem)
+                    If jsonHasilRedeem.GetValue("statusCode").ToString = "200" Then
                         PublicVar.callMsgbox("Poin anda berhasil di tukarkan,Silahkan hubungi CS Sellezo Pulsa!", "Tukar poin sukses", "info", "OKE")
-                    ElseIf rponredem_trx_code.GetValue("statusCode").ToString = "400" Then
+                    ElseIf jsonHasilRedeem.GetValue("statusCode").ToString = "400" Then
                         ' A 400 from redeem shows the same message as the local points check.
                         PublicVar.callMsgbox(vbNewLine & vbNewLine & "Poin anda tidak cukup untuk di tukarkan !", "Tukar poin info", "info", "OKE")
                     Else

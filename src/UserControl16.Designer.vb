@@ -23,7 +23,7 @@ Partial Class UserControl16
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
-        Me.HalamanDetaiTrx = New System.Windows.Forms.Panel()
+        Me.HalamanDetailTrx = New System.Windows.Forms.Panel()
         Me.cmbsaldoakhir = New System.Windows.Forms.ComboBox()
         Me.cmbkodetransaksi = New System.Windows.Forms.ComboBox()
         Me.cmbhargajual = New System.Windows.Forms.ComboBox()
@@ -74,38 +74,38 @@ Partial Class UserControl16
         Me.Label19 = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
-        Me.HalamanDetaiTrx.SuspendLayout()
+        Me.HalamanDetailTrx.SuspendLayout()
         Me.Panel3.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.HalamanSetting.SuspendLayout()
         Me.Panel7.SuspendLayout()
         Me.SuspendLayout()
         '
-        'HalamanDetaiTrx
+        'HalamanDetailTrx
         '
-        Me.HalamanDetaiTrx.BackgroundImage = My.Resources.Resources.Rectangle_241
-        Me.HalamanDetaiTrx.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbsaldoakhir)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbkodetransaksi)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbhargajual)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbtanggal)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbkoderes)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbpoinproduk)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbnamaproduk)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbsn)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbstatus)
-        Me.HalamanDetaiTrx.Controls.Add(Me.Panel5)
-        Me.HalamanDetaiTrx.Controls.Add(Me.Panel3)
-        Me.HalamanDetaiTrx.Controls.Add(Me.Panel2)
-        Me.HalamanDetaiTrx.Controls.Add(Me.Label2)
-        Me.HalamanDetaiTrx.Controls.Add(Me.cmbKet)
-        Me.HalamanDetaiTrx.Controls.Add(Me.Label1)
-        Me.HalamanDetaiTrx.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HalamanDetaiTrx.Location = New System.Drawing.Point(0, 0)
-        Me.HalamanDetaiTrx.Name = "HalamanDetaiTrx"
-        Me.HalamanDetaiTrx.Size = New System.Drawing.Size(402, 612)
-        Me.HalamanDetaiTrx.TabIndex = 0
-        Me.HalamanDetaiTrx.Visible = False
+        Me.HalamanDetailTrx.BackgroundImage = My.Resources.Resources.Rectangle_241
+        Me.HalamanDetailTrx.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbsaldoakhir)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbkodetransaksi)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbhargajual)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbtanggal)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbkoderes)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbpoinproduk)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbnamaproduk)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbsn)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbstatus)
+        Me.HalamanDetailTrx.Controls.Add(Me.Panel5)
+        Me.HalamanDetailTrx.Controls.Add(Me.Panel3)
+        Me.HalamanDetailTrx.Controls.Add(Me.Panel2)
+        Me.HalamanDetailTrx.Controls.Add(Me.Label2)
+        Me.HalamanDetailTrx.Controls.Add(Me.cmbKet)
+        Me.HalamanDetailTrx.Controls.Add(Me.Label1)
+        Me.HalamanDetailTrx.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.HalamanDetailTrx.Location = New System.Drawing.Point(0, 0)
+        Me.HalamanDetailTrx.Name = "HalamanDetailTrx"
+        Me.HalamanDetailTrx.Size = New System.Drawing.Size(402, 612)
+        Me.HalamanDetailTrx.TabIndex = 0
+        Me.HalamanDetailTrx.Visible = False
         '
         'cmbsaldoakhir
         '
@@ -729,13 +729,13 @@ Partial Class UserControl16
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Controls.Add(Me.HalamanDetaiTrx)
+        Me.Controls.Add(Me.HalamanDetailTrx)
         Me.Controls.Add(Me.HalamanSetting)
         Me.DoubleBuffered = True
         Me.Name = "UserControl16"
         Me.Size = New System.Drawing.Size(402, 612)
-        Me.HalamanDetaiTrx.ResumeLayout(False)
-        Me.HalamanDetaiTrx.PerformLayout()
+        Me.HalamanDetailTrx.ResumeLayout(False)
+        Me.HalamanDetailTrx.PerformLayout()
         Me.Panel3.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.Panel4.PerformLayout()
@@ -747,7 +747,7 @@ Partial Class UserControl16
 
     End Sub
 
-    Friend WithEvents HalamanDetaiTrx As Panel
+    Friend WithEvents HalamanDetailTrx As Panel
     Friend WithEvents cmbKet As ComboBox
     Friend WithEvents Label1 As Label
     Friend WithEvents Panel3 As Panel

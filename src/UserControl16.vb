@@ -10,11 +10,11 @@ Public Class UserControl16
     ''' </summary>
     Public fileSetting As String = IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
     Private Sub UserControl16_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.HalamanDetaiTrx.Visible = True
+        Me.HalamanDetailTrx.Visible = True
     End Sub
 
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
-        Me.HalamanDetaiTrx.Visible = True
+        Me.HalamanDetailTrx.Visible = True
         Me.HalamanSetting.Visible = False
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -24,7 +24,7 @@ Public Class UserControl16
     End Sub
     Private Async Sub cmbKet_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbKet.SelectedIndexChanged
 
-        Dim Str As String
+        Dim kodeProduk As String
         ' The hidden combo boxes are parallel lists to cmbKet. Each must hold an item at the
         ' selected index, in the same order, or the lookup throws.
         detailtrx.UserControl161.txStatus.Text = Me.cmbstatus.Items(cmbKet.SelectedIndex)
@@ -47,14 +47,14 @@ Public Class UserControl16
 
         ' The product code is the text before the first dot, and the destination is the text after
         ' it. Without a dot, the receipt shows an empty destination.
-        Str = Me.cmbKet.Text.Split(".")(0)
+        kodeProduk = Me.cmbKet.Text.Split(".")(0)
 
         Try
             detailtrx.cmbOrientation.Items.Clear()
             detailtrx.CmbStruk.Items.Clear()
             ' Codes containing BYR also offer the Landscape and Pembayaran options. All others get
             ' only Potrait and Penjualan.
-            If Not (Str.ToUpper.Contains("BYR")) Then
+            If Not (kodeProduk.ToUpper.Contains("BYR")) Then
                 detailtrx.cmbOrientation.Items.Add("Potrait")
                 detailtrx.CmbStruk.Items.Add("Penjualan")
                 detailtrx.CmbStruk.SelectedIndex = 0

@@ -145,7 +145,7 @@ Public Class UserControl2
                         ' The tile's Name carries the product code, while the visible texts carry
                         ' name, price and points.
                         UserControl4.Name = jsondt4(baris).GetValue("kode").ToString
-                        UserControl4.txNamaPeoduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
+                        UserControl4.txNamaProduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
                         UserControl4.TextBox1.Text = "Rp" & " " & jsondt4(baris).GetValue("harga").ToString
                         UserControl4.TextBox2.Text = jsondt4(baris).GetValue("poin").ToString & " POIN"
 
@@ -253,7 +253,7 @@ Public Class UserControl2
                         Dim UserControl4 As New UserControl4()
 
                         UserControl4.Name = jsondt4(baris).GetValue("kode").ToString
-                        UserControl4.txNamaPeoduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
+                        UserControl4.txNamaProduk.Text = "REGGULER" & " " & jsondt4(baris).GetValue("nama").ToString.ToUpper
                         UserControl4.TextBox1.Text = "Rp" & " " & jsondt4(baris).GetValue("harga").ToString
                         UserControl4.TextBox2.Text = jsondt4(baris).GetValue("poin").ToString & " POIN"
 

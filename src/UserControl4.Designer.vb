@@ -19,18 +19,18 @@ Partial Class UserControl4
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Me.txNamaPeoduk = New System.Windows.Forms.Label()
+        Me.txNamaProduk = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
-        'txNamaPeoduk
+        'txNamaProduk
         '
-        Me.txNamaPeoduk.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txNamaPeoduk.Location = New System.Drawing.Point(10, 6)
-        Me.txNamaPeoduk.Name = "txNamaPeoduk"
-        Me.txNamaPeoduk.Size = New System.Drawing.Size(170, 32)
-        Me.txNamaPeoduk.TabIndex = 0
+        Me.txNamaProduk.Font = New System.Drawing.Font("Times New Roman", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txNamaProduk.Location = New System.Drawing.Point(10, 6)
+        Me.txNamaProduk.Name = "txNamaProduk"
+        Me.txNamaProduk.Size = New System.Drawing.Size(170, 32)
+        Me.txNamaProduk.TabIndex = 0
         '
         'TextBox1
         '
@@ -59,7 +59,7 @@ Partial Class UserControl4
         Me.BackColor = System.Drawing.Color.White
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.txNamaPeoduk)
+        Me.Controls.Add(Me.txNamaProduk)
         Me.Name = "UserControl4"
         Me.Size = New System.Drawing.Size(190, 62)
         Me.ResumeLayout(False)
@@ -67,7 +67,7 @@ Partial Class UserControl4
 
     End Sub
 
-    Public WithEvents txNamaPeoduk As Label
+    Public WithEvents txNamaProduk As Label
     Public WithEvents TextBox1 As TextBox
     Public WithEvents TextBox2 As TextBox
 End Class

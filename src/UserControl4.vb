@@ -3,8 +3,8 @@
 ''' hidden tampungantrx (or txTampungantrx) box of the page that holds the tile.
 ''' </summary>
 Public Class UserControl4
-    Private Sub UserControl4_Click(sender As Object, e As EventArgs) Handles Me.Click, txNamaPeoduk.Click, TextBox1.Click, TextBox2.Click
-        PilihProduk(Me, txNamaPeoduk.Text.Replace("REGGULER ", ""), TextBox1.Text, TextBox2.Text)
+    Private Sub UserControl4_Click(sender As Object, e As EventArgs) Handles Me.Click, txNamaProduk.Click, TextBox1.Click, TextBox2.Click
+        PilihProduk(Me, txNamaProduk.Text.Replace("REGGULER ", ""), TextBox1.Text, TextBox2.Text)
     End Sub
 
     Public Shared Sub PilihProduk(tile As Control, nama As String, harga As String, poin As String)

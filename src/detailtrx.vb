@@ -37,7 +37,7 @@ Public Class detailtrx
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Swaps which of UserControl161's two panels is visible.
         UserControl161.HalamanSetting.Visible = True
-        UserControl161.HalamanDetaiTrx.Visible = False
+        UserControl161.HalamanDetailTrx.Visible = False
     End Sub
     ''' <summary>
     ''' Each line is drawn 20 units below the previous one, starting at 20. With the default printer

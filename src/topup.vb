@@ -201,48 +201,48 @@ Public Class topup
                 db.readerLite = db.commandLite.ExecuteReader()
                 If db.readerLite.HasRows Then
                     While db.readerLite.Read
-                        Dim userconTrol As New UserControl9
+                        Dim tiketItem As New UserControl9
                         Dim dateParts As String = db.readerLite("dateinsert").ToString
                         Dim dateTimeObj As DateTime = DateTime.Parse(dateParts)
                         Dim tambahJam As Integer = Integer.Parse(db.readerLite("exp").ToString())
                         Dim tambahWaktu As DateTime = dateTimeObj.AddHours(tambahJam)
                         Dim sisaTimer As TimeSpan = tambahWaktu - DateTime.Now
 
-                        userconTrol.txIdtopup.Text = db.readerLite("id").ToString()
-                        userconTrol.txMetodetopup.Text = db.readerLite("tiket").ToString()
+                        tiketItem.txIdtopup.Text = db.readerLite("id").ToString()
+                        tiketItem.txMetodetopup.Text = db.readerLite("tiket").ToString()
 
                         If db.readerLite("tiket").ToString.ToLower.Contains("bank") = True Then
-                            userconTrol.picTiket.BackgroundImage = My.Resources.Group_29
+                            tiketItem.picTiket.BackgroundImage = My.Resources.Group_29
                         ElseIf db.readerLite("tiket").ToString.ToLower.Contains("qris") = True Then
-                            userconTrol.picTiket.BackgroundImage = My.Resources.Group_28
+                            tiketItem.picTiket.BackgroundImage = My.Resources.Group_28
                         ElseIf db.readerLite("tiket").ToString.ToLower.Contains("alfamart") = True And db.readerLite("tiket").ToString.ToLower.Contains("sellezo") = True Then
-                            userconTrol.picTiket.BackgroundImage = My.Resources.Group_30
+                            tiketItem.picTiket.BackgroundImage = My.Resources.Group_30
                         ElseIf db.readerLite("tiket").ToString.ToLower.Contains("link") = True Then
-                            userconTrol.picTiket.BackgroundImage = My.Resources.Group_30
+                            tiketItem.picTiket.BackgroundImage = My.Resources.Group_30
 
                         End If
 
-                        userconTrol.txNominaltopup.Text = "Rp " + Integer.Parse(db.readerLite("nominal").ToString()).ToString("#,###")
+                        tiketItem.txNominaltopup.Text = "Rp " + Integer.Parse(db.readerLite("nominal").ToString()).ToString("#,###")
 
                         If db.readerLite("status").ToString() = "0" Then
                             If sisaTimer.TotalSeconds < 0 Then
 
                                 insertDB("update tiket set status=2 where id='" & db.readerLite("id").ToString().Replace("'", "''") & "'")
-                                userconTrol.btnStatus.BackColor = Color.DarkRed
-                                userconTrol.btnStatus.Text = "EXPIRED"
+                                tiketItem.btnStatus.BackColor = Color.DarkRed
+                                tiketItem.btnStatus.Text = "EXPIRED"
                             Else
-                                userconTrol.btnStatus.BackColor = Color.Gold
-                                userconTrol.btnStatus.Text = "OPEN"
+                                tiketItem.btnStatus.BackColor = Color.Gold
+                                tiketItem.btnStatus.Text = "OPEN"
                             End If
                         ElseIf db.readerLite("status").ToString() = "1" Then
-                            userconTrol.btnStatus.BackColor = Color.DarkGreen
-                            userconTrol.btnStatus.Text = "SUKSES"
+                            tiketItem.btnStatus.BackColor = Color.DarkGreen
+                            tiketItem.btnStatus.Text = "SUKSES"
                         ElseIf db.readerLite("status").ToString() = "2" Then
-                            userconTrol.btnStatus.BackColor = Color.DarkRed
-                            userconTrol.btnStatus.Text = "EXPIRED"
+                            tiketItem.btnStatus.BackColor = Color.DarkRed
+                            tiketItem.btnStatus.Text = "EXPIRED"
                         End If
 
-                        Halamanlisttiket.Controls.Add(userconTrol)
+                        Halamanlisttiket.Controls.Add(tiketItem)
                         resettampilan()
                         HalamanRequest.Visible = False
                         Halamantiket.Visible = True
@@ -330,14 +330,14 @@ Public Class topup
         AddHandler timer.Elapsed, AddressOf TimerTick
 
         Try
-            Dim methodTOpup As String = ""
+            Dim methodTopup As String = ""
 
             If BTNPILIHAN1.Visible = True Then
-                methodTOpup = "bank"
+                methodTopup = "bank"
 
                 Dim joPost As New JObject From {
                     New JProperty("Amount", Integer.Parse(txNominal.Text.Trim)),
-                        New JProperty("Method", methodTOpup.Trim),
+                        New JProperty("Method", methodTopup.Trim),
                         New JProperty("GatewayID", ""),
                         New JProperty("Pin", PinTransaksi.Trim)
                     }
