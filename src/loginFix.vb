@@ -341,7 +341,7 @@ Public Class loginFix
     Private Sub btnDaftar_Click(sender As Object, e As EventArgs) Handles btnDaftar.Click
         Dim data As Newtonsoft.Json.Linq.JObject
         Dim myparam As MyParameters
-        Dim hapi As Object
+        Dim jsonHasil As Object
 
         Try
             Me.btnDaftar.Enabled = False
@@ -351,13 +351,13 @@ Public Class loginFix
             myparam.url = AuthSvc
             myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "daftar"
-            hapi = JsonConvert.DeserializeObject(fungsiAuth2(myparam))
-            If (hapi.GetValue("statusCode").ToString = "200") Then
+            jsonHasil = JsonConvert.DeserializeObject(fungsiAuth2(myparam))
+            If (jsonHasil.GetValue("statusCode").ToString = "200") Then
                 Me.login.Visible = True
                 Me.daftar.Visible = False
-                callMsgbox(hapi.GetValue("message").ToString(), "Registrasi berhasil", "info", "OKE")
+                callMsgbox(jsonHasil.GetValue("message").ToString(), "Registrasi berhasil", "info", "OKE")
             Else
-                callMsgbox(hapi.GetValue("message").ToString(), "Peringatan registrasi error ", "info", "OKE")
+                callMsgbox(jsonHasil.GetValue("message").ToString(), "Peringatan registrasi error ", "info", "OKE")
             End If
         Catch ex1 As Exception
             callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Peringatan registrasi error ", "info", "OKE")
@@ -404,46 +404,44 @@ Public Class loginFix
     '===========================================================================================================================================================================================-
     Private Async Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
         Dim data As Newtonsoft.Json.Linq.JObject
-        Dim bodyhapti As String
         Dim myparam As MyParameters
         Dim returns As String
-        Dim hapi As Object
-        Dim nodata As Object
+        Dim jsonHasil As Object
+        Dim dataOtp As Object
         Dim msg As String
-        Dim keluaran As String
+        Dim otpId As String
         Dim pesanotp As String
         Dim requireOTP As Object
 
         Try
             Me.btnLogin.Enabled = False
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("NoHandphone", Me.txUser.TextBox1.Text), New Newtonsoft.Json.Linq.JProperty("Pin", Me.txPass.TextBox1.Text))
-            bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.path = "/api/v1/auth/login"
             myparam.url = AuthSvc
-            myparam.body = bodyhapti
+            myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "login"
             returns = Await fungsiAuth(myparam)
-            hapi = JsonConvert.DeserializeObject(returns)
-            If (hapi.GetValue("statusCode").ToString = "200") Then
-                pesanotp = hapi.GetValue("data").ToString()
-                nodata = JsonConvert.DeserializeObject(pesanotp)
-                keluaran = nodata.GetValue("otpId").ToString()
-                requireOTP = nodata.GetValue("requireOTP")
+            jsonHasil = JsonConvert.DeserializeObject(returns)
+            If (jsonHasil.GetValue("statusCode").ToString = "200") Then
+                pesanotp = jsonHasil.GetValue("data").ToString()
+                dataOtp = JsonConvert.DeserializeObject(pesanotp)
+                otpId = dataOtp.GetValue("otpId").ToString()
+                requireOTP = dataOtp.GetValue("requireOTP")
 
-                If (Not keluaran = "" And Not IsDBNull(keluaran)) And requireOTP = True Then
+                If (Not otpId = "" And Not IsDBNull(otpId)) And requireOTP = True Then
                     Me.login.Visible = False
                     Me.pilihanotp.Visible = True
                     Me.verifOTP.Visible = False
                     Me.daftar.Visible = False
-                    Me.idOtp.Text = keluaran
+                    Me.idOtp.Text = otpId
                     'additional aksi
                     PinTransaksi = Me.txPass.TextBox1.Text
                 End If
 
             Else
                 Try
-                    msg = hapi.GetValue("message").ToString()
+                    msg = jsonHasil.GetValue("message").ToString()
                     If (msg.ToLower().Contains("invalid")) Then
                         callMsgbox("Mohon priksa kembali nomor handphone dan pin anda !", "Peringatan login error ", "info", "OKE")
                     ElseIf (msg.ToLower().Contains("not registered")) Then
@@ -468,22 +466,20 @@ Public Class loginFix
 
     Private Async Sub btnWhatsapp_Click(sender As Object, e As EventArgs) Handles btnWhatsapp.Click
         Dim data As Newtonsoft.Json.Linq.JObject
-        Dim bodyhapti As String
         Dim myparam As MyParameters
         Dim returns As String
-        Dim hapi As Object
+        Dim jsonHasil As Object
 
         Try
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
-            bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.path = "/api/v1/auth/sendotp"
             myparam.url = AuthSvc
-            myparam.body = bodyhapti
+            myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "selectsender"
             returns = Await fungsiAuth(myparam)
-            hapi = JsonConvert.DeserializeObject(returns)
-            If (hapi.GetValue("statusCode").ToString = "200") Then
+            jsonHasil = JsonConvert.DeserializeObject(returns)
+            If (jsonHasil.GetValue("statusCode").ToString = "200") Then
                 Me.login.Visible = False
                 Me.pilihanotp.Visible = False
                 Me.verifOTP.Visible = True
@@ -498,22 +494,20 @@ Public Class loginFix
 
     Private Async Sub btnSMS_Click(sender As Object, e As EventArgs) Handles btnSMS.Click
         Dim data As Newtonsoft.Json.Linq.JObject
-        Dim bodyhapti As String
         Dim myparam As MyParameters
         Dim returns As String
-        Dim hapi As Object
+        Dim jsonHasil As Object
 
         Try
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text), New Newtonsoft.Json.Linq.JProperty("Method", "WhatsApp"))
-            bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.path = "/api/v1/auth/sendotp"
             myparam.url = AuthSvc
-            myparam.body = bodyhapti
+            myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "selectsender"
             returns = Await fungsiAuth(myparam)
-            hapi = JsonConvert.DeserializeObject(returns)
-            If (hapi.GetValue("statusCode").ToString = "200") Then
+            jsonHasil = JsonConvert.DeserializeObject(returns)
+            If (jsonHasil.GetValue("statusCode").ToString = "200") Then
                 Me.login.Visible = False
                 Me.pilihanotp.Visible = False
                 Me.verifOTP.Visible = True
@@ -528,7 +522,6 @@ Public Class loginFix
 
     Private Async Sub btnKonfirmasiotp_Click(sender As Object, e As EventArgs) Handles btnKonfirmasiotp.Click
         Dim data As Newtonsoft.Json.Linq.JObject
-        Dim bodyhapti As String
         Dim myparam As MyParameters
         Dim verifyreceived As String
         Dim verifycode As Object
@@ -540,11 +533,10 @@ Public Class loginFix
         Try
 
             data = New Newtonsoft.Json.Linq.JObject(New Newtonsoft.Json.Linq.JProperty("OTPId", Me.idOtp.Text.Trim), New Newtonsoft.Json.Linq.JProperty("OTP", Me.txOtp.TextBox1.Text.Trim))
-            bodyhapti = JsonConvert.SerializeObject(data)
             myparam = New MyParameters()
             myparam.path = "/api/v1/auth/verifyotp"
             myparam.url = AuthSvc
-            myparam.body = bodyhapti
+            myparam.body = JsonConvert.SerializeObject(data)
             myparam.aksi = "verify"
             verifyreceived = Await fungsiAuth(myparam)
             verifycode = JsonConvert.DeserializeObject(verifyreceived)
