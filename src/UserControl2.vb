@@ -281,7 +281,7 @@ Public Class UserControl2
             Catch ex As Exception
                 callMsgbox("Sistem masih dalam maintenance /cek koneksi internet anda", "Informasi", 1, "")
             End Try
-        ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("paket data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("telepon dan sms") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("voucher data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") = True Then
+        ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("paket data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("telepon dan sms") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("voucher data") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") = True Or transaksiFix.txHeadertrx.Text.ToLower.Contains("orbit") = True Then
 
             Try
                 ' Each category keeps its keyword in the rewritten header, so clicking another
@@ -297,6 +297,9 @@ Public Class UserControl2
                     transaksiFix.Transaksiprepaid.ResetUc()
                 ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("masa aktif") = True Then
                     transaksiFix.txHeadertrx.Text = "MASA AKTIF" & " - " & Label1.Text.ToUpper
+                    transaksiFix.Transaksiprepaid.ResetUc()
+                ElseIf transaksiFix.txHeadertrx.Text.ToLower.Contains("orbit") = True Then
+                    transaksiFix.txHeadertrx.Text = "ORBIT" & " - " & Label1.Text.ToUpper
                     transaksiFix.Transaksiprepaid.ResetUc()
                 End If
 

@@ -71,6 +71,9 @@ Public Class PurchaseTests
                           page.txTujuan.Text = "0817"
                           Assert.True(page.Halamanhlrkosong.Visible)
                           Assert.False(page.Daftarkategori1.Visible)
+                          Choose("modem-orbit", "0812", "ORBIT", "OR10", "081266667777")
+                          Assert.Equal({"OR10", "OR30"}, page.Daftarproduk1.Controls.Cast(Of Control).Select(Function(c) c.Name))
+                          Assert.Equal("OR10", page.txKodekonfirmasi.Text)
                       End Sub)
     End Sub
 
